@@ -1,0 +1,51 @@
+Imports Microsoft.Office.Interop
+Imports Microsoft.Office.Tools.Excel
+Partial Public Class acMenu
+    Inherits System.Windows.Forms.UserControl
+
+    Private Sub SetCompanyLogoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetCompanyLogoToolStripMenuItem.Click
+        Try
+            openFD.Title = "Select Logo Image"
+            openFD.Filter = "Image Files(*.BMP;*.JPG;*.GIF;*.PNG)|*.bmp;*.jpg;*.gif;*.png"
+            openFD.Multiselect = False
+            openFD.ShowDialog()
+            Dim imageLocation As String = openFD.FileName
+            If imageLocation <> "" Then
+                ' Each template gets its own Image loaded from the file, so the three pictures are
+                ' separate objects. Image.FromFile keeps the file locked while any of them is
+                ' alive.
+                Globals.sheetTemplate1.logoBox1.Image = System.Drawing.Image.FromFile(imageLocation)
+                Globals.sheetTemplate2.logoBox2.Image = System.Drawing.Image.FromFile(imageLocation)
+                Globals.sheetTemplate3.logoBox3.Image = System.Drawing.Image.FromFile(imageLocation)
+            End If
+            Try
+                ' This save runs outside the empty-path check and is keyed by the selected
+                ' company's value. A failed database write is swallowed, leaving the new logo
+                ' shown on the templates but not stored.
+                Me.CompanyTableAdapter.UpdateLogoPath(imageLocation, cmbCompany.SelectedValue)
+            Catch ex As Exception
+
+            End Try
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub tlbAddToInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbAddToInvoice.Click
+        addProducts(True)
+    End Sub
+
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+        ' This previews whichever sheet is active at click time, not a fixed template.
+        oXl.ActiveSheet.PrintPreview()
+    End Sub
+
+    Private Sub cmbLanguages_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLanguages.Click
+    End Sub
+
+    Private Sub cmbProd_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProd.SelectedIndexChanged
+    End Sub
+
+    Private Sub gridProducts_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridProducts.CellContentClick
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class acMenu
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmAlrtLbl
+    Inherits System.Windows.Forms.Form
+
+End Class
