@@ -11,6 +11,34 @@ Partial Friend NotInheritable Class Globals
     
     Private Shared _ThisRibbonCollection As ThisRibbonCollection
     
+    Private Shared _ThisWorkbook As ThisWorkbook
+    
+    Private Shared _companyReport As companyReport
+    
+    Private Shared _customerList As customerList
+    
+    Private Shared _customersReport As customersReport
+    
+    Private Shared _eventLogs As eventLogs
+    
+    Private Shared _loader As loader
+    
+    Private Shared _paymentReport As paymentReport
+    
+    Private Shared _productList As productList
+    
+    Private Shared _productReport As productReport
+    
+    Private Shared _salesReport As salesReport
+    
+    Private Shared _sheetTemplate1 As sheetTemplate1
+    
+    Private Shared _sheetTemplate2 As sheetTemplate2
+    
+    Private Shared _sheetTemplate3 As sheetTemplate3
+    
+    Private Shared _srReport As srReport
+    
     Private Sub New()
         MyBase.New
     End Sub

@@ -9,6 +9,10 @@ Partial Public NotInheritable Class ThisWorkbook
 
     Friend WithEvents ThisApplication As Global.Microsoft.Office.Interop.Excel.Application
 
+    Private menuLoad As acMenu
+
+    Private ofrmSplash As New frmSplash
+
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
@@ -187,6 +191,11 @@ Partial Public NotInheritable Class ThisWorkbook
         ' The ribbon is hidden through an Excel 4 macro call.
         Application.ExecuteExcel4Macro("Show.ToolBar(""Ribbon"",False)")
         chkRegistration()
+        ' frmBuy's Quit sets oCloseApp, which frmLogin's Load would clear again.
+        If GlobalVariables.oCloseApp = True Then
+            Globals.ThisWorkbook.Application.Quit()
+            Exit Sub
+        End If
         Dim objfrm As New frmLogin
         objfrm.ShowDialog()
         ' Quitting is decided only by oCloseApp once the modal login dialog has closed.

@@ -424,7 +424,7 @@ Partial Public Class acMenu
                 ' fields, payments and shipments be saved. Each date goes through FormatDateTime
                 ' then CDate to drop its time, so 14:20 on an invoice date is stored as midnight
                 ' of that day. The argument order must match the adapter's Insert signature.
-                oROutput = InvoiceMainTableAdapter.Insert(oInvID, cmbCompany.Text, CDate(FormatDateTime(oInvDate, DateFormat.ShortDate)), CDate(FormatDateTime(oPaymentDD, DateFormat.ShortDate)), oPONo, CDate(FormatDateTime(oDueDate, DateFormat.ShortDate)), oInvColdx, oClient, oClientCode, oClientAddress, oClientCity, oClientContact, oSalesRep, CDbl(oSubTot), oClientPhoneNoL, oClientZip, oClientPhoneNo, oRefNo, TaxAmount, DiscountAmount, CDbl(oGrandTotal), oPayMode, oShipMode, oNotes, lstLanguagePri.Text, lstLanguageSec.Text, CDbl(oShipCost), oBalDue, oPaidAmt)
+                oROutput = InvoiceMainTableAdapter.Insert(oInvID, cmbCompany.Text, CDate(FormatDateTime(oInvDate, DateFormat.ShortDate)), CDate(FormatDateTime(oPaymentDD, DateFormat.ShortDate)), oPONo, CDate(FormatDateTime(oDueDate, DateFormat.ShortDate)), oInvColdx, oClient, oClientCode, oClientAddress, oClientCity, oClientContact, oSalesRep, CDbl(oSubTot), oClientPhoneNoL, oClientZip, oClientPhoneNo, oRefNo, TaxAmount, DiscountAmount, CDbl(oGrandTotal), oPayMode, oShipMode, oNotes, lstLanguagePri.Text, lstLanguageSec.Text, CDbl(oShipCost), oPaidAmt, oBalDue)
 
             Catch ex As Exception
                 '_______________________________GENERALS_____________________________________

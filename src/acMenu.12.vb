@@ -9,7 +9,7 @@ Partial Public Class acMenu
 
         ' Unregistered copies cannot save once more than 25 invoices exist; the buy form is shown
         ' and nothing is saved.
-        If (IsRegistered = False) Then
+        If (GlobalVariables.IsRegistered = False) Then
             If (totalInvoice > 25) Then
                 Dim _frmAler = New frmAlrtLbl
                 message.Show(_frmAler.lblAlrtTxtSavOnlyTrial.Text, MessageBoxButtons.OK)

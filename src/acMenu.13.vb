@@ -103,7 +103,7 @@ Partial Public Class acMenu
             ' An empty ship charge hides the shipping row and writes 0, so the total carries
             ' no shipping.
             If lblShipCharge.Text = "" Then
-                Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl("SHIPPING_TEXT" & oDefinedNameSuffix)
+                Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl.Range("SHIPPING_TEXT" & oDefinedNameSuffix)
                 chkShipCost.Checked = False
                 With oShipTextRange
                     .EntireRow.Hidden = True
@@ -111,7 +111,7 @@ Partial Public Class acMenu
                     .Value = 0
                 End With
             Else
-                Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl("SHIPPING_TEXT" & oDefinedNameSuffix)
+                Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl.Range("SHIPPING_TEXT" & oDefinedNameSuffix)
                 chkShipCost.Checked = True
                 With oShipTextRange
                     .EntireRow.Hidden = False
@@ -273,7 +273,7 @@ Partial Public Class acMenu
 
     Public Sub shipChargeOnOff(ByVal oBool As Boolean)
         oXl.ActiveSheet.Unprotect(oRandomPass)
-        Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl("SHIPPING_TEXT" & oDefinedNameSuffix)
+        Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl.Range("SHIPPING_TEXT" & oDefinedNameSuffix)
         With oShipTextRange
             ' Turning shipping off only hides the row. The cell keeps its last value.
             .EntireRow.Hidden = Not oBool
@@ -382,7 +382,7 @@ Partial Public Class acMenu
         Dim objRegistrationForm As New frmBuy
         Call ShowRegistrationForm(objRegistrationForm)
         ' The activate item is swapped for deactivate only when registration succeeded.
-        If IsRegistered = True Then
+        If GlobalVariables.IsRegistered = True Then
             tlbActivate.Visible = False
             tlbDeactivate.Visible = True
         End If

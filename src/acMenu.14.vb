@@ -35,7 +35,7 @@ Partial Class acMenu
     End Sub
     'Help Section
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
-        Help()
+        GlobalClass.Help()
     End Sub
     'Export as Invoice in PDF Format 
     Private Sub cmdExportAsInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportAsInvoice.Click
@@ -493,9 +493,9 @@ Partial Class acMenu
             ' The menu shows Activate instead of Deactivate only when deregistration returns 1;
             ' any other result leaves both as they were.
             If De_RegisterME() = 1 Then 'Registry Entries Deleted
-                IsRegistered = False
-                tlbDeactivate.Visible = IsRegistered
-                tlbActivate.Visible = Not IsRegistered
+                GlobalVariables.IsRegistered = False
+                tlbDeactivate.Visible = GlobalVariables.IsRegistered
+                tlbActivate.Visible = Not GlobalVariables.IsRegistered
             End If
         End If
 
@@ -525,7 +525,7 @@ Partial Class acMenu
                 ' even if the write fails.
                 DefaultLanguage = tmpLang
                 'Set the Registry Setting
-                reg = OpenRegistry()
+                reg = GlobalRegistry.OpenRegistry()
                 ' Sends a missing registry key to the same error path as a failed write.
                 If reg Is Nothing Then Throw New Exception
                 reg.SetValue("defLang", DefaultLanguage)

@@ -195,7 +195,7 @@ Partial Public Class acMenu
             GlobalVariables.oDefinedNameSuffix = cmbTemplate.SelectedIndex + 1
             oDefinedNameSuffix = GlobalVariables.oDefinedNameSuffix
 
-            If IsRegistered = True Then
+            If GlobalVariables.IsRegistered = True Then
                 tlbActivate.Visible = False
                 tlbDeactivate.Visible = True
 

@@ -216,7 +216,7 @@ Partial Public Class acMenu
 
                     fieldFourAmountCell.Value = txtField4.Text
 
-                    Dim fieldFourAmount As Object = subTotalCell.Value * (CDbl(txtField1.Text) / 100)
+                    Dim fieldFourAmount As Object = subTotalCell.Value * (CDbl(txtField4.Text) / 100)
 
                     With .Range("FIELD_FOUR_LABEL" & oDefinedNameSuffix)
                         .Offset(0, 2).Formula = "=" & subTotalCell.Address & "*(FIELD_FOUR_RATE1/100)"

@@ -212,6 +212,7 @@ Partial Class companyReport
         MyBase.OnShutdown()
     End Sub
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents companyReportTable As Microsoft.Office.Tools.Excel.ListObject
     Friend WithEvents SUBTOTAL_CR As Microsoft.Office.Tools.Excel.NamedRange
     Friend WithEvents TAX_CR As Microsoft.Office.Tools.Excel.NamedRange

@@ -3,6 +3,7 @@
 Public NotInheritable Class customerList
     Inherits Microsoft.Office.Tools.Excel.WorksheetBase
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents clientListTable As Microsoft.Office.Tools.Excel.ListObject
     Friend WithEvents TOTAL_CLIENTS_LISTED As Microsoft.Office.Tools.Excel.NamedRange
     Friend WithEvents Excel_Billing_Software_DB1DataSet As ExcelWorkbook6.Excel_Billing_Software_DB1DataSet

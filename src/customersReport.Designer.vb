@@ -197,6 +197,7 @@ Partial Public NotInheritable Class customersReport
         MyBase.OnShutdown()
     End Sub
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents customerReportTable As Microsoft.Office.Tools.Excel.ListObject
     Friend WithEvents SUBTOTAL_CLR As Microsoft.Office.Tools.Excel.NamedRange
     Friend WithEvents TAX_CLR As Microsoft.Office.Tools.Excel.NamedRange

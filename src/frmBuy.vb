@@ -322,6 +322,33 @@ Partial Public Class frmBuy
         act_id_label.Visible = True
     End Sub
 
+    ''' <summary>
+    ''' Switches to the registration panel with the trial button in place of the activation
+    ''' controls, the counterpart of tlbRegister_Click.
+    ''' </summary>
+    Private Sub tlbEvaluate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        groupBox_buyform.Visible = False
+        registrationForm.Visible = True
+        tryitbutton.Visible = True
+        Activation.Visible = False
+        ActivationcodetextBox.Visible = False
+        act_id_label.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Starts or continues the trial. EvaluationChecked writes the trial start to the registry and
+    ''' returns False once the trial has expired, and the form then stays open.
+    ''' </summary>
+    Private Sub tryitbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not ValidateFieldsforTrial() Then
+            Exit Sub
+        End If
+        If GlobalClass.EvaluationChecked(txt_name.Text, txt_email.Text, txt_contact.Text, txt_country.Text) Then
+            GlobalVariables.EvaluateON = True
+            Me.Close()
+        End If
+    End Sub
+
     Private Sub tlbBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbBuy.Click
         GlobalClass.Buy()
     End Sub

@@ -161,8 +161,8 @@ Public Class frmDBEditor
                 operationResult = "Failed"
                 If Not strError = "" Then
                     Dim errorMsg As New frmErrorLog
-                    errorMsg.lblError.Text = "There is some error in marking shipment!"
-                    errorMsg.txtError.Text = "Error in Marking Shipment. However you can do it later!" + vbCrLf + "------------------" + vbCrLf + strError
+                    errorMsg.lblError.Text = "There is some error in adding the field!"
+                    errorMsg.txtError.Text = "Error in Adding Field. However you can do it later!" + vbCrLf + "------------------" + vbCrLf + strError
                     errorMsg.ShowDialog()
                 End If
             End If
@@ -273,7 +273,8 @@ SaveFinish:
     End Sub
     ''' <summary>
     ''' This only fills txtPayBalanceDue; nothing is written to the database here. A non-numeric
-    ''' paid amount or total lands in the Catch and shows the amount alert.
+    ''' paid amount leaves paid at 0 and shows the paid amount alert; a non-numeric total lands in
+    ''' the Catch and shows the amount alert.
     ''' </summary>
     Public Sub calculateBalanceDues()
         Dim paid As Double
@@ -286,7 +287,7 @@ SaveFinish:
             balance = 0
 
             If txtPaidAmount.Text.Length > 0 Then
-                If IsNumeric(paid) Then
+                If IsNumeric(txtPaidAmount.Text) Then
                     paid = txtPaidAmount.Text
                 End If
             End If

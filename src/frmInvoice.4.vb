@@ -188,7 +188,7 @@ Partial Public Class frmInvoice
         If chkAuthorization(oAllowDelete, alrt.lblAlrtTxtNotAuthDeleteInvoiceShip.Text & vbNewLine & alrt.lblAlrtTxtLoginAsAdmin.Text) = False Then Exit Sub
 
         If gridShipment.Rows.Count = 0 Then
-            message.Show(alrt.lblAlrtTxtNoTax.Text, MessageBoxButtons.OK)
+            message.Show(alrt.lblAlrtTxtNoShipment.Text, MessageBoxButtons.OK)
             alrt = Nothing
             Exit Sub
         Else
@@ -313,7 +313,7 @@ Partial Public Class frmInvoice
         If chkAuthorization(oAllowDelete, alrt.lblAlrtTxtNotAuthDeletInvoiceItm.Text & vbNewLine & alrt.lblAlrtTxtLoginAsAdmin.Text) = False Then Exit Sub
 
         If gridItems.Rows.Count = 0 Then
-            message.Show(alrt.lblAlrtTxtNoPayMark.Text, MessageBoxButtons.OK)
+            message.Show(alrt.lblAlrtTxtNoItem.Text, MessageBoxButtons.OK)
             alrt = Nothing
             Exit Sub
         Else
@@ -465,7 +465,7 @@ Partial Public Class frmInvoice
         If chkAuthorization(oAllowDelete, alrt.lblAlrtTxtNotAuthDeletInvoiceTax.Text & vbNewLine & alrt.lblAlrtTxtLoginAsAdmin.Text) = False Then Exit Sub
 
         If gridFields.Rows.Count = 0 Then
-            message.Show(alrt.lblAlrtTxtNoPayMark.Text, MessageBoxButtons.OK)
+            message.Show(alrt.lblAlrtTxtNoTax.Text, MessageBoxButtons.OK)
             alrt = Nothing
             Exit Sub
         Else

@@ -394,7 +394,7 @@ Partial Public Class frmReports
     ''' <summary>
     ''' Adds oNameToAdd to the list; an empty value adds nothing.
     ''' </summary>
-    Public Sub listNames(lstName As ListBox)
+    Public Sub listNames(lstName As System.Windows.Forms.ListBox)
         Dim nameAr As String()
         Dim nameWkstn As String
         'Add names

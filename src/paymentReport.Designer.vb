@@ -206,6 +206,7 @@ Partial Public NotInheritable Class paymentReport
         MyBase.OnShutdown()
     End Sub
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents paymentReportTable As Microsoft.Office.Tools.Excel.ListObject
     Friend WithEvents BALANCE_PR As Microsoft.Office.Tools.Excel.NamedRange
     Friend WithEvents PAID_PR As Microsoft.Office.Tools.Excel.NamedRange

@@ -3,6 +3,8 @@
 Partial Public NotInheritable Class salesReport
     Inherits Global.Microsoft.Office.Tools.Excel.WorksheetBase
     
+    Private components As System.ComponentModel.IContainer
+    
     '''<summary>
     '''salesReportTable 的内容。
     '''</summary>

@@ -80,6 +80,12 @@ Partial Public NotInheritable Class sheetTemplate2
     Friend WithEvents logoBox2 As Microsoft.Office.Tools.Excel.Controls.PictureBox
     
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")>  _
+    Public Sub New(ByVal factory As Microsoft.Office.Tools.Excel.Factory, ByVal serviceProvider As System.IServiceProvider)
+        MyBase.New(factory, serviceProvider, "Sheet32", "Sheet32")
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Protected Overrides Sub Initialize()

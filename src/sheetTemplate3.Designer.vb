@@ -97,6 +97,12 @@ Partial Public NotInheritable Class sheetTemplate3
     Friend WithEvents openFD As Global.System.Windows.Forms.OpenFileDialog
 
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0"), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Public Sub New(ByVal factory As Global.Microsoft.Office.Tools.Excel.Factory, ByVal serviceProvider As Global.System.IServiceProvider)
+        MyBase.New(factory, serviceProvider, "Sheet33", "Sheet33")
+    End Sub
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0"), _
      Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Protected Overrides Sub Initialize()

@@ -4,6 +4,7 @@ Imports Microsoft.Office.Interop.Excel
 Partial Public Class sheetTemplate3
     Dim oPB As ToolStripProgressBar
     Dim oStrip As StatusStrip
+    Dim oCell As Microsoft.Office.Interop.Excel.Range
 
     Private Sub Sheet33_Startup() Handles Me.Startup
         ' Errors are skipped from here to the end of startup, so a failed lookup or bind does not

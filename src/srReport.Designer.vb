@@ -210,6 +210,8 @@ Partial Public NotInheritable Class srReport
         MyBase.OnShutdown
     End Sub
     
+    Private components As System.ComponentModel.IContainer
+    
     Friend WithEvents srReportTable As Microsoft.Office.Tools.Excel.ListObject
     
     Friend WithEvents SUBTOTAL_SR As Microsoft.Office.Tools.Excel.NamedRange

@@ -1,0 +1,190 @@
+<Global.Microsoft.VisualStudio.Tools.Applications.Runtime.StartupObjectAttribute(11), _
+ Global.System.Security.Permissions.PermissionSetAttribute(Global.System.Security.Permissions.SecurityAction.Demand, Name:="FullTrust")> _
+Partial Public NotInheritable Class eventLogs
+    Inherits Global.Microsoft.Office.Tools.Excel.WorksheetBase
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Public Sub New(ByVal factory As Global.Microsoft.Office.Tools.Excel.Factory, ByVal serviceProvider As System.IServiceProvider)
+        MyBase.New(factory, serviceProvider, "Sheet7", "Sheet7")
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Protected Overrides Sub Initialize()
+        MyBase.Initialize()
+        Global.ExcelWorkbook6.Globals.eventLogs = Me
+        Global.System.Windows.Forms.Application.EnableVisualStyles()
+        Me.InitializeCachedData()
+        Me.InitializeControls()
+        Me.InitializeComponents()
+        Me.InitializeData()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Protected Overrides Sub FinishInitialization()
+        Me.OnStartup()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Protected Overrides Sub InitializeDataBindings()
+        Me.BeginInitialization()
+        Me.BindToData()
+        Me.EndInitialization()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub InitializeCachedData()
+        If (Me.DataHost Is Nothing) Then
+            Return
+        End If
+        If Me.DataHost.IsCacheInitialized Then
+            Me.DataHost.FillCachedData(Me)
+        End If
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub InitializeData()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub BindToData()
+        Me.eventLogTable.SetDataBinding(Me.LogEntiesBindingSource, "", "ID", "EventDescription", "DateTimeIn", "DateTimeOut", "userID", "InvoiceID", "Remarks")
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Sub StartCaching(ByVal MemberName As String)
+        Me.DataHost.StartCaching(Me, MemberName)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Sub StopCaching(ByVal MemberName As String)
+        Me.DataHost.StopCaching(Me, MemberName)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Function IsCached(ByVal MemberName As String) As Boolean
+        Return Me.DataHost.IsCached(Me, MemberName)
+    End Function
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub BeginInitialization()
+        Me.BeginInit()
+        CType(Me.eventLogTable, System.ComponentModel.ISupportInitialize).BeginInit()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub EndInitialization()
+        CType(Me.eventLogTable, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EndInit()
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub InitializeControls()
+        Me.eventLogTable = Globals.Factory.CreateListObject(Nothing, Nothing, "Sheet7:eventLogTable", "eventLogTable", Me)
+    End Sub
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Private Sub InitializeComponents()
+        Me.components = New System.ComponentModel.Container
+        If (Me.Excel_Billing_Software_DB1DataSet Is Nothing) Then
+            Me.Excel_Billing_Software_DB1DataSet = New ExcelWorkbook6.Excel_Billing_Software_DB1DataSet
+        End If
+        Me.TableAdapterManager = New ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TableAdapterManager
+        Me.LogEntiesTableAdapter = New ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.logEntiesTableAdapter
+        Me.LogEntiesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.Excel_Billing_Software_DB1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LogEntiesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'eventLogTable
+        '
+        Me.eventLogTable.DefaultDataSourceUpdateMode = System.Windows.Forms.DataSourceUpdateMode.Never
+        '
+        'Excel_Billing_Software_DB1DataSet
+        '
+        Me.Excel_Billing_Software_DB1DataSet.DataSetName = "Excel_Billing_Software_DB1DataSet"
+        Me.Excel_Billing_Software_DB1DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.ClientsTableAdapter = Nothing
+        Me.TableAdapterManager.CompanyTableAdapter = Nothing
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.CurrencyTableAdapter = Nothing
+        Me.TableAdapterManager.DefaultsTableAdapter = Nothing
+        Me.TableAdapterManager.defaultUserTableAdapter = Nothing
+        Me.TableAdapterManager.FieldsTableAdapter = Nothing
+        Me.TableAdapterManager.InvoiceBodyTableAdapter = Nothing
+        Me.TableAdapterManager.InvoiceFieldsTableAdapter = Nothing
+        Me.TableAdapterManager.InvoiceMainTableAdapter = Nothing
+        Me.TableAdapterManager.InvoicePaymentTableAdapter = Nothing
+        Me.TableAdapterManager.InvoiceShipmentTableAdapter = Nothing
+        Me.TableAdapterManager.LanguagesTableAdapter = Nothing
+        Me.TableAdapterManager.logEntiesTableAdapter = Nothing
+        Me.TableAdapterManager.PaymentModeTableAdapter = Nothing
+        Me.TableAdapterManager.ProductsTableAdapter = Nothing
+        Me.TableAdapterManager.ProfileTableAdapter = Nothing
+        Me.TableAdapterManager.SalesPersonalsTableAdapter = Nothing
+        Me.TableAdapterManager.ShipmentModeTableAdapter = Nothing
+        Me.TableAdapterManager.TermsTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.userMasterTableAdapter = Nothing
+        '
+        'LogEntiesTableAdapter
+        '
+        Me.LogEntiesTableAdapter.ClearBeforeFill = True
+        '
+        'LogEntiesBindingSource
+        '
+        Me.LogEntiesBindingSource.DataMember = "logEnties"
+        Me.LogEntiesBindingSource.DataSource = Me.Excel_Billing_Software_DB1DataSet
+        CType(Me.Excel_Billing_Software_DB1DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LogEntiesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Function NeedsFill(ByVal MemberName As String) As Boolean
+        Return Me.DataHost.NeedsFill(Me, MemberName)
+    End Function
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Tools.Office.ProgrammingModel.dll", "10.0.0.0")> _
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
+    Protected Overrides Sub OnShutdown()
+        Me.eventLogTable.Dispose()
+        MyBase.OnShutdown()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents eventLogTable As Microsoft.Office.Tools.Excel.ListObject
+    Friend WithEvents Excel_Billing_Software_DB1DataSet As ExcelWorkbook6.Excel_Billing_Software_DB1DataSet
+    Friend WithEvents LogEntiesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TableAdapterManager As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LogEntiesTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.logEntiesTableAdapter
+
+End Class

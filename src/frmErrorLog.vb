@@ -1,0 +1,3 @@
+Public Class frmErrorLog
+
+End Class
