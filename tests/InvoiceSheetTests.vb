@@ -1,0 +1,166 @@
+Imports System.Reflection
+Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
+
+''' <summary>
+''' The invoice on the sheet as the actions pane builds it: new invoice, company and client,
+''' product lines, tax/discount fields, the switchable rows, templates and label languages.
+''' </summary>
+Public Class InvoiceSheetTests
+
+    Private Shared Function Cell(ByVal name As String) As Microsoft.Office.Interop.Excel.Range
+        Return Globals.ThisWorkbook.Application.Range(name)
+    End Function
+
+    ''' <summary>Raises a control's event through its protected raiser, as the user's action does.</summary>
+    Private Shared Sub Raise(ByVal target As Object, ByVal raiser As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(target, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Answers the next Yes/No question, keeping its text in asked.</summary>
+    Private Shared Sub Reply(ByVal yes As Boolean, Optional ByVal asked As List(Of String) = Nothing)
+        Dialogs.Answer(Of message)(Sub(m)
+                                       If asked IsNot Nothing Then asked.Add(m.lblAlertText.Text)
+                                       CType(Workbook.Find(m, If(yes, "yesno_yes_btn", "yesno_no_btn")), Button).PerformClick()
+                                   End Sub)
+    End Sub
+
+    ''' <summary>Pen 12.50 (10 in stock, warn at 2) and Ink 4.00 (7, warn at 1), refilled as frmProducts does.</summary>
+    Private Shared Sub CreateProducts()
+        Dim adapter As New ProductsTableAdapter
+        adapter.Insert("Pen", "12.50", "15", True, "Blue pen", "Yes", 10, 2)
+        adapter.Insert("Ink", "4.00", "5", False, "Ink bottle", "Yes", 7, 1)
+        With Globals.sheetTemplate3
+            .ProductsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Products)
+        End With
+    End Sub
+
+    ''' <summary>Picks product (0 Pen, 1 Ink) in the list and adds quantity with the add button.</summary>
+    Private Shared Sub AddLine(ByVal product As Integer, ByVal quantity As Integer)
+        StartTests.Pane().lstProducts.SelectedIndex = product
+        StartTests.Pane().txtQty.Value = quantity
+        StartTests.Pane().tlbAddToInvoice.PerformClick()
+    End Sub
+
+    Private Shared Function Line(ByVal row As Integer) As String()
+        Return {"A", "B", "C", "D"}.Select(Function(c) CStr(Cell(c & row).Text)).ToArray()
+    End Function
+
+    ''' <summary>Types a rate into a field box and leaves it.</summary>
+    Private Shared Sub Rate(ByVal box As TextBox, ByVal value As String)
+        box.Text = value
+        Raise(box, "OnLeave")
+    End Sub
+
+    Private Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String)
+        combo.SelectedIndex = combo.FindStringExact(text)
+        Raise(combo, "OnSelectionChangeCommitted")
+    End Sub
+
+    <Fact>
+    Public Sub NewInvoiceWithCompanyClientAndDate()
+        Workbook.Run(AddressOf NewInvoice)
+    End Sub
+
+    Private Shared Sub NewInvoice()
+        Workbook.Start()
+        CheckNewInvoice()
+    End Sub
+
+    Private Shared Sub CheckNewInvoice()
+        Dim pane = StartTests.Pane()
+        Call New CompanyTableAdapter().Insert("Acme Ltd", "1 Main Street", "555-0100", "info@acme.example", "TIN-9", "Cash", "$", "")
+        Call New ClientsTableAdapter().Insert("Beta Stores", "Bob Beta", "2 High Street", "Pune", "MH", "India", "411001", "555-0200", "bob@beta.example", "Active", Date.Today)
+        With Globals.sheetTemplate3
+            .CompanyTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Company)
+            .ClientsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Clients)
+        End With
+        Choose(pane.cmbCompany, "Acme Ltd")
+        Assert.Equal({"Acme Ltd", "1 Main Street", "555-0100", "TIN-9"}, {Cell("COMPANY_NAME3").Text, Cell("COMPANY_ADDRESS3").Text, Cell("COMPANY_PHONE3").Text, Cell("TIN_NO3").Text})
+        Choose(pane.cmbClients, "Beta Stores")
+        Assert.Equal({"Beta Stores", "2 High Street", "Pune", "Bob Beta"}, {Cell("CLIENT_NAME3").Text, Cell("CLIENT_ADDRESS3").Text, Cell("CLIENT_CITY3").Text, Cell("CUSTOMER_ID_TEXT3").Text})
+        Raise(pane.chkClientID, "OnClick")
+        Assert.Equal("CL-0002", Cell("CUSTOMER_ID_TEXT3").Text)
+        Raise(pane.chkClientID, "OnClick")
+        Assert.Equal("Bob Beta", Cell("CUSTOMER_ID_TEXT3").Text)
+        pane.dateInvoice.Value = New Date(2026, 3, 1)
+        Assert.Equal(New Date(2026, 3, 1), CDate(Cell("INVOICE_DATE_TEXT3").Value).Date)
+
+        CreateProducts()
+        AddLine(0, 3)
+        pane.txtDueDaysAllowance.Text = "30"
+        Reply(False)
+        pane.ToolStripMenuItem6.PerformClick()
+        Assert.Equal("Pen", Cell("A15").Text)
+        Dim asked As New List(Of String)
+        Reply(True, asked)
+        pane.ToolStripMenuItem6.PerformClick()
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtClearItmInvoice.Text}, asked)
+        Assert.Equal({"", "", "", ""}, Line(15))
+        Assert.Equal({"1", "", "March 31, 2026"}, {Cell("INVOICE_NO_TEXT3").Text, Cell("AMOUNT_WORDS_LABEL3").Text, Cell("DUE_DATE_TEXT3").Text})
+        Assert.Equal("A15", Globals.ThisWorkbook.Application.ActiveCell.Address(False, False))
+        Assert.Empty(Dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ProductLinesFillConsecutiveRowsWithTheStockWarning()
+        Workbook.Run(AddressOf ProductLines)
+    End Sub
+
+    Private Shared Sub ProductLines()
+        Workbook.Start()
+        CheckProductLines()
+    End Sub
+
+    Private Shared Sub CheckProductLines()
+        Dim pane = StartTests.Pane()
+        CreateProducts()
+        ' The sheet's combo: the first item cell is selected, the product picked there.
+        Cell("ITEM_THREE1").Select()
+        pane.txtQty.Value = 3
+        Choose(Globals.sheetTemplate3.cmbProducts, "Pen")
+        ' The grid and the list: a double-click on the product.
+        pane.txtQty.Value = 2
+        pane.gridProducts.CurrentCell = pane.gridProducts.Rows(1).Cells(1)
+        Raise(pane.gridProducts, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
+        pane.txtQty.Value = 1
+        pane.lstProducts.SelectedIndex = 0
+        Raise(pane.lstProducts, "OnDoubleClick")
+        Assert.Equal({"Pen", "3", "12.5", "37.5"}, Line(15))
+        Assert.Equal({"Ink", "2", "4", "8"}, Line(16))
+        Assert.Equal({"Pen", "1", "12.5", "12.5"}, Line(17))
+        Assert.Equal("=$B$16*$C$16", Cell("D16").Formula)
+        Assert.Equal(2.0, Cell("G16").Value)
+        Assert.Equal(58.0, Cell("SUB_TOTAL_TEXT3").Value)
+
+        ' 11 pens of 10 in stock: No adds nothing, Yes adds the line.
+        Dim asked As New List(Of String)
+        Reply(False, asked)
+        AddLine(0, 11)
+        Assert.Equal("", Cell("A18").Text)
+        Reply(True, asked)
+        AddLine(0, 11)
+        Assert.Equal({"Pen", "11", "12.5", "137.5"}, Line(18))
+        ' 6 of 7 ink leave 1, the warning level.
+        Reply(True, asked)
+        AddLine(1, 6)
+        Assert.Equal({"Ink", "6", "4", "24"}, Line(19))
+        Dim alert As New frmAlrtLbl
+        Dim overStock As String = alert.lblAlrtTxtThereIs.Text & "10" & alert.lblAlrtTxtItemAvlblInStock.Text & "11" & alert.lblAlrtTxtItems.Text
+        Assert.Equal({overStock, overStock, alert.lblAlrtTxtThereIs.Text & "7" & alert.lblAlrtTxtAvlblInStock.Text & "1" & alert.lblAlrtTxtAftrAdding.Text & "6" & alert.lblAlrtTxtOnly.Text & "1" & alert.lblAlrtTxtCncleToAdjstQuant.Text}, asked)
+
+        ' All 14 item rows taken: the line is refused.
+        Cell("A20:A28").Value = "Filled"
+        Cell("A29").Select()
+        AddLine(1, 1)
+        Assert.Equal({alert.lblAlrtTxtAddOnly.Text & "14" & alert.lblAlrtTxtItemInInvoic.Text}, Dialogs.Messages)
+
+        ' Clearing the items: No keeps them, Yes empties the item rows.
+        Reply(False)
+        pane.tlbClearItem.PerformClick()
+        Assert.Equal("Pen", Cell("A15").Text)
+        Reply(True)
+        pane.tlbClearItem.PerformClick()
+        Assert.True(Enumerable.Range(15, 14).All(Function(r) Line(r).All(Function(t) t = "") AndAlso Cell("G" & r).Text = ""))
+        Assert.Equal(0.0, Cell("SUB_TOTAL_TEXT3").Value)
+    End Sub
+End Class
