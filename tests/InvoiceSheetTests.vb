@@ -163,4 +163,51 @@ Public Class InvoiceSheetTests
         Assert.True(Enumerable.Range(15, 14).All(Function(r) Line(r).All(Function(t) t = "") AndAlso Cell("G" & r).Text = ""))
         Assert.Equal(0.0, Cell("SUB_TOTAL_TEXT3").Value)
     End Sub
+
+    <Fact>
+    Public Sub TaxAndDiscountFieldsGiveTheGrandTotalByFormula()
+        Workbook.Run(AddressOf Fields)
+    End Sub
+
+    Private Shared Sub Fields()
+        Workbook.Start()
+        CheckFields()
+    End Sub
+
+    Private Shared Sub CheckFields()
+        Dim pane = StartTests.Pane()
+        CreateProducts()
+        AddLine(0, 3)
+        AddLine(1, 2)
+        ' Field one is VAT, "%" and "+" from the start; field three starts as a deduction.
+        Rate(pane.txtField1, "5")
+        Raise(pane.chkField3, "OnClick")
+        Choose(pane.cmbFieldFix3, "Fixed")
+        Rate(pane.txtField3, "10")
+        Assert.Equal(45.5, Cell("SUB_TOTAL_TEXT3").Value)
+        Assert.Equal({"+", "=$D$29*(FIELD_ONE_RATE1/100)", "-", "=(FIELD_THREE_RATE1)"}, {Cell("C30").Text, Cell("D30").Formula, Cell("C32").Text, Cell("D32").Formula})
+        Assert.Equal(2.275, CDbl(Cell("D30").Value), 9)
+        Assert.Equal("=($D$29+$D$30)-($D$32)+SHIPPING_TEXT3", Cell("GRAND_TOTAL_TEXT3").Formula)
+        Assert.Equal(37.775, CDbl(Cell("GRAND_TOTAL_TEXT3").Value), 9)
+        Assert.Equal("Thirty-Seven and Seventy-Eight Paisa Only", Cell("AMOUNT_WORDS_LABEL3").Text)
+        ' The labels show the rates once the invoice is built.
+        pane.tlbInvoice.PerformClick()
+        Assert.Equal({"वैट / VAT [5 %]", "छूट / Discount [10 Fixed]"}, {Cell("B30").Text, Cell("B32").Text})
+
+        ' A deduction's name turns the sign to "-".
+        Raise(pane.chkField2, "OnClick")
+        Choose(pane.cmbFieldName2, "Rebate")
+        Rate(pane.txtField2, "2")
+        Assert.Equal({"-", "0.91"}, {Cell("C31").Text, Format(Cell("D31").Value, "0.00")})
+        ' Field one off with an empty rate: field four is still worked out.
+        pane.txtField1.Text = ""
+        Raise(pane.chkField1, "OnClick")
+        Raise(pane.chkField4, "OnClick")
+        Rate(pane.txtField4, "4")
+        Assert.Equal({"", "1.82"}, {Cell("D30").Text, Format(Cell("D33").Value, "0.00")})
+        Assert.Equal("=$D$29-$D$31-($D$32)+($D$33)+SHIPPING_TEXT3", Cell("GRAND_TOTAL_TEXT3").Formula)
+        Assert.Equal(36.41, CDbl(Cell("GRAND_TOTAL_TEXT3").Value), 9)
+        Assert.True(CBool(Cell("FIELD_ONE_LABEL3").EntireRow.Hidden))
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class
