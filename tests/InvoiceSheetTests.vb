@@ -210,4 +210,62 @@ Public Class InvoiceSheetTests
         Assert.True(CBool(Cell("FIELD_ONE_LABEL3").EntireRow.Hidden))
         Assert.Empty(Dialogs.Messages)
     End Sub
+
+    <Fact>
+    Public Sub DetailRowsOffAndOnShippingAndBuildInvoice()
+        Workbook.Run(AddressOf DetailRows)
+    End Sub
+
+    Private Shared Sub DetailRows()
+        Workbook.Start()
+        CheckDetailRows()
+    End Sub
+
+    Private Shared Function RefersTo(ByVal name As String) As String
+        Return Globals.ThisWorkbook.Application.Names.Item(name).Value
+    End Function
+
+    Private Shared Sub CheckDetailRows()
+        Dim pane = StartTests.Pane()
+        CreateProducts()
+        AddLine(0, 3)
+        pane.dateInvoice.Value = New Date(2026, 3, 1)
+        pane.cmbPO.Text = "PO-7"
+        pane.cmbRef.Text = "R-9"
+        pane.cmbSalesRep.Text = "Sam"
+        pane.txtDueDaysAllowance.Text = "30"
+        pane.txtShipCost.Text = "5"
+        pane.tlbUpdateInvoiceDetail.PerformClick()
+        Dim texts = Function() {"PO_NO_TEXT3", "REF_NO_TEXT3", "DUE_DATE_TEXT3", "SALES_REP_TEXT3", "SHIPPING_TEXT3"}.Select(Function(n) CStr(Cell(n).Text)).ToArray()
+        Assert.Equal({"PO-7", "R-9", "March 31, 2026", "Sam", "5"}, texts())
+        Assert.False(pane.tlbUpdateInvoiceDetail.Enabled)
+
+        ' Off: the rows go, the rows under them move up, the blank row stays at row 12.
+        For Each box In {pane.chkPO, pane.chkRefNo, pane.chkInvoiceDueDate, pane.chkSalesRep}
+            Raise(box, "OnClick")
+        Next
+        Assert.Equal({"=#REF!", "=#REF!", "=#REF!", "=#REF!", "=Sheet33!$E$12:$F$12"}, {RefersTo("PO_NO_LABEL3"), RefersTo("REF_NO_TEXT3"), RefersTo("DUE_DATE_FIELD3"), RefersTo("SALES_REP_LABEL3"), RefersTo("BLANK_FIELD3")})
+        Assert.True(Enumerable.Range(8, 5).All(Function(r) Cell("E" & r).Text = "" AndAlso Cell("F" & r).Text = ""))
+        ' On again: each row comes back under the customer id with its label and text.
+        For Each box In {pane.chkSalesRep, pane.chkPO, pane.chkInvoiceDueDate, pane.chkRefNo}
+            Raise(box, "OnClick")
+        Next
+        Assert.Equal({"PO-7", "R-9", "March 31, 2026", "Sam", "5"}, texts())
+        Assert.Equal({"संदर्भ क्रमांक / Ref. No.", "देय तिथि / Due Date", "क्रय आदेश क्रमांक / P.O. No.", "विक्रय प्रतिनिधि / Sales Rep.", ""}, Enumerable.Range(8, 5).Select(Function(r) CStr(Cell("E" & r).Text)).ToArray())
+        Assert.Equal({"=Sheet33!$E$10", "=Sheet33!$E$12:$F$12"}, {RefersTo("PO_NO_LABEL3"), RefersTo("BLANK_FIELD3")})
+
+        ' Shipping off: the row hides and no longer counts; on: it shows and counts again.
+        Raise(pane.chkShipCost, "OnClick")
+        Assert.True(CBool(Cell("SHIPPING_TEXT3").EntireRow.Hidden))
+        Assert.Equal({"=($D$29+$D$30)", "37.5"}, {Cell("GRAND_TOTAL_TEXT3").Formula, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
+        Raise(pane.chkShipCost, "OnClick")
+        Assert.False(CBool(Cell("SHIPPING_TEXT3").EntireRow.Hidden))
+        Assert.Equal({"=($D$29+$D$30)+SHIPPING_TEXT3", "42.5"}, {Cell("GRAND_TOTAL_TEXT3").Formula, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
+
+        ' Building the invoice: an empty shipping cost becomes 0 on the sheet.
+        pane.txtShipCost.Text = ""
+        pane.tlbInvoice.PerformClick()
+        Assert.Equal({"0", "37.5"}, {pane.txtShipCost.Text, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class
