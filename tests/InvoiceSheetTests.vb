@@ -268,4 +268,46 @@ Public Class InvoiceSheetTests
         Assert.Equal({"0", "37.5"}, {pane.txtShipCost.Text, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
         Assert.Empty(Dialogs.Messages)
     End Sub
+
+    <Fact>
+    Public Sub TemplateChangeCarriesItemsAndFields()
+        Workbook.Run(AddressOf Templates)
+    End Sub
+
+    Private Shared Sub Templates()
+        Workbook.Start()
+        CheckTemplates()
+    End Sub
+
+    Private Shared Sub CheckTemplates()
+        Dim pane = StartTests.Pane()
+        CreateProducts()
+        AddLine(0, 3)
+        AddLine(1, 2)
+        Rate(pane.txtField1, "5")
+        Raise(pane.chkField3, "OnClick")
+        Choose(pane.cmbFieldFix3, "Fixed")
+        Rate(pane.txtField3, "10")
+        pane.cmbPO.Text = "PO-7"
+        pane.tlbUpdateInvoiceDetail.PerformClick()
+        Raise(pane.chkRefNo, "OnClick")
+
+        ' Each template shows the items, the PO row, no ref row and the fields of the one before.
+        Dim carried = Sub(sheet As String, suffix As String, total As String)
+                          Assert.Equal(sheet, Globals.ThisWorkbook.ActiveSheet.Name)
+                          Assert.Equal({"Pen", "3", "12.5", "37.5", "Ink", "2", "4", "8"}, Line(15).Concat(Line(16)).ToArray())
+                          Assert.Equal("=$B$16*$C$16", Cell("D16").Formula)
+                          Assert.Equal({"PO-7", "=#REF!", "छूट / Discount [10 Fixed]"}, {Cell("PO_NO_TEXT" & suffix).Text, RefersTo("REF_NO_LABEL" & suffix), Cell("FIELD_THREE_LABEL" & suffix).Text})
+                          Assert.True(CBool(Cell("FIELD_TWO_LABEL" & suffix).EntireRow.Hidden))
+                          Assert.Equal(total, Cell("GRAND_TOTAL_TEXT" & suffix).Formula)
+                          Assert.Equal(37.775, CDbl(Cell("GRAND_TOTAL_TEXT" & suffix).Value), 9)
+                      End Sub
+        pane.tlbTemp1.PerformClick()
+        carried("Sheet31", "1", "=($D$39+$D$40)-($D$42)+SHIPPING_TEXT1")
+        Choose(pane.cmbTemplate, "Template 2")
+        carried("Sheet32", "2", "=($D$29+$D$30)-($D$32)+SHIPPING_TEXT2")
+        pane.tlbTemp3.PerformClick()
+        carried("Sheet33", "3", "=($D$29+$D$30)-($D$32)+SHIPPING_TEXT3")
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class
