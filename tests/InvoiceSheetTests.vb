@@ -310,4 +310,28 @@ Public Class InvoiceSheetTests
         carried("Sheet33", "3", "=($D$29+$D$30)-($D$32)+SHIPPING_TEXT3")
         Assert.Empty(Dialogs.Messages)
     End Sub
+
+    <Fact>
+    Public Sub LabelLanguagesComeFromTheTerms()
+        Workbook.Run(AddressOf Languages)
+    End Sub
+
+    Private Shared Sub Languages()
+        Workbook.Start()
+        CheckLanguages()
+    End Sub
+
+    Private Shared Sub CheckLanguages()
+        Dim pane = StartTests.Pane()
+        Dim labels = Function() {"A13", "A14", "INVOICE_NO_LABEL3", "FIELD_ONE_LABEL3"}.Select(Function(n) CStr(Cell(n).Text)).ToArray()
+        ' The same language twice writes it once.
+        pane.tlbPriEng.PerformClick()
+        Assert.Equal({"Description", "", "Invoice No.", "VAT [0 %]"}, labels())
+        pane.tlbSecMarathi.PerformClick()
+        Assert.Equal({"Description", "तपशील", "Invoice No. / बीजक क्रमांक", "VAT / व्हॅट [0 %]"}, labels())
+        Assert.Equal({True, False}, {pane.tlbSecMarathi.Checked, pane.tlbSecEng.Checked})
+        pane.lstLanguagePri.SelectedIndex = 3
+        Assert.Equal({"વિગત", "तपशील", "બિલ નંબર / बीजक क्रमांक", "વેટ / व्हॅट [0 %]"}, labels())
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class
