@@ -173,7 +173,7 @@ Partial Public Class frmReports
 
             formatTable(.Application.Selection)
 
-            .Application.ActiveSheet.Range("I10").Value = defaultCompany
+            .Application.ActiveSheet.Range("A1").Value = defaultCompany
 
             ' Very hidden keeps the source sheet out of Excel's Unhide dialog. Only code can show
             ' it again.

@@ -221,7 +221,7 @@ Partial Public Class frmReports
             .Application.ActiveSheet.ListObjects(1).Unlist()
 
             'Group and sub total the amount columns
-            .Application.Selection.Subtotal(GroupBy:=9, [Function]:=-4157, TotalList:={6, 7, 8, 10}, Replace:=True, PageBreaks:=False, SummaryBelowData:=True)
+            .Application.Selection.Subtotal(GroupBy:=10, [Function]:=-4157, TotalList:={6, 7, 8, 9, 11}, Replace:=True, PageBreaks:=False, SummaryBelowData:=True)
 
             'Select Range I10 For Formatting
             .Application.ActiveSheet.Range("I10").Select()
