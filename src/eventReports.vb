@@ -313,7 +313,7 @@ Public Class eventReports
                     ' rows the filter shows are removed.
                     ln = gridLogs.Rows.Count
                     For i = 1 To ln
-                        gridLogs.Rows.RemoveAt(0)
+                        LogEntiesBindingSource.RemoveAt(0)
                     Next
 
                 End If
@@ -326,7 +326,7 @@ Public Class eventReports
                     Panel1.Visible = True
                     ln = gridLogs.Rows.Count
                     For i = 1 To ln
-                        gridLogs.Rows.RemoveAt(0)
+                        LogEntiesBindingSource.RemoveAt(0)
                     Next
                 End If
 
