@@ -76,6 +76,7 @@ Partial Class acMenu
             ' The sheet is made visible only for the copy, then hidden again as very hidden, which
             ' the user cannot unhide from Excel's Unhide command.
             .Visible = Microsoft.Office.Interop.Excel.XlSheetVisibility.xlSheetVisible
+            .ClientsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Clients)
             ' Clearing the filter puts the full client list into the copy.
             .ClientsBindingSource.Filter = Nothing
             ' Copy with no target places the sheet in a new workbook.
@@ -99,6 +100,7 @@ Partial Class acMenu
         'Print the Product List Report
         With Globals.productList
             .Visible = Microsoft.Office.Interop.Excel.XlSheetVisibility.xlSheetVisible
+            .ProductsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Products)
             ' Clearing the filter puts the full product list into the copy.
             .ProductsBindingSource.Filter = Nothing
             .Copy()
