@@ -1,0 +1,123 @@
+Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
+
+''' <summary>
+''' Saved invoices: the search dialog opened from the pane, loading found invoices onto the
+''' sheet and printing them, and editing a saved invoice.
+''' </summary>
+Public Class SavedInvoiceTests
+
+    ''' <summary>
+    ''' Three saved invoices: 1 from today (two items, a 5 % VAT field, Alpha Traders), 2 from three days ago
+    ''' (one item, a shipment, a payment of 400), 3 from forty days ago (client Cash).
+    ''' </summary>
+    Private Shared Sub SaveInvoices()
+        Dim main As New InvoiceMainTableAdapter, body As New InvoiceBodyTableAdapter
+        main.Insert("1", "Demo Company 1", Date.Today, Date.Today, "PO-11", Date.Today.AddDays(15), "C-7", "Alpha Traders", "Asha", "1 Main St", "Pune", "555", "Ravi", 200, "", "", "India", "R-1", 10, 0, 210, "Pending", "NA", "", "English", "", 0, 0, 210)
+        body.Insert("1", Date.Today, "1", "Pen", "2", "50", "100")
+        body.Insert("2", Date.Today, "1", "Ink", "4", "25", "100")
+        Call New InvoiceFieldsTableAdapter().Insert("1", "VAT", "%", "+", 5, 10)
+        main.Insert("2", "Demo Company 1", Date.Today.AddDays(-3), Date.Today, "PO-22", Date.Today, "C-8", "Beta Stores", "Bala", "2 Side St", "Delhi", "777", "Sita", 1000, "", "", "India", "R-2", 0, 0, 1050, "Cash", "Courier", "", "English", "", 50, 400, 650)
+        body.Insert("1", Date.Today.AddDays(-3), "2", "Pen", "20", "50", "1000")
+        Call New InvoiceShipmentTableAdapter().Insert("2", "Courier", Date.Today, 50, "2 Side St", "2 Side St", "AWB-1", "Shipped")
+        Call New InvoicePaymentTableAdapter().Insert("2", Date.Today.AddDays(-3), 1050, "Cash", Date.Today, 400, 650, "", "Beta Stores")
+        main.Insert("3", "Demo Company 1", Date.Today.AddDays(-40), Date.Today, "PO-33", Date.Today, "C-1", "Cash", "Cash", "1 Main St", "Pune", "555", "Ravi", 55.5, "", "", "India", "R-3", 0, 0, 55.5, "Pending", "NA", "", "English", "", 0, 0, 55.5)
+        body.Insert("2", Date.Today.AddDays(-40), "3", "Ink", "2", "27.75", "55.5")
+    End Sub
+
+    ''' <summary>Opens the search dialog from the pane; search runs inside it.</summary>
+    Private Shared Sub OpenSearch(ByVal search As Action(Of frmInvoice))
+        Dialogs.Answer(Of frmInvoice)(Sub(f)
+                                         Try
+                                             search(f)
+                                         Finally
+                                             If f.Visible Then f.Close()
+                                         End Try
+                                     End Sub)
+        StartTests.Pane().cmdSearchAndPrintInvoice.PerformClick()
+    End Sub
+
+    Private Shared Function Found(ByVal f As frmInvoice) As String()
+        Return f.gridInvoice.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SearchFromThePaneShowsTheFoundInvoices()
+        Workbook.Run(AddressOf Search)
+    End Sub
+
+    Private Shared Sub Search()
+        Workbook.Start()
+        SaveInvoices()
+        Dim seen As New List(Of String)
+        OpenSearch(Sub(f)
+                       seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
+                       f.cmbRecordsBy.SelectedIndex = 7
+                       f.cmbContains.Text = "a T"
+                       f.tlbSearch.PerformClick()
+                       seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
+                   End Sub)
+        Assert.Equal({"1,2|Status: 2 Invoice Found!", "1|Status: 1 Invoice Found!"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub SearchOperatorsDatesAndFilterListsNarrowTheGrid()
+        Workbook.Run(AddressOf SearchOperators)
+    End Sub
+
+    Private Shared Sub SearchOperators()
+        Workbook.Start()
+        SaveInvoices()
+        Dim seen As New List(Of String)
+        OpenSearch(Sub(f) SearchBy(f, seen))
+        Assert.Equal({"2", "2,3", "2,3", "1,2", "1,2", "1,2", "1,3", "3", "2", "1", "1,2", "1,2,3", "2|Status: 1 Invoice Found | Last Filter : Payment status=Cash", "1,3", "1|Status: 1 Invoice Found | Last Filter : Clients<>Cash"}, seen)
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtEnterNumValu.Text}, Dialogs.Messages)
+    End Sub
+
+    Private Shared Sub SearchBy(ByVal f As frmInvoice, ByVal seen As List(Of String))
+        Dim search = Sub(records As Integer, op As Integer, value As String)
+                         f.cmbRecordsBy.SelectedIndex = records
+                         f.cmbOperator.SelectedIndex = op
+                         f.cmbContains.Text = value
+                         f.tlbSearch.PerformClick()
+                         seen.Add(String.Join(",", Found(f)))
+                     End Sub
+        search(0, 0, "2")
+        f.cmbFrom.Text = "3"
+        f.cmbTo.Text = "2"
+        search(0, 1, "")
+        search(0, 2, "2")
+        search(0, 3, "2")
+        search(0, 0, "two")
+        search(3, 2, "200")
+        f.cmbFrom.Text = "300"
+        f.cmbTo.Text = "50"
+        search(3, 1, "")
+        search(3, 0, "55.5")
+        search(5, 0, "Sita")
+        ' Dates: the duration presets, then dates picked by hand.
+        f.cmbRecordsBy.SelectedIndex = 1
+        f.cmbDuration.SelectedIndex = 0
+        seen.Add(String.Join(",", Found(f)))
+        f.cmbDuration.SelectedIndex = 3
+        seen.Add(String.Join(",", Found(f)))
+        f.cmbDuration.SelectedIndex = 7
+        f.dateFrom.Value = Date.Today.AddDays(-50)
+        seen.Add(String.Join(",", Found(f)))
+        ' The filter list: payment status Cash over the dates, then excluded, then narrowing.
+        Dim pick = Sub(list As Integer, name As String)
+                       f.cmbFilter.SelectedIndex = list
+                       GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cmbFilter, {EventArgs.Empty})
+                       f.NameListBox.Text = name
+                       f.btnFilterList.PerformClick()
+                   End Sub
+        f.chkClearFilter.Checked = True
+        pick(3, "Cash")
+        seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
+        f.chkExclude.Checked = True
+        pick(3, "Cash")
+        seen.Add(String.Join(",", Found(f)))
+        f.chkClearFilter.Checked = False
+        pick(0, "Cash")
+        seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
+    End Sub
+End Class
