@@ -100,9 +100,10 @@ Partial Public Class acMenu
             .REF_NO_TEXT3.Value = gridInvoice.Rows(rowIndex).Cells(11).Value
             .PO_NO_TEXT3.Value = gridInvoice.Rows(rowIndex).Cells(3).Value
 
-            ' An empty ship charge hides the shipping row and writes 0, so the total carries
-            ' no shipping.
-            If lblShipCharge.Text = "" Then
+            ' An invoice without a shipment hides the shipping row and writes 0, so the total
+            ' carries no shipping. The count is read, as a label bound to an empty list may keep
+            ' the last invoice's charge.
+            If InvoiceShipmentBindingSource.Count = 0 Then
                 Dim oShipTextRange As Microsoft.Office.Interop.Excel.Range = oXl.Range("SHIPPING_TEXT" & oDefinedNameSuffix)
                 chkShipCost.Checked = False
                 With oShipTextRange

@@ -120,4 +120,69 @@ Public Class SavedInvoiceTests
         pick(0, "Cash")
         seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
     End Sub
+
+    <Fact>
+    Public Sub LoadingOneFoundInvoiceWritesItOnTheSheetAndPrintsIt()
+        Workbook.Run(AddressOf LoadOne)
+    End Sub
+
+    Private Shared Sub LoadOne()
+        Workbook.Start()
+        SaveInvoices()
+        ' No printer chosen: the invoice is previewed.
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p)
+                                               p.cmbPrinterList.SelectedIndex = -1
+                                               p.btnOk.PerformClick()
+                                           End Sub)
+        OpenSearch(Sub(f)
+                       f.gridInvoice.CurrentCell = f.gridInvoice.Rows(0).Cells(0)
+                       f.btnModify.PerformClick()
+                       f.btnLoadInvoice.PerformClick()
+                   End Sub)
+        CheckLoaded()
+    End Sub
+
+    Private Shared Sub CheckLoaded()
+        With Globals.sheetTemplate3
+            Dim cells = {"INVOICE_NO_TEXT3", "CLIENT_NAME3", "COMPANY_NAME3", "PO_NO_TEXT3", "REF_NO_TEXT3", "SALES_REP_TEXT3", "CUSTOMER_ID_TEXT3", "SUB_TOTAL_TEXT3", "FIELD_ONE_LABEL3", "FIELD_ONE_TEXT3", "SHIPPING_TEXT3", "GRAND_TOTAL_TEXT3"}
+            Dim item = .Range("ITEM_THREE2")
+            Dim text = String.Join("|", cells.Select(Function(c) CStr(.Range(c).Text))) & "||" & item.Text & "|" & item.Offset(0, 1).Text & "|" & item.Offset(0, 2).Text & "|" & item.Offset(0, 3).Formula & "|" & item.Offset(0, 3).Text
+            Assert.Equal("1|Alpha Traders|Demo Company 1|PO-11|R-1|Ravi|C-7|200|वैट / VAT [5 %]|10|0| Rs.  210.00 ||Ink|4|25|=$B$16*$C$16|100", text)
+        End With
+        Dim printed As String = File.ReadAllText(Path.Combine(Workbook.Folder, "printed.txt"))
+        Assert.StartsWith("--- PrintPreview: Sheet33 ---", printed)
+        Assert.Contains("Pen" & vbTab & "2" & vbTab & "50" & vbTab & "100", printed)
+        Assert.DoesNotContain("Shipping", printed)
+    End Sub
+
+    <Fact>
+    Public Sub LoadingAllFoundExportsEachUntilStopped()
+        Workbook.Run(AddressOf LoadAll)
+    End Sub
+
+    Private Shared Sub LoadAll()
+        Workbook.Start()
+        SaveInvoices()
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p)
+                                               p.TabControl1.SelectedIndex = 1
+                                               p.lblSelectedDir.Text = Workbook.Folder
+                                               p.chkSuffixDate.Checked = False
+                                               p.btnExport.PerformClick()
+                                           End Sub)
+        ' Cancelling the second invoice's settings stops the run: the third is never loaded.
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p) p.Button1.PerformClick())
+        OpenSearch(Sub(f)
+                       f.cmbDuration.SelectedIndex = 6
+                       f.Button1.PerformClick()
+                   End Sub)
+        CheckStopped()
+    End Sub
+
+    Private Shared Sub CheckStopped()
+        Assert.Contains("Alpha Traders", File.ReadAllText(Path.Combine(Workbook.Folder, "1.pdf")))
+        Assert.Equal({"1.pdf"}, Directory.GetFiles(Workbook.Folder, "*.pdf").Select(Function(p) Path.GetFileName(p)))
+        Assert.Equal({"2", "Beta Stores", "50"}, {"INVOICE_NO_TEXT3", "CLIENT_NAME3", "SHIPPING_TEXT3"}.Select(Function(c) CStr(Globals.sheetTemplate3.Range(c).Text)))
+        Assert.False(StartTests.Pane().tlbPB.Visible)
+        Assert.False(File.Exists(Path.Combine(Workbook.Folder, "printed.txt")))
+    End Sub
 End Class
