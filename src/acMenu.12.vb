@@ -24,6 +24,8 @@ Partial Public Class acMenu
 
         Dim invNumber
         invNumber = oXl.Range("INVOICE_NO_TEXT" & oDefinedNameSuffix).Text
+        ' A filter left by loading saved invoices is dropped, so Find and Count see every invoice.
+        InvoiceMainBindingSource.Filter = Nothing
         ' Find returns -1 when the number is not yet stored, so only a duplicate enters this
         ' block.
         Dim IndexOfInvoice As Integer = InvoiceMainBindingSource.Find("InvoiceNo", invNumber)

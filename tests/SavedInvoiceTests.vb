@@ -128,8 +128,13 @@ Public Class SavedInvoiceTests
 
     Private Shared Sub LoadOne()
         Workbook.Start()
+        LoadFirstFound()
+        CheckLoaded()
+    End Sub
+
+    ''' <summary>Loads invoice 1, the first found, and previews it (no printer chosen).</summary>
+    Private Shared Sub LoadFirstFound()
         SaveInvoices()
-        ' No printer chosen: the invoice is previewed.
         Dialogs.Answer(Of frmPrintSettings)(Sub(p)
                                                p.cmbPrinterList.SelectedIndex = -1
                                                p.btnOk.PerformClick()
@@ -139,7 +144,6 @@ Public Class SavedInvoiceTests
                        f.btnModify.PerformClick()
                        f.btnLoadInvoice.PerformClick()
                    End Sub)
-        CheckLoaded()
     End Sub
 
     Private Shared Sub CheckLoaded()
@@ -184,5 +188,23 @@ Public Class SavedInvoiceTests
         Assert.Equal({"2", "Beta Stores", "50"}, {"INVOICE_NO_TEXT3", "CLIENT_NAME3", "SHIPPING_TEXT3"}.Select(Function(c) CStr(Globals.sheetTemplate3.Range(c).Text)))
         Assert.False(StartTests.Pane().tlbPB.Visible)
         Assert.False(File.Exists(Path.Combine(Workbook.Folder, "printed.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub AfterALoadTheSheetIsRenumberedPastEverySavedInvoice()
+        Workbook.Run(AddressOf RenumberAfterLoad)
+    End Sub
+
+    Private Shared Sub RenumberAfterLoad()
+        Workbook.Start()
+        LoadFirstFound()
+        ' Saving the loaded invoice again: its number is taken, and Cancel renumbers the sheet.
+        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "cancel_button"), Button).PerformClick())
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        CheckRenumbered()
+    End Sub
+
+    Private Shared Sub CheckRenumbered()
+        Assert.Equal("4", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)
     End Sub
 End Class
