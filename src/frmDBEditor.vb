@@ -1,5 +1,15 @@
 Public Class frmDBEditor
 
+    ''' <summary>
+    ''' bs is left in its initialisation: callers chain it to one of frmInvoice's sources, and
+    ''' Mono's BindingSource would pass its own empty filter on to that source, dropping the
+    ''' invoice filter. bs itself is not used.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        CType(bs, System.ComponentModel.ISupportInitialize).BeginInit()
+    End Sub
+
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
 
         ' This is set before any branch, so it stays True even when a validation alert ends the

@@ -2,6 +2,16 @@ Public Class frmDBItemList
     Private oXl As Microsoft.Office.Interop.Excel.Application
     Private oDefinedNameSuffix As Object = GlobalVariables.oDefinedNameSuffix
 
+    ''' <summary>
+    ''' bs is left in its initialisation: callers chain it to one of frmInvoice's sources, and
+    ''' Mono's BindingSource would pass its own empty filter on to that source, dropping the
+    ''' invoice filter. bs itself is not used.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        CType(bs, System.ComponentModel.ISupportInitialize).BeginInit()
+    End Sub
+
     Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ProductsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Products)
     End Sub

@@ -8,7 +8,7 @@ Public Class SavedInvoiceTests
 
     ''' <summary>
     ''' Three saved invoices: 1 from today (two items, a 5 % VAT field, Alpha Traders), 2 from three days ago
-    ''' (one item, a shipment, a payment of 400), 3 from forty days ago (client Cash).
+    ''' (one item, a 5 % VAT field, a shipment of 50, a payment of 400), 3 from forty days ago (client Cash).
     ''' </summary>
     Private Shared Sub SaveInvoices()
         Dim main As New InvoiceMainTableAdapter, body As New InvoiceBodyTableAdapter
@@ -16,12 +16,14 @@ Public Class SavedInvoiceTests
         body.Insert("1", Date.Today, "1", "Pen", "2", "50", "100")
         body.Insert("2", Date.Today, "1", "Ink", "4", "25", "100")
         Call New InvoiceFieldsTableAdapter().Insert("1", "VAT", "%", "+", 5, 10)
-        main.Insert("2", "Demo Company 1", Date.Today.AddDays(-3), Date.Today, "PO-22", Date.Today, "C-8", "Beta Stores", "Bala", "2 Side St", "Delhi", "777", "Sita", 1000, "", "", "India", "R-2", 0, 0, 1050, "Cash", "Courier", "", "English", "", 50, 400, 650)
+        main.Insert("2", "Demo Company 1", Date.Today.AddDays(-3), Date.Today, "PO-22", Date.Today, "C-8", "Beta Stores", "Bala", "2 Side St", "Delhi", "777", "Sita", 1000, "", "", "India", "R-2", 50, 0, 1100, "Cash", "Courier", "", "English", "", 50, 400, 700)
         body.Insert("1", Date.Today.AddDays(-3), "2", "Pen", "20", "50", "1000")
         Call New InvoiceShipmentTableAdapter().Insert("2", "Courier", Date.Today, 50, "2 Side St", "2 Side St", "AWB-1", "Shipped")
-        Call New InvoicePaymentTableAdapter().Insert("2", Date.Today.AddDays(-3), 1050, "Cash", Date.Today, 400, 650, "", "Beta Stores")
+        Call New InvoiceFieldsTableAdapter().Insert("2", "VAT", "%", "+", 5, 50)
+        Call New InvoicePaymentTableAdapter().Insert("2", Date.Today.AddDays(-3), 1100, "Cash", Date.Today, 400, 700, "", "Beta Stores")
         main.Insert("3", "Demo Company 1", Date.Today.AddDays(-40), Date.Today, "PO-33", Date.Today, "C-1", "Cash", "Cash", "1 Main St", "Pune", "555", "Ravi", 55.5, "", "", "India", "R-3", 0, 0, 55.5, "Pending", "NA", "", "English", "", 0, 0, 55.5)
         body.Insert("2", Date.Today.AddDays(-40), "3", "Ink", "2", "27.75", "55.5")
+        Call New ProductsTableAdapter().Insert("Pen", "50", "60", True, "Blue pen", "Yes", 100, 5)
     End Sub
 
     ''' <summary>Opens the search dialog from the pane; search runs inside it.</summary>
@@ -206,5 +208,78 @@ Public Class SavedInvoiceTests
 
     Private Shared Sub CheckRenumbered()
         Assert.Equal("4", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)
+    End Sub
+
+    ''' <summary>Opens saved invoice rowIndex of the search grid for editing.</summary>
+    Private Shared Sub Modify(ByVal f As frmInvoice, ByVal rowIndex As Integer)
+        f.tabInvoice.SelectTab("search")
+        f.gridInvoice.CurrentCell = f.gridInvoice.Rows(rowIndex).Cells(0)
+        f.btnModify.PerformClick()
+    End Sub
+
+    ''' <summary>The totals InvoiceMain holds for an invoice.</summary>
+    Private Shared Function Totals(ByVal invoiceNo As String) As String
+        Dim r As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = ?", invoiceNo).Rows(0)
+        Return String.Join(" ", {"SubTotal", "TaxAmount", "DiscountAmount", "ShipmentAmount", "GrandTotal", "TotalPaidAmount", "TotalBalanceDue"}.Select(Function(c) c & "=" & CStr(r(c))))
+    End Function
+
+    <Fact>
+    Public Sub EditingASavedInvoiceRecalculatesItsTotals()
+        Workbook.Run(AddressOf Edit)
+    End Sub
+
+    Private Shared Sub Edit()
+        Workbook.Start()
+        SaveInvoices()
+        Dim seen As New List(Of String)
+        OpenSearch(Sub(f) EditInvoice1(f, seen))
+        Assert.Equal({"PO-99",
+                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=0 ShipmentAmount=0 GrandTotal=367.5 TotalPaidAmount=0 TotalBalanceDue=367.5",
+                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=0 GrandTotal=332.5 TotalPaidAmount=0 TotalBalanceDue=332.5",
+                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=40 GrandTotal=372.5 TotalPaidAmount=0 TotalBalanceDue=372.5",
+                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=40 GrandTotal=372.5 TotalPaidAmount=100 TotalBalanceDue=272.5",
+                      "372.5 272.5 3 2 1 1",
+                      "An Existing Invoice Saved:Success|A New Item (Pen) is added in Existing Invoice:Success|A Field (Discount) Detail is added in Existing Invoice:Success|A Shipment Mode (Courier) Detail is added in Existing Invoice:Success|Payment Mode (Cash) Detail is added in Existing Invoice:Success"}, seen)
+    End Sub
+
+    Private Shared Sub EditInvoice1(ByVal f As frmInvoice, ByVal seen As List(Of String))
+        Modify(f, 0)
+        f.txtPO.Text = "PO-99"
+        f.ValidateChildren()
+        f.btnUpdateInvoice.PerformClick()
+        seen.Add(CStr(Workbook.Query("SELECT PONo FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0)))
+        Dialogs.Answer(Of frmDBItemList)(Sub(d)
+                                            d.gridRecords.Rows(0).Selected = True
+                                            d.txtItemQty.Text = "3"
+                                            d.btnAddRecord.PerformClick()
+                                        End Sub)
+        f.tlbItemAdd.PerformClick()
+        seen.Add(Totals("1"))
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtFieldName.Text = "Discount"
+                                          d.txtFieldFix.Text = "%"
+                                          d.txtFieldPlus.Text = "-"
+                                          d.txtFieldRate.Text = "10"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbFieldAdd.PerformClick()
+        seen.Add(Totals("1"))
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtShipMode.Text = "Courier"
+                                          d.txtShipStatus.Text = "Shipped"
+                                          d.txtShipCharge.Text = "40"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbShipAdd.PerformClick()
+        seen.Add(Totals("1"))
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtPayMode.Text = "Cash"
+                                          d.txtPaidAmount.Text = "100"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbPayAdd.PerformClick()
+        seen.Add(Totals("1"))
+        seen.Add(f.lblPayTotal.Text & " " & f.lblBalanceDue.Text & " " & f.gridItems.Rows.Count & " " & f.gridFields.Rows.Count & " " & f.gridShipment.Rows.Count & " " & f.gridPayment.Rows.Count)
+        seen.Add(String.Join("|", Workbook.Query("SELECT EventDescription || ':' || Remarks FROM logEnties WHERE InvoiceID = '1'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
     End Sub
 End Class
