@@ -565,7 +565,9 @@ Partial Public Class frmInvoice
         ' Because they are bound to this form's payment source, the editor's boxes show and write
         ' the current payment row.
         editor.txtPayInvoiceID.DataBindings.Add("Text", frmI.InvoicePaymentBindingSource, "InvoiceID")
-        editor.txtPayDate.DataBindings.Add("Text", frmI.InvoicePaymentBindingSource, "PaymentDate")
+        ' The date picker is bound by its Value: Mono's picker reads a Text only in its own
+        ' display format.
+        editor.txtPayDate.DataBindings.Add("Value", frmI.InvoicePaymentBindingSource, "PaymentDate")
         editor.txtPayMode.DataBindings.Add("Text", frmI.InvoicePaymentBindingSource, "PaymentMode")
         editor.txtPaidAmount.DataBindings.Add("Text", frmI.InvoicePaymentBindingSource, "PaidAmount")
         editor.txtPayBalanceDue.DataBindings.Add("Text", frmI.InvoicePaymentBindingSource, "BalanceDue")

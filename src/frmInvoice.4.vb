@@ -147,7 +147,9 @@ Partial Public Class frmInvoice
                 ' shipment source, so edits in the dialog change that row directly. Nothing
                 ' reaches the database until UpdateAll below.
                 .txtShipID.DataBindings.Add("Text", Me.InvoiceShipmentBindingSource, "ID")
-                .txtShipDate.DataBindings.Add("Text", Me.InvoiceShipmentBindingSource, "ShipmentDate")
+                ' The date picker is bound by its Value: Mono's picker reads a Text only in its own
+                ' display format.
+                .txtShipDate.DataBindings.Add("Value", Me.InvoiceShipmentBindingSource, "ShipmentDate")
                 .txtShipMode.DataBindings.Add("Text", Me.InvoiceShipmentBindingSource, "ShipmentType")
                 .txtShipCharge.DataBindings.Add("Text", Me.InvoiceShipmentBindingSource, "ShippingCharge")
                 .txtShipAddress.DataBindings.Add("Text", Me.InvoiceShipmentBindingSource, "ShippingAddress")

@@ -28,14 +28,18 @@ Public Class SavedInvoiceTests
 
     ''' <summary>Opens the search dialog from the pane; search runs inside it.</summary>
     Private Shared Sub OpenSearch(ByVal search As Action(Of frmInvoice))
+        Dim failure As Exception = Nothing
         Dialogs.Answer(Of frmInvoice)(Sub(f)
                                          Try
                                              search(f)
+                                         Catch ex As Exception
+                                             failure = ex
                                          Finally
                                              If f.Visible Then f.Close()
                                          End Try
                                      End Sub)
         StartTests.Pane().cmdSearchAndPrintInvoice.PerformClick()
+        If failure IsNot Nothing Then Throw New Exception("In the search dialog", failure)
     End Sub
 
     Private Shared Function Found(ByVal f As frmInvoice) As String()
@@ -281,5 +285,61 @@ Public Class SavedInvoiceTests
         seen.Add(Totals("1"))
         seen.Add(f.lblPayTotal.Text & " " & f.lblBalanceDue.Text & " " & f.gridItems.Rows.Count & " " & f.gridFields.Rows.Count & " " & f.gridShipment.Rows.Count & " " & f.gridPayment.Rows.Count)
         seen.Add(String.Join("|", Workbook.Query("SELECT EventDescription || ':' || Remarks FROM logEnties WHERE InvoiceID = '1'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub EachEditAndDeleteRecalculatesTheTotals()
+        Workbook.Run(AddressOf EditAndDelete)
+    End Sub
+
+    Private Shared Sub EditAndDelete()
+        Workbook.Start()
+        SaveInvoices()
+        Dim seen As New List(Of String)
+        OpenSearch(Sub(f) EditInvoice2(f, seen))
+        Dim totals = Function(sb As Integer, tax As Integer, ship As Integer, paid As Integer, due As Integer) _
+            "SubTotal=" & sb & " TaxAmount=" & tax & " DiscountAmount=0 ShipmentAmount=" & ship & " GrandTotal=" & (sb + tax + ship) & " TotalPaidAmount=" & paid & " TotalBalanceDue=" & due
+        Assert.Equal({totals(1000, 50, 50, 500, 600) & " 500.0/600.0", totals(1000, 50, 50, 0, 1100), totals(1000, 50, 80, 0, 1130),
+                      totals(500, 25, 80, 0, 605), totals(500, 50, 80, 0, 630), totals(500, 0, 80, 0, 580), totals(0, 0, 80, 0, 80), totals(0, 0, 0, 0, 0),
+                      "Success|Success|Success|Success|Success|Success|Success|Success"}, seen)
+    End Sub
+
+    ''' <summary>Types into a box of the editor and leaves it, as a user does, then saves.</summary>
+    Private Shared Sub EditorSaves(ByVal box As String, ByVal text As String)
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          Workbook.Find(d, box).Text = text
+                                          Workbook.Find(d, box).DataBindings("Text").WriteValue()
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+    End Sub
+
+    Private Shared Sub EditInvoice2(ByVal f As frmInvoice, ByVal seen As List(Of String))
+        Modify(f, 1)
+        Dim yes = Sub() Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+        EditorSaves("txtPaidAmount", "500")
+        f.tlbPayEdit.PerformClick()
+        seen.Add(Totals("2") & " " & CStr(Workbook.Query("SELECT PaidAmount || '/' || BalanceDue FROM InvoicePayment WHERE InvoiceID = '2'").Rows(0)(0)))
+        yes()
+        f.tlbPayDel.PerformClick()
+        seen.Add(Totals("2"))
+        EditorSaves("txtShipCharge", "80")
+        f.tlbShipEdit.PerformClick()
+        seen.Add(Totals("2"))
+        EditorSaves("txtItemQty", "10")
+        f.tlbItemEdit.PerformClick()
+        seen.Add(Totals("2"))
+        EditorSaves("txtFieldRate", "10")
+        f.tlbFieldEdit.PerformClick()
+        seen.Add(Totals("2"))
+        yes()
+        f.tlbFieldDel.PerformClick()
+        seen.Add(Totals("2"))
+        yes()
+        f.tlbItemDel.PerformClick()
+        seen.Add(Totals("2"))
+        yes()
+        f.tlbShipDel.PerformClick()
+        seen.Add(Totals("2"))
+        seen.Add(String.Join("|", Workbook.Query("SELECT Remarks FROM logEnties WHERE InvoiceID = '2'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
     End Sub
 End Class
