@@ -214,9 +214,10 @@ Public Class SavedInvoiceTests
         Assert.Equal("4", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)
     End Sub
 
-    ''' <summary>Opens saved invoice rowIndex of the search grid for editing.</summary>
+    ''' <summary>Searches again and opens saved invoice rowIndex of the grid for editing.</summary>
     Private Shared Sub Modify(ByVal f As frmInvoice, ByVal rowIndex As Integer)
         f.tabInvoice.SelectTab("search")
+        f.tlbSearch.PerformClick()
         f.gridInvoice.CurrentCell = f.gridInvoice.Rows(rowIndex).Cells(0)
         f.btnModify.PerformClick()
     End Sub
@@ -341,5 +342,45 @@ Public Class SavedInvoiceTests
         f.tlbShipDel.PerformClick()
         seen.Add(Totals("2"))
         seen.Add(String.Join("|", Workbook.Query("SELECT Remarks FROM logEnties WHERE InvoiceID = '2'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub APaidInvoiceIsLockedAndEmptyAmountsAreRefused()
+        Workbook.Run(AddressOf Refusals)
+    End Sub
+
+    Private Shared Sub Refusals()
+        Workbook.Start()
+        SaveInvoices()
+        Dim seen As New List(Of String)
+        OpenSearch(Sub(f) Refuse(f, seen))
+        Assert.Equal({"False False False False False True", "True True True True True True"}, seen)
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtPaidAmount.Text, New frmAlrtLbl().lblAlrtTxtFieldRate.Text}, Dialogs.Messages)
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoicePayment").Rows(0)(0))
+        Assert.Equal(2L, Workbook.Query("SELECT COUNT(*) FROM InvoiceFields").Rows(0)(0))
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceID = '2'").Rows(0)(0))
+    End Sub
+
+    Private Shared Sub Refuse(ByVal f As frmInvoice, ByVal seen As List(Of String))
+        Dim locks = Function() String.Join(" ", New Boolean() {f.panelClient.Enabled, f.panelInvoice.Enabled, f.bnItem.Enabled, f.bnFields.Enabled, f.bnShipment.Enabled, f.bnPayment.Enabled})
+        ' Invoice 2 has a payment: its client, header, items, fields and shipment are locked.
+        Modify(f, 1)
+        seen.Add(locks())
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtPayMode.Text = "Cash"
+                                          d.txtPaidAmount.Text = "0"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbPayAdd.PerformClick()
+        Modify(f, 0)
+        seen.Add(locks())
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtFieldName.Text = "VAT"
+                                          d.txtFieldFix.Text = "Fixed"
+                                          d.txtFieldPlus.Text = "+"
+                                          d.txtFieldRate.Text = "0"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbFieldAdd.PerformClick()
     End Sub
 End Class
