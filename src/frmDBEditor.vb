@@ -18,16 +18,14 @@ Public Class frmDBEditor
 
         If GlobalVariables.editRequest = "Edit Payment" Then
             calculateBalanceDues()
-            ' A box filled in by code is written to its bound row here: Mono's binding writes a
-            ' box only when the user leaves it.
-            txtPayBalanceDue.DataBindings("Text").WriteValue()
             GlobalVariables.editRequest = ""
         ElseIf GlobalVariables.editRequest = "Edit Item" Then
             Dim Qty As Double
             Dim price As Double
             Dim result As Double
             ' The text boxes convert implicitly; for example, quantity 3 at 12.5 gives 37.50. The
-            ' result goes into txtItemAmount and its bound row before the dialog closes.
+            ' result goes into txtItemAmount and is written to its bound row at once: Mono's
+            ' binding writes a box only when the user leaves it.
             Qty = txtItemQty.Text
             price = txtItemUnitPrice.Text
             result = 0

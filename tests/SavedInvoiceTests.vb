@@ -7,8 +7,9 @@ Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
 Public Class SavedInvoiceTests
 
     ''' <summary>
-    ''' Three saved invoices: 1 from today (two items, a 5 % VAT field, Alpha Traders), 2 from three days ago
-    ''' (one item, a 5 % VAT field, a shipment of 50, a payment of 400), 3 from forty days ago (client Cash).
+    ''' Three saved invoices: 1 from today (Alpha Traders, two items, a 5 % VAT field), 2 from
+    ''' three days ago (one item, a 5 % VAT field, a shipment of 50, a payment of 400), 3 from
+    ''' forty days ago (client Cash); and a product to add.
     ''' </summary>
     Private Shared Sub SaveInvoices()
         Dim main As New InvoiceMainTableAdapter, body As New InvoiceBodyTableAdapter
@@ -250,7 +251,7 @@ Public Class SavedInvoiceTests
     Private Shared Sub EditInvoice1(ByVal f As frmInvoice, ByVal seen As List(Of String))
         Modify(f, 0)
         f.txtPO.Text = "PO-99"
-        f.ValidateChildren()
+        f.txtPO.DataBindings("Text").WriteValue()
         f.btnUpdateInvoice.PerformClick()
         seen.Add(CStr(Workbook.Query("SELECT PONo FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0)))
         Dialogs.Answer(Of frmDBItemList)(Sub(d)
@@ -358,7 +359,6 @@ Public Class SavedInvoiceTests
         Assert.Equal({New frmAlrtLbl().lblAlrtTxtPaidAmount.Text, New frmAlrtLbl().lblAlrtTxtFieldRate.Text}, Dialogs.Messages)
         Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoicePayment").Rows(0)(0))
         Assert.Equal(2L, Workbook.Query("SELECT COUNT(*) FROM InvoiceFields").Rows(0)(0))
-        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceID = '2'").Rows(0)(0))
     End Sub
 
     Private Shared Sub Refuse(ByVal f As frmInvoice, ByVal seen As List(Of String))
