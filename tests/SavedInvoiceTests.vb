@@ -304,6 +304,8 @@ Public Class SavedInvoiceTests
         Assert.Equal({totals(1000, 50, 50, 500, 600) & " 500.0/600.0", totals(1000, 50, 50, 0, 1100), totals(1000, 50, 80, 0, 1130),
                       totals(500, 25, 80, 0, 605), totals(500, 50, 80, 0, 630), totals(500, 0, 80, 0, 580), totals(0, 0, 80, 0, 80), totals(0, 0, 0, 0, 0),
                       "Success|Success|Success|Success|Success|Success|Success|Success"}, seen)
+        Dim alert As New frmAlrtLbl
+        Assert.Equal({alert.lblAlrtTxtNoItem.Text, alert.lblAlrtTxtNoTax.Text, alert.lblAlrtTxtNoShipment.Text}, Dialogs.Messages)
     End Sub
 
     ''' <summary>Types into a box of the editor and leaves it, as a user does, then saves.</summary>
@@ -342,11 +344,15 @@ Public Class SavedInvoiceTests
         yes()
         f.tlbShipDel.PerformClick()
         seen.Add(Totals("2"))
+        ' Nothing left to delete: each grid says so.
+        f.tlbItemDel.PerformClick()
+        f.tlbFieldDel.PerformClick()
+        f.tlbShipDel.PerformClick()
         seen.Add(String.Join("|", Workbook.Query("SELECT Remarks FROM logEnties WHERE InvoiceID = '2'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
     End Sub
 
     <Fact>
-    Public Sub APaidInvoiceIsLockedAndEmptyAmountsAreRefused()
+    Public Sub APaidInvoiceIsLockedAndMissingAmountsAreRefused()
         Workbook.Run(AddressOf Refusals)
     End Sub
 
@@ -355,8 +361,9 @@ Public Class SavedInvoiceTests
         SaveInvoices()
         Dim seen As New List(Of String)
         OpenSearch(Sub(f) Refuse(f, seen))
-        Assert.Equal({"False False False False False True", "True True True True True True"}, seen)
-        Assert.Equal({New frmAlrtLbl().lblAlrtTxtPaidAmount.Text, New frmAlrtLbl().lblAlrtTxtFieldRate.Text}, Dialogs.Messages)
+        Assert.Equal({"False False False False False True", "True True True True True True", "There is some error in adding the field!"}, seen)
+        Dim alert As New frmAlrtLbl
+        Assert.Equal({alert.lblAlrtTxtPaidAmount.Text, alert.lblAlrtTxtPaidAmount.Text, alert.lblAlrtTxtFieldRate.Text}, Dialogs.Messages)
         Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoicePayment").Rows(0)(0))
         Assert.Equal(2L, Workbook.Query("SELECT COUNT(*) FROM InvoiceFields").Rows(0)(0))
     End Sub
@@ -366,12 +373,18 @@ Public Class SavedInvoiceTests
         ' Invoice 2 has a payment: its client, header, items, fields and shipment are locked.
         Modify(f, 1)
         seen.Add(locks())
+        ' Payments stay open: a payment of 0 and a paid amount that is no number are refused.
         Dialogs.Answer(Of frmDBEditor)(Sub(d)
                                           d.txtPayMode.Text = "Cash"
                                           d.txtPaidAmount.Text = "0"
                                           d.btnSave.PerformClick()
                                       End Sub)
         f.tlbPayAdd.PerformClick()
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtPaidAmount.Text = "abc"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbPayEdit.PerformClick()
         Modify(f, 0)
         seen.Add(locks())
         Dialogs.Answer(Of frmDBEditor)(Sub(d)
@@ -380,6 +393,18 @@ Public Class SavedInvoiceTests
                                           d.txtFieldPlus.Text = "+"
                                           d.txtFieldRate.Text = "0"
                                           d.btnSave.PerformClick()
+                                      End Sub)
+        f.tlbFieldAdd.PerformClick()
+        ' No rate at all: the insert fails and the error is shown.
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtFieldName.Text = "VAT"
+                                          d.txtFieldFix.Text = "Fixed"
+                                          d.txtFieldPlus.Text = "+"
+                                          d.btnSave.PerformClick()
+                                      End Sub)
+        Dialogs.Answer(Of frmErrorLog)(Sub(e)
+                                          seen.Add(e.lblError.Text)
+                                          e.Close()
                                       End Sub)
         f.tlbFieldAdd.PerformClick()
     End Sub
