@@ -1,5 +1,15 @@
 Public Class frmDBEditor
 
+    ''' <summary>
+    ''' bs is left in its initialisation: callers chain it to one of frmInvoice's sources, and
+    ''' Mono's BindingSource would pass its own empty filter on to that source, dropping the
+    ''' invoice filter. bs itself is not used.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        CType(bs, System.ComponentModel.ISupportInitialize).BeginInit()
+    End Sub
+
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
 
         ' This is set before any branch, so it stays True even when a validation alert ends the
@@ -14,12 +24,14 @@ Public Class frmDBEditor
             Dim price As Double
             Dim result As Double
             ' The text boxes convert implicitly; for example, quantity 3 at 12.5 gives 37.50. The
-            ' result is only shown in txtItemAmount before the dialog closes.
+            ' result goes into txtItemAmount and is written to its bound row at once: Mono's
+            ' binding writes a box only when the user leaves it.
             Qty = txtItemQty.Text
             price = txtItemUnitPrice.Text
             result = 0
             result = price * Qty
             txtItemAmount.Text = FormatNumber(result, 2)
+            txtItemAmount.DataBindings("Text").WriteValue()
         ElseIf Me.Text = "Add Payment" Then
 
             Dim paid As Double
