@@ -181,7 +181,7 @@ Friend NotInheritable Class Dialogs
     End Function
 
     Friend Shared Function Seen() As String
-        Return Environment.NewLine & "Messages: " & String.Join(" | ", Messages) & Environment.NewLine & String.Join(Environment.NewLine, Errors)
+        Return Environment.NewLine & "Messages: " & String.Join(" | ", Messages) & Environment.NewLine & String.Join(Environment.NewLine, Errors.Concat(failures))
     End Function
 
     Private Shared Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
@@ -192,7 +192,7 @@ Friend NotInheritable Class Dialogs
             If answer.Key IsNot Nothing Then
                 answers.Remove(answer)
                 handled.Add(f)
-                f.BeginInvoke(answer.Value, f)
+                f.BeginInvoke(New Action(Sub() Answering(answer.Value, f)))
             ElseIf TypeOf f Is message Then
                 Dim m As message = CType(f, message)
                 Dim ok As Button = CType(Workbook.Find(m, "ok_button"), Button)
@@ -208,6 +208,16 @@ Friend NotInheritable Class Dialogs
                 CloseUnanswered(f, f.Text)
             End If
         Next
+    End Sub
+
+    ''' <summary>An answer that throws fails the test, and the dialog is closed.</summary>
+    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal f As Form)
+        Try
+            answer(f)
+        Catch ex As Exception
+            failures.Add("An answer to " & f.GetType().Name & " failed: " & ex.ToString())
+            f.Close()
+        End Try
     End Sub
 
     Private Shared Sub CloseUnanswered(ByVal f As Form, ByVal text As String)
