@@ -323,6 +323,7 @@ Partial Public Class acMenu
                 GlobalVariables.oShipCharge = oShipCost
                 GlobalVariables.paidAmount = oGrandTotal
                 GlobalVariables.balanceDue = 0
+                GlobalVariables.oPaymentDate = oPaymentDD
                 oPaidAmt = GlobalVariables.paidAmount
                 oBalDue = GlobalVariables.balanceDue
 

@@ -15,13 +15,13 @@ Public Class frmPayment
             bal_Due = 0
 
             If Me.txtPaidAmount.Text.Length > 0 Then
-                If IsNumeric(paid_Amt) Then
+                If IsNumeric(Me.txtPaidAmount.Text) Then
                     paid_Amt = CDbl(Me.txtPaidAmount.Text)
 
                 End If
             End If
 
-            ' An empty or zero paid amount raises the alert and leaves the balance box unchanged.
+            ' An empty, zero or non-numeric paid amount raises the alert and leaves the balance box unchanged.
             If paid_Amt = 0 Then
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtPaidAmount.Text, MessageBoxButtons.OK)
@@ -36,7 +36,7 @@ Public Class frmPayment
             Me.txtBalanceDue.Text = bal_Due
 
         Catch ex As Exception
-            ' Text that cannot convert to a number ends here, and the balance stays unchanged.
+            ' A total that cannot convert to a number ends here, and the balance stays unchanged.
             Dim frmAlrt As New frmAlrtLbl
             message.Show(frmAlrt.lblAlrtTxtAmountCrctly.Text, MessageBoxButtons.OK)
             frmAlrt = Nothing
@@ -68,7 +68,7 @@ Public Class frmPayment
             End If
 
             If Me.txtPaidAmount.Text.Length > 0 Then
-                If IsNumeric(paid_Amt) Then
+                If IsNumeric(Me.txtPaidAmount.Text) Then
                     paid_Amt = CDbl(Me.txtPaidAmount.Text)
 
                 End If
@@ -115,6 +115,7 @@ Public Class frmPayment
         If i > 0 Then
             GlobalVariables.oPaymentMark = oMark
             GlobalVariables.paidAmount = paid_Amt
+            GlobalVariables.oPaymentDate = Me.txtPaymentDate.Value
             GlobalVariables.balanceDue = CDbl(Me.txtBalanceDue.Text)
         Else
             ' Any failure marks the payment "Pending" instead of the chosen mode.
@@ -123,6 +124,7 @@ Public Class frmPayment
                 Dim frmError As New frmErrorLog
                 frmError.lblError.Text = "There is some error in marking Payment!"
                 frmError.txtError.Text = "Error in Marking Payment. However you can do it later!" & vbCrLf & "------------------" & vbCrLf & eMsg
+                frmError.ShowDialog()
             End If
         End If
 
@@ -247,6 +249,7 @@ Public Class frmPayment
                 Dim frmError As New frmErrorLog
                 frmError.lblError.Text = "There is some error in marking shipment!"
                 frmError.txtError.Text = "Error in Marking Shipment. However you can do it later!" & vbCrLf & "------------------" & vbCrLf & eMsg
+                frmError.ShowDialog()
             End If
         End If
     End Sub

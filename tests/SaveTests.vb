@@ -1,0 +1,74 @@
+Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
+
+''' <summary>Saving the invoice on the sheet: the payment dialog, the rows it leaves, the preview.</summary>
+Public Class SaveTests
+
+    ''' <summary>Products Pen (12.50, stock 10) and Ink (4.00, stock 7); 3 pens and 2 inks added
+    ''' through the pane, VAT 10 % and shipping 5, then the invoice built.</summary>
+    Friend Shared Sub BuildInvoice()
+        Dim products As New ProductsTableAdapter
+        products.Insert("Pen", "12.50", "15", True, "Blue pen", "Yes", 10, 2)
+        products.Insert("Ink", "4.00", "5", False, "Ink bottle", "Yes", 7, 1)
+        With Globals.sheetTemplate3
+            .ProductsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Products)
+        End With
+        Dim pane = StartTests.Pane()
+        For Each line In {Tuple.Create(0, 3), Tuple.Create(1, 2)}
+            pane.lstProducts.SelectedIndex = line.Item1
+            pane.txtQty.Value = line.Item2
+            pane.tlbAddToInvoice.PerformClick()
+        Next
+        pane.txtField1.Text = "10"
+        pane.txtShipCost.Text = "5"
+        pane.tlbInvoice.PerformClick()
+    End Sub
+
+    ''' <summary>Answers the payment dialog: paid amount, Cheque, paid three days from today.</summary>
+    Friend Shared Sub Pay(ByVal paid As String)
+        Dialogs.Answer(Of frmPayment)(Sub(f)
+                                         f.txtPaidAmount.Text = paid
+                                         f.txtPaymentMode.SelectedIndex = 1
+                                         f.txtPaymentDate.Value = Date.Today.AddDays(3)
+                                         f.btnSave.PerformClick()
+                                     End Sub)
+    End Sub
+
+    Private Shared Function Printed() As String
+        Return File.ReadAllText(Path.Combine(Workbook.Folder, "printed.txt"))
+    End Function
+
+    <Fact>
+    Public Sub SavingStoresTheInvoicePaymentShipmentStockAndLogThenPreviews()
+        Workbook.Run(AddressOf SaveBody)
+    End Sub
+
+    Private Shared Sub SaveBody()
+        Workbook.Start()
+        Save()
+    End Sub
+
+    Private Shared Sub Save()
+        BuildInvoice()
+        Dim grandTotal As Double = Globals.sheetTemplate3.Range("GRAND_TOTAL_TEXT3").Value
+        Assert.Equal(45.5 + 4.55 + 5, grandTotal, 6)
+        Pay("30")
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtInvoiceSavToPrint.Text}, Dialogs.Messages)
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"1", "Cheque", "By Hand"}, {main("InvoiceNo"), main("PaymentStatus"), main("ShipmentStatus")})
+        Assert.Equal({45.5, 4.55, 55.05, 5.0, 30.0, 25.05}, {main("SubTotal"), main("TaxAmount"), main("GrandTotal"), main("ShipmentAmount"), main("TotalPaidAmount"), main("TotalBalanceDue")})
+        Assert.Equal(Date.Today.AddDays(3), CDate(main("PaymentDate")))
+        Dim body = Workbook.Query("SELECT Items, Quantities, Amount FROM InvoiceBody WHERE InvoiceID = '1' ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))
+        Assert.Equal({"Pen 3 37.5", "Ink 2 8"}, body)
+        Dim field As DataRow = Workbook.Query("SELECT * FROM InvoiceFields").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"1", "VAT", "%", "+", 10.0, 4.55}, {field("InvoiceID"), field("Name"), field("Fix"), field("Plus"), field("Rate"), field("Value")})
+        Dim payment As DataRow = Workbook.Query("SELECT * FROM InvoicePayment").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"1", "Cheque", 55.05, 30.0, 25.05}, {payment("InvoiceID"), payment("PaymentMode"), payment("TotalPayment"), payment("PaidAmount"), payment("BalanceDue")})
+        Dim shipment As DataRow = Workbook.Query("SELECT * FROM InvoiceShipment").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"1", "By Hand", 5.0, "AWB No. Generated"}, {shipment("InvoiceID"), shipment("ShipmentType"), shipment("ShippingCharge"), shipment("ShipmentStatus")})
+        Assert.Equal({7L, 5L}, Workbook.Query("SELECT StockCount FROM Products ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM logEnties WHERE EventDescription = 'A New Invoice Saved' AND InvoiceID = '1' AND Remarks = 'Success'").Rows(0)(0))
+        Assert.StartsWith("--- PrintPreview: Sheet33 ---", Printed())
+        Assert.Contains("Pen" & vbTab & "3" & vbTab & "12.5" & vbTab & "37.5", Printed())
+    End Sub
+End Class
