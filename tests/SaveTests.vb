@@ -71,4 +71,100 @@ Public Class SaveTests
         Assert.StartsWith("--- PrintPreview: Sheet33 ---", Printed())
         Assert.Contains("Pen" & vbTab & "3" & vbTab & "12.5" & vbTab & "37.5", Printed())
     End Sub
+
+    <Fact>
+    Public Sub RepeatedNumberIsAskedAboutOrRefusedByTheDatabase()
+        Workbook.Run(AddressOf RepeatedNumberBody)
+    End Sub
+
+    Private Shared Sub RepeatedNumberBody()
+        Workbook.Start()
+        RepeatedNumber()
+    End Sub
+
+    Private Shared Sub RepeatedNumber()
+        BuildInvoice()
+        Dim pane = StartTests.Pane()
+        Pay("30")
+        pane.tlbPrint.PerformClick()
+        ' No: the stored invoice is only previewed again.
+        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "no_button"), Button).PerformClick())
+        pane.tlbPrint.PerformClick()
+        Assert.Equal(2, Printed().Split({"--- PrintPreview"}, StringSplitOptions.None).Length - 1)
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
+        ' Yes: the sheet takes the next number and is saved under it.
+        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yes_button"), Button).PerformClick())
+        Pay("55.05")
+        pane.tlbPrint.PerformClick()
+        Assert.Equal("2", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)
+        Assert.Equal({"1", "2"}, Workbook.Query("SELECT InvoiceNo FROM InvoiceMain ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        ' Number 3 is stored meanwhile by another copy, which the pane's list does not know.
+        Call New InvoiceMainTableAdapter().Insert("3", "Demo Company 1", Date.Today, Date.Today, "", Date.Today, "", "", "", "", "", "", "", 1, "", "", "", "", 0, 0, 1, "Cash", "", "", "", "", 0, 1, 0)
+        Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Value = 3
+        Dim refusal As String = Nothing
+        Pay("30")
+        Dialogs.Answer(Of frmErrorLog)(Sub(f)
+                                          refusal = f.lblError.Text
+                                          f.btnClose.PerformClick()
+                                      End Sub)
+        pane.tlbPrint.PerformClick()
+        Assert.Equal("An Invoice has been already saved with this Invoice No.", refusal)
+        Assert.Equal(0L, Workbook.Query("SELECT COUNT(*) FROM InvoiceBody WHERE InvoiceID = '3'").Rows(0)(0))
+        Assert.Equal({4L, 3L}, Workbook.Query("SELECT StockCount FROM Products ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM logEnties WHERE EventDescription = 'User Try Save an Invoice' AND InvoiceID = '3' AND Remarks = 'Failed'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub SavingNeedsANumberAndItems()
+        Workbook.Run(AddressOf NumberAndItemsBody)
+    End Sub
+
+    Private Shared Sub NumberAndItemsBody()
+        Workbook.Start()
+        NumberAndItems()
+    End Sub
+
+    Private Shared Sub NumberAndItems()
+        Dim pane = StartTests.Pane()
+        pane.tlbFireInvoice.PerformClick()
+        BuildInvoice()
+        Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Value = ""
+        pane.tlbFireInvoice.PerformClick()
+        Dim alerts As New frmAlrtLbl
+        Assert.Equal({alerts.lblAlrtTxtItemLsitEmpty.Text, alerts.lblAlrtTxtEmptyinvoiceNo.Text}, Dialogs.Messages)
+        Assert.Equal(0L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentDialogWarnsOfAWrongAmountAndShowsAShipmentError()
+        Workbook.Run(AddressOf WrongAmountsBody)
+    End Sub
+
+    Private Shared Sub WrongAmountsBody()
+        Workbook.Start()
+        WrongAmounts()
+    End Sub
+
+    Private Shared Sub WrongAmounts()
+        BuildInvoice()
+        Dim shipmentError As String = Nothing
+        Dialogs.Answer(Of frmPayment)(Sub(f)
+                                         f.txtPaidAmount.Text = "abc"
+                                         Dialogs.Answer(Of frmErrorLog)(Sub(e)
+                                                                           shipmentError = e.lblError.Text
+                                                                           e.btnClose.PerformClick()
+                                                                       End Sub)
+                                         f.txtShipmentCharge.Text = "five"
+                                         f.btnSave.PerformClick()
+                                     End Sub)
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Dim alerts As New frmAlrtLbl
+        Assert.Equal(alerts.lblAlrtTxtPaidAmount.Text, Dialogs.Messages.First())
+        Assert.DoesNotContain(alerts.lblAlrtTxtAmountCrctly.Text, Dialogs.Messages)
+        Assert.Equal("There is some error in marking shipment!", shipmentError)
+        ' Neither payment nor shipment is recorded; the invoice is saved as pending.
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"Pending", "NA", 55.05, 0.0}, {main("PaymentStatus"), main("ShipmentStatus"), main("TotalPaidAmount"), main("TotalBalanceDue")})
+        Assert.Equal(0L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
+    End Sub
 End Class
