@@ -4,8 +4,8 @@ Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
 Public Class SaveTests
 
     ''' <summary>Products Pen (12.50, stock 10) and Ink (4.00, stock 7); 3 pens and 2 inks added
-    ''' through the pane, VAT 10 % and shipping 5, then the invoice built.</summary>
-    Friend Shared Sub BuildInvoice()
+    ''' through the pane.</summary>
+    Friend Shared Sub AddLines()
         Dim products As New ProductsTableAdapter
         products.Insert("Pen", "12.50", "15", True, "Blue pen", "Yes", 10, 2)
         products.Insert("Ink", "4.00", "5", False, "Ink bottle", "Yes", 7, 1)
@@ -18,6 +18,12 @@ Public Class SaveTests
             pane.txtQty.Value = line.Item2
             pane.tlbAddToInvoice.PerformClick()
         Next
+    End Sub
+
+    ''' <summary>The lines, VAT 10 % and shipping 5, then the invoice built.</summary>
+    Friend Shared Sub BuildInvoice()
+        AddLines()
+        Dim pane = StartTests.Pane()
         pane.txtField1.Text = "10"
         pane.txtShipCost.Text = "5"
         pane.tlbInvoice.PerformClick()
@@ -115,7 +121,7 @@ Public Class SaveTests
     End Sub
 
     <Fact>
-    Public Sub SavingNeedsANumberAndItems()
+    Public Sub SavingNeedsANumberAndItemsThenWorksWithoutBuilding()
         Workbook.Run(AddressOf NumberAndItemsBody)
     End Sub
 
@@ -127,12 +133,22 @@ Public Class SaveTests
     Private Shared Sub NumberAndItems()
         Dim pane = StartTests.Pane()
         pane.tlbFireInvoice.PerformClick()
-        BuildInvoice()
+        AddLines()
         Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Value = ""
         pane.tlbFireInvoice.PerformClick()
         Dim alerts As New frmAlrtLbl
         Assert.Equal({alerts.lblAlrtTxtItemLsitEmpty.Text, alerts.lblAlrtTxtEmptyinvoiceNo.Text}, Dialogs.Messages)
         Assert.Equal(0L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
+        ' Saved straight from the lines, without building: no shipping cost was entered.
+        Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Value = 1
+        Dialogs.Answer(Of frmPayment)(Sub(f)
+                                         ' The shipping cost is asked for: none.
+                                         Dialogs.Answer(Of Form)(Sub(box) box.AcceptButton.PerformClick())
+                                         f.btnSave.PerformClick()
+                                     End Sub)
+        pane.tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({45.5, 0.0, 45.5, 0.0}, {main("GrandTotal"), main("ShipmentAmount"), main("TotalPaidAmount"), main("TotalBalanceDue")})
     End Sub
 
     <Fact>
