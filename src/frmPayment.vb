@@ -21,7 +21,8 @@ Public Class frmPayment
                 End If
             End If
 
-            ' An empty, zero or non-numeric paid amount raises the alert and leaves the balance box unchanged.
+            ' An empty, zero or non-numeric paid amount raises the alert and leaves the balance box
+            ' unchanged.
             If paid_Amt = 0 Then
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtPaidAmount.Text, MessageBoxButtons.OK)
