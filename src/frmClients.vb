@@ -53,7 +53,8 @@ Public Class frmClients
             txtClientContact.DataBindings.Add("Text", .ClientsBindingSource, "Contact")
             txtClientEmail.DataBindings.Add("Text", .ClientsBindingSource, "Email")
             txtClientStatus.DataBindings.Add("Text", .ClientsBindingSource, "Status")
-            dateJoin.DataBindings.Add("Text", .ClientsBindingSource, "DateCreated")
+            ' Formatted as a short date, the form in which the picker reads its Text back.
+            dateJoin.DataBindings.Add("Text", .ClientsBindingSource, "DateCreated", True, DataSourceUpdateMode.OnValidation, Nothing, "d")
 
         End With
 
