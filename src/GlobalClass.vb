@@ -484,7 +484,7 @@ Friend Class GlobalClass
                 setCheckingValue(SWKey, ActCode, E_Check_Counter, TypeTrial)
             Else
                 Dim Type As Object = SWKey.GetValue("Type")
-                Dim ACODE As Object = SWKey.GetValue("Act_code")
+                Dim ACODE As Object = SWKey.GetValue("Act_Code")
 
                 If ACODE Is Nothing Or Type Is Nothing Then
                     setCheckingValue(SWKey, ActCode, E_Check_Counter, TypeExpire)
