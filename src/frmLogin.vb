@@ -217,6 +217,7 @@ Public Class frmLogin
                     loggedInUser = oUserID
                     DefaultUserTableAdapter.UpdateUser(oUserID, txtNewPass1.Text, chkSavePass.Checked, chkAutoLogin.Checked, 1)
                     logEntry("User Password Changed", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), "NA", "Success", oUserID)
+                    oClose = True
                     Close()
                 End If
             Else

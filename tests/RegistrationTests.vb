@@ -68,16 +68,20 @@ Public Class RegistrationTests
 
     Private Shared Sub ExpiredTrial()
         Dim expired As String = Nothing
+        Dim stayedOpen As Boolean = False
         Dialogs.Answer(Of frmBuy)(Sub(f)
+                                     ' The expiry is told in a MessageBox, the only other dialog here.
                                      Dialogs.Answer(Of Form)(Sub(box)
                                                                  expired = box.Text
                                                                  box.Close()
                                                              End Sub)
                                      Workbook.Trial(f)
+                                     stayedOpen = f.Visible
                                      f.tlbQuit.PerformClick()
                                  End Sub)
         Workbook.Start(startTrial:=False, login:=False)
         Assert.Equal("Trial Version Expired", expired)
+        Assert.True(stayedOpen)
         Assert.True(ExcelHost.Host.HasQuit)
         CheckNotLoggedIn()
     End Sub
@@ -123,6 +127,7 @@ Public Class RegistrationTests
         Assert.False(GlobalVariables.IsRegistered)
         Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
         Dim type As Object = ProductKey().GetValue("Type")
+        ' The item is shown only in a registered copy; its handler is the same.
         StartTests.Pane().tlbDeactivate.PerformClick()
         Assert.Equal(type, ProductKey().GetValue("Type"))
         ' The refusal is the server call's own error text.
@@ -133,14 +138,15 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
-    Public Sub SavingIsRefusedOnceTheTrialHoldsMoreThan25Invoices()
-        RunTwice(AddressOf Add26Invoices, AddressOf SaveRefused)
+    Public Sub TheTrialCannotSaveA26thInvoice()
+        RunTwice(AddressOf Add25Invoices, AddressOf SaveRefused)
     End Sub
 
-    Private Shared Sub Add26Invoices()
+    ''' <summary>The pane counts the invoices when it loads: the next start has the 26th on the sheet.</summary>
+    Private Shared Sub Add25Invoices()
         Workbook.Start()
         Dim adapter As New Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceMainTableAdapter
-        For i As Integer = 1 To 26
+        For i As Integer = 1 To 25
             adapter.Insert(i.ToString(), "Demo Company 1", Date.Today, Date.Today, "", Date.Today, "1", "Cash", "", "", "", "", "", 100, "", "", "", "", 0, 0, 100, "Cash", "No Shipment", "", "English", "", 0, 100, 0)
         Next
     End Sub
@@ -159,6 +165,6 @@ Public Class RegistrationTests
         StartTests.Pane().tlbFireInvoice.PerformClick()
         Assert.NotNull(buy)
         Assert.Equal({New frmAlrtLbl().lblAlrtTxtSavOnlyTrial.Text}, Dialogs.Messages)
-        Assert.Equal(26L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
+        Assert.Equal(25L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
     End Sub
 End Class
