@@ -107,6 +107,9 @@ Namespace Microsoft.Office.Tools.Excel.Controls
                        ByVal hostContext As IServiceProvider, ByVal primaryCookie As String, ByVal identifier As String,
                        ByVal container As Object, ByVal name As String)
             Me.Name = name
+            ' Mono's PictureBox throws when a new ImageLocation comes while the last one is still
+            ' loading (.NET cancels that load), so the stand-in loads the image at once.
+            Me.WaitOnLoad = True
             Global.Microsoft.Office.Tools.Excel.WorksheetBase.AddControl(container, Me)
         End Sub
 

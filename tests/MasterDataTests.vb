@@ -27,7 +27,9 @@ Public Class MasterDataTests
     ''' <summary>Types text into a box and leaves it, which writes the text to the bound row.</summary>
     Private Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text
-        box.FindForm().ValidateChildren()
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
     Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
@@ -50,6 +52,21 @@ Public Class MasterDataTests
                              End Sub)
         menu.PerformClick()
         If failure IsNot Nothing Then Throw New Exception("In " & GetType(T).Name, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog: picks file, or cancels when it is Nothing.
+    ''' </summary>
+    Private Shared Sub PickFile(ByVal file As String)
+        Dialogs.Answer(Of Form)(Sub(d)
+                                    Dim buttons = d.Controls.OfType(Of Button)()
+                                    If file Is Nothing Then
+                                        buttons.Single(Function(b) b.Text = "Cancel").PerformClick()
+                                    Else
+                                        d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                        buttons.Single(Function(b) b.Text = "Open").PerformClick()
+                                    End If
+                                End Sub)
     End Sub
 
     Private Shared Function Names(ByVal table As String, ByVal column As String) As List(Of String)
@@ -104,5 +121,62 @@ Public Class MasterDataTests
         LookupList(Of frmPaymentMode)(pane.PaymentModeListToolStripMenuItem, "TypeTextBox", "PaymentMode", "Type", "Payment Mode Module")
         LookupList(Of frmShipmentMode)(pane.ToolStripMenuItem3, "TypeTextBox", "ShipmentMode", "Type", "Shipment Mode Module")
         LookupList(Of frmSalesReps)(pane.ToolStripMenuItem4, "NameTextBox", "SalesPersonals", "Name", "Sales Representative Module")
+    End Sub
+
+    <Fact>
+    Public Sub CompaniesAreCreatedAndManagedAndThePaneAndSheetFollow()
+        Workbook.Run(AddressOf Companies)
+    End Sub
+
+    Private Shared Sub Companies()
+        Workbook.Start()
+        ManageCompanies(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub ManageCompanies(ByVal pane As acMenu)
+        Dim logo As String = Path.Combine(Workbook.Folder, "logo.png")
+        Using image As New System.Drawing.Bitmap(4, 4)
+            image.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim alert As New frmAlrtLbl
+        Drive(Of frmCreateCompany)(pane.CompanyToolStripMenuItem, Sub(f)
+                                                                      For Each name As String In {"Demo Company 1", ""}
+                                                                          f.txtCompany.Text = name
+                                                                          f.btnCreateUser.PerformClick()
+                                                                      Next
+                                                                      f.txtCompany.Text = "Acme Traders"
+                                                                      f.txtAddress.Text = "1 Main Road"
+                                                                      PickFile(logo)
+                                                                      f.Button1.PerformClick()
+                                                                      f.btnCreateUser.PerformClick()
+                                                                  End Sub)
+        Assert.Equal({alert.lblAlrtTxtCmpnyNamALrdy.Text, alert.lblAlrtTxtLvCmpnyNamEmpty.Text, alert.lblAlrtTextCmpnySavSucs.Text}, Dialogs.Messages)
+        Dim acme As DataRow = Workbook.Query("SELECT * FROM Company WHERE Name = 'Acme Traders'").Rows(0)
+        Assert.Equal({"1 Main Road", "Cash", logo}, {acme("Address"), acme("PayMode"), acme("LogoPath")})
+        Assert.Contains("Acme Traders", pane.cmbCompany.Items.Cast(Of Object).Select(Function(i) pane.cmbCompany.GetItemText(i)))
+
+        Dim seen As New List(Of String)
+        Drive(Of frmCompany)(pane.CompanyListToolStripMenuItem, Sub(f)
+                                                                    f.cmbRecordsBy.Text = "Acme"
+                                                                    f.btnFilter.PerformClick()
+                                                                    seen.Add(f.gridCompany.Rows.Count & " " & Globals.sheetTemplate3.Range("COMPANY_NAME3").Value)
+                                                                    Type(f.txtCompanyAddress, "2 High Street")
+                                                                    PickFile(Nothing)
+                                                                    f.Button1.PerformClick()
+                                                                    f.btnSave.PerformClick()
+                                                                    seen.Add(Globals.sheetTemplate3.Range("COMPANY_ADDRESS3").Value & " " & f.txtLogoPath.Text)
+                                                                    f.btnReset.PerformClick()
+                                                                    AddNew(f, "btnNew")
+                                                                    Type(f.txtCompanyName, "Beta Ltd")
+                                                                    f.btnSave.PerformClick()
+                                                                    seen.Add(String.Join(",", Names("Company", "Name")))
+                                                                    Click(f, "btnDelete")
+                                                                    f.btnSave.PerformClick()
+                                                                    seen.Add(String.Join(",", Names("Company", "Name")))
+                                                                    f.btnClose.PerformClick()
+                                                                End Sub)
+        Assert.Equal({"1 Acme Traders", "2 High Street " & logo, "Demo Company 1,Acme Traders,Beta Ltd", "Demo Company 1,Acme Traders"}, seen)
+        Assert.Equal("2 High Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
+        Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success"}, Logged("Company Module: Success"))
     End Sub
 End Class
