@@ -53,7 +53,9 @@ Public Class frmClients
             txtClientContact.DataBindings.Add("Text", .ClientsBindingSource, "Contact")
             txtClientEmail.DataBindings.Add("Text", .ClientsBindingSource, "Email")
             txtClientStatus.DataBindings.Add("Text", .ClientsBindingSource, "Status")
-            dateJoin.DataBindings.Add("Text", .ClientsBindingSource, "DateCreated")
+            ' Mono's DateTimePicker takes Text only in its own display format, so the date is bound by
+            ' Value; a row without a date shows today, as .NET's picker does for empty text.
+            dateJoin.DataBindings.Add("Value", .ClientsBindingSource, "DateCreated", True, DataSourceUpdateMode.OnValidation, Now)
 
         End With
 

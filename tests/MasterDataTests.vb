@@ -179,4 +179,51 @@ Public Class MasterDataTests
         Assert.Equal("2 High Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
         Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success"}, Logged("Company Module: Success"))
     End Sub
+
+    <Fact>
+    Public Sub ClientsAreCreatedAndManagedAndTheSheetFollows()
+        Workbook.Run(AddressOf Clients)
+    End Sub
+
+    Private Shared Sub Clients()
+        Workbook.Start()
+        ManageClients(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub ManageClients(ByVal pane As acMenu)
+        Dim alert As New frmAlrtLbl
+        For Each name As String In {"", "Acme Stores", "Acme Stores"}
+            Drive(Of frmCreateClient)(pane.ClientToolStripMenuItem, Sub(f)
+                                                                        f.txtClient.Text = name
+                                                                        f.txtCity.Text = "Pune"
+                                                                        f.btnCreateUser.PerformClick()
+                                                                        If f.Visible Then f.Close()
+                                                                    End Sub)
+        Next
+        Assert.Equal({alert.lblAlrtTextLeavCklintEmpty.Text, alert.lblAlrtTextClentAddSucs.Text, alert.lblAlrtTxtNameAlready.Text}, Dialogs.Messages)
+        Assert.Equal({"Cash", "Acme Stores"}, Names("Clients", "Name"))
+        Assert.Contains("Acme Stores", pane.cmbClients.Items.Cast(Of Object).Select(Function(i) pane.cmbClients.GetItemText(i)))
+
+        Dim seen As New List(Of String)
+        Drive(Of frmClients)(pane.ClientListToolStripMenuItem, Sub(f)
+                                                                   f.cmbRecordsBy.Text = "Acme"
+                                                                   f.btnFilter.PerformClick()
+                                                                   seen.Add(f.gridClients.Rows.Count & " " & Globals.sheetTemplate3.Range("CLIENT_NAME3").Value)
+                                                                   Click(f, "tlbEdit")
+                                                                   Type(f.txtClientCity, "Mumbai")
+                                                                   Click(f, "btnSave")
+                                                                   seen.Add(Globals.sheetTemplate3.Range("CLIENT_CITY3").Value & " " & String.Join(",", Names("Clients", "City")))
+                                                                   f.btnReset.PerformClick()
+                                                                   AddNew(f, "btnNew")
+                                                                   Type(f.txtClientName, "Beta Mart")
+                                                                   Click(f, "btnSave")
+                                                                   seen.Add(String.Join(",", Names("Clients", "Name")))
+                                                                   Click(f, "btnDelete")
+                                                                   Click(f, "btnSave")
+                                                                   seen.Add(String.Join(",", Names("Clients", "Name")))
+                                                                   f.Close()
+                                                               End Sub)
+        Assert.Equal({"1 Acme Stores", "Mumbai NA,Mumbai", "Cash,Acme Stores,Beta Mart", "Cash,Acme Stores"}, seen)
+        Assert.Equal({"Customer Edit - Client Module: Success", "New Customer Added - Client Module: Success", "Customer Deleted - Client Module: Success"}, Logged("Client Module: Success"))
+    End Sub
 End Class
