@@ -27,7 +27,6 @@ Public Class frmProducts
     Private Sub frmProducts_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Me.cmbSearchFields.SelectedIndex = 0
 
-        oAddProduct = False
         Dim oSheet = Globals.sheetTemplate3
         oSheet.Application.EnableEvents = False
         oSheet.Application.ScreenUpdating = False
@@ -63,10 +62,13 @@ Public Class frmProducts
 
         If oAddProduct And oProductName <> "" Then
             btnNewProduct.PerformClick()
+            ' Mono's BindingSource.AddNew stays on the current row; the new row is the last one.
+            Globals.sheetTemplate3.ProductsBindingSource.MoveLast()
             txtProductName.Text = oProductName
             txtProductName.Focus()
             txtProductName.SelectAll()
         End If
+        oAddProduct = False
     End Sub
 
     ''' <summary>

@@ -41,6 +41,10 @@ Public Class MasterDataTests
     ''' closes it and is thrown here.
     ''' </summary>
     Private Shared Sub Drive(Of T As Form)(ByVal menu As ToolStripItem, ByVal action As Action(Of T))
+        Drive(AddressOf menu.PerformClick, action)
+    End Sub
+
+    Private Shared Sub Drive(Of T As Form)(ByVal open As Action, ByVal action As Action(Of T))
         Dim failure As Exception = Nothing
         Dialogs.Answer(Of T)(Sub(f)
                                  Try
@@ -50,7 +54,7 @@ Public Class MasterDataTests
                                      f.Close()
                                  End Try
                              End Sub)
-        menu.PerformClick()
+        open()
         If failure IsNot Nothing Then Throw New Exception("In " & GetType(T).Name, failure)
     End Sub
 
@@ -225,5 +229,61 @@ Public Class MasterDataTests
                                                                End Sub)
         Assert.Equal({"1 Acme Stores", "Mumbai NA,Mumbai", "Cash,Acme Stores,Beta Mart", "Cash,Acme Stores"}, seen)
         Assert.Equal({"Customer Edit - Client Module: Success", "New Customer Added - Client Module: Success", "Customer Deleted - Client Module: Success"}, Logged("Client Module: Success"))
+    End Sub
+
+    <Fact>
+    Public Sub ProductsAreCreatedAndManagedAndAddedFromTheSheet()
+        Workbook.Run(AddressOf Products)
+    End Sub
+
+    Private Shared Sub Products()
+        Workbook.Start()
+        ManageProducts(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub ManageProducts(ByVal pane As acMenu)
+        Dim alert As New frmAlrtLbl
+        For Each entry As String() In {({"", "5"}), ({"Pen", "five"}), ({"Pen", "5"}), ({"Pen", "5"})}
+            Drive(Of frmCreateProduct)(pane.ItemProductToolStripMenuItem, Sub(f)
+                                                                              f.txtName.Text = entry(0)
+                                                                              f.txtUnitPrice.Text = "12.5"
+                                                                              f.txtStockCount.Text = entry(1)
+                                                                              f.txtStockWarnAt.Text = "2"
+                                                                              f.btnCreateUser.PerformClick()
+                                                                              If f.Visible Then f.Close()
+                                                                          End Sub)
+        Next
+        Assert.Equal({alert.lblAlrtTxtNotLvItemNameEmpty.Text, alert.lblAlrtTxtCorctStockCuont.Text, alert.lblAlrtTxtItmAddScs.Text, alert.lblAlrtTxtItmProdAlready.Text}, Dialogs.Messages)
+        Dim pen As DataRow = Workbook.Query("SELECT * FROM Products").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"Pen", "12.5", "5", "2"}, {pen("Name"), pen("UnitPrice"), pen("StockCount").ToString(), pen("StockWarnAt").ToString()})
+        Assert.Contains("Pen", pane.lstProducts.Items.Cast(Of Object).Select(Function(i) pane.lstProducts.GetItemText(i)))
+
+        Drive(Of frmProducts)(pane.ProductListToolStripMenuItem, Sub(f)
+                                                                     Type(f.txtCount, "7")
+                                                                     f.btnSaveProduct.PerformClick()
+                                                                     f.Close()
+                                                                 End Sub)
+        Assert.Equal("7", Workbook.Query("SELECT StockCount FROM Products WHERE Name = 'Pen'").Rows(0)(0).ToString())
+
+        pane.tlbTemp2.PerformClick()
+        Globals.sheetTemplate2.Range("ITEM_TWO1").Select()
+        ' Typing a name that is not in the list leaves no item selected (Mono keeps the last one).
+        Globals.sheetTemplate2.cmbProducts.SelectedIndex = -1
+        Globals.sheetTemplate2.cmbProducts.Text = "Stapler"
+        Dialogs.Answer(Of Form)(Sub(d) d.Controls.OfType(Of Button)().Single(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
+        Dim prefilled As String = Nothing
+        Drive(Of frmProducts)(Sub() Globals.sheetTemplate2.addProductFromCombo(Keys.Enter), Sub(f)
+                                                                                              prefilled = f.txtProductName.Text
+                                                                                              Type(f.txtProductName, f.txtProductName.Text)
+                                                                                              Type(f.txtProductUnitprice, "3")
+                                                                                              Type(f.txtCount, "4")
+                                                                                              Type(f.txtWarn, "1")
+                                                                                              f.btnSaveProduct.PerformClick()
+                                                                                              f.Close()
+                                                                                          End Sub)
+        Assert.Equal("Stapler", prefilled)
+        Assert.Equal("Stapler", Globals.sheetTemplate2.Range("ITEM_TWO1").Value)
+        Assert.Equal({"Pen", "Stapler"}, Names("Products", "Name"))
+        Assert.Equal(alert.lblAlrtTxtItmProdAddSucs.Text, Dialogs.Messages.Last())
     End Sub
 End Class
