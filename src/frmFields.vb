@@ -75,6 +75,9 @@ Public Class frmFields
                 ' A new label's Terms_ID is the Terms row count plus one, so 12 terms give 13. It
                 ' is set before EndEdit so it is saved with the row.
                 Terms_IDTextBox.Text = TermsBindingSource.Count + 1
+                ' Mono's EndEdit does not read the bound boxes as .NET's does, so the number is written
+                ' to the row here.
+                Terms_IDTextBox.DataBindings("Text").WriteValue()
             End If
 
         End If
@@ -108,6 +111,8 @@ Public Class frmFields
                     ' The Terms row is written only after the Fields update saved at least one
                     ' row.
                     TermsTableAdapter.Insert("NA", "NA", error_msg, oMarathi, oHindi, error_msg, error_msg, error_msg, error_msg, error_msg)
+                    ' Refilled so that the next new field is numbered after this Terms row.
+                    TermsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Terms)
                     message.Show(oAlrtLbls.lblAlrtTxtTaxDisAddSucs.Text, MessageBoxButtons.OK)
                 Else
                     If oEvent = "Delete" Then

@@ -286,4 +286,33 @@ Public Class MasterDataTests
         Assert.Equal({"Pen", "Stapler"}, Names("Products", "Name"))
         Assert.Equal(alert.lblAlrtTxtItmProdAddSucs.Text, Dialogs.Messages.Last())
     End Sub
+
+    <Fact>
+    Public Sub NewFieldTypesGetTheirTermsRowAndReachThePane()
+        Workbook.Run(AddressOf Fields)
+    End Sub
+
+    Private Shared Sub Fields()
+        Workbook.Start()
+        AddFields(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub AddFields(ByVal pane As acMenu)
+        Drive(Of frmFields)(pane.TaxFieldListToolStripMenuItem, Sub(f)
+                                                                    For Each name As String In {"Freight", "Insurance"}
+                                                                        AddNew(f, "btnAdd")
+                                                                        Type(f.TypeTextBox, name)
+                                                                        f.txtHindi.Text = name & " (hi)"
+                                                                        f.txtMarathi.Text = name & " (mr)"
+                                                                        Click(f, "btnSave")
+                                                                    Next
+                                                                    f.Close()
+                                                                End Sub)
+        For Each name As String In {"Freight", "Insurance"}
+            Dim term As DataRow = Workbook.Query("SELECT Terms.* FROM Fields JOIN Terms ON Terms.ID = Fields.Terms_ID WHERE Fields.Type = ?", name).Rows.Cast(Of DataRow).Single()
+            Assert.Equal({name, name & " (hi)", name & " (mr)", name}, {term("English"), term("Hindi"), term("Marathi"), term("Tamil")})
+            Assert.Contains(name, pane.cmbFieldName1.Items.Cast(Of Object).Select(Function(i) pane.cmbFieldName1.GetItemText(i)))
+        Next
+        Assert.Equal(2, Logged("New Field Added - Field Module: Success").Count)
+    End Sub
 End Class
