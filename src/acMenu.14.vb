@@ -505,6 +505,8 @@ Partial Class acMenu
 
         Dim oFrm As New frmLabels()
         oFrm.ShowDialog()
+        ' The label code reads the pane's Terms, so they are reloaded with the edited texts.
+        TermsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Terms)
 
     End Sub
 

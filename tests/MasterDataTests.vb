@@ -315,4 +315,29 @@ Public Class MasterDataTests
         Next
         Assert.Equal(2, Logged("New Field Added - Field Module: Success").Count)
     End Sub
+
+    <Fact>
+    Public Sub EditedLabelTextsAreSavedAndWrittenToTheSheet()
+        Workbook.Run(AddressOf Labels)
+    End Sub
+
+    Private Shared Sub Labels()
+        Workbook.Start()
+        EditLabel(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub EditLabel(ByVal pane As acMenu)
+        Drive(Of frmLabels)(pane.InvoiceLabelsListToolStripMenuItem, Sub(f)
+                                                                         Dim row As Integer = f.TermsBindingSource.Find("Defined_Names", "AMOUNT_LABEL")
+                                                                         f.gridLabels.CurrentCell = f.gridLabels.Rows(row).Cells(0)
+                                                                         Type(f.txtEnglish, "Total Amount")
+                                                                         Click(f, "btnSave")
+                                                                         f.Close()
+                                                                     End Sub)
+        Assert.Equal("Total Amount", Workbook.Query("SELECT English FROM Terms WHERE Defined_Names = 'AMOUNT_LABEL'").Rows(0)(0))
+        Assert.Equal({"Edit - Lebels Module: Success"}, Logged("Lebels Module: Success"))
+        pane.tlbInvoice.PerformClick()
+        Assert.Equal("Total Amount", Globals.sheetTemplate3.Range("AMOUNT_LABEL3").Cells(2).Value)
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtSaveChanges.Text}, Dialogs.Messages)
+    End Sub
 End Class
