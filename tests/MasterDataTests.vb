@@ -27,7 +27,12 @@ Public Class MasterDataTests
     ''' <summary>Types text into a box and leaves it, which writes the text to the bound row.</summary>
     Private Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text
-        For Each b As Binding In box.DataBindings
+        Push(box)
+    End Sub
+
+    ''' <summary>Writes a changed control to its bound row, as leaving it does.</summary>
+    Private Shared Sub Push(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
             b.WriteValue()
         Next
     End Sub
@@ -339,5 +344,37 @@ Public Class MasterDataTests
         pane.tlbInvoice.PerformClick()
         Assert.Equal("Total Amount", Globals.sheetTemplate3.Range("AMOUNT_LABEL3").Cells(2).Value)
         Assert.Equal({New frmAlrtLbl().lblAlrtTxtSaveChanges.Text}, Dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultProfileIsSavedChosenAndAppliedToThePane()
+        Workbook.Run(AddressOf Defaults)
+    End Sub
+
+    Private Shared Sub Defaults()
+        Workbook.Start()
+        SetDefaults(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub SetDefaults(ByVal pane As acMenu)
+        Assert.True(pane.chkPO.Checked)
+        ' A second profile, as one saved before.
+        Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
+        Drive(Of frmDefault)(pane.cmdSetDefaultSettings, Sub(f)
+                                                             f.cmbProfile.SelectedIndex = 1
+                                                             For Each box As CheckBox In {f.chkPO, f.chkSalesRep}
+                                                                 box.Checked = False
+                                                                 Push(box)
+                                                             Next
+                                                             Type(f.txtNotes, "Thank you")
+                                                             f.btnSave.PerformClick()
+                                                             f.Close()
+                                                         End Sub)
+        Assert.Equal({New frmAlrtLbl().lblAlrtTxtSetDfltValue.Text}, Dialogs.Messages)
+        Dim saved As DataTable = Workbook.Query("SELECT * FROM Defaults ORDER BY ID")
+        Assert.Equal({True, True, True, "E.&.O.E."}, {saved.Rows(0)("poNo"), saved.Rows(0)("salesRep"), saved.Rows(0)("refNo"), saved.Rows(0)("notes")})
+        Assert.Equal({False, False, True, "Thank you"}, {saved.Rows(1)("poNo"), saved.Rows(1)("salesRep"), saved.Rows(1)("refNo"), saved.Rows(1)("notes")})
+        Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
+        Assert.Equal({False, False, True}, {pane.chkPO.Checked, pane.chkSalesRep.Checked, pane.chkRefNo.Checked})
     End Sub
 End Class
