@@ -377,4 +377,38 @@ Public Class MasterDataTests
         Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
         Assert.Equal({False, False, True}, {pane.chkPO.Checked, pane.chkSalesRep.Checked, pane.chkRefNo.Checked})
     End Sub
+
+    ''' <summary>Goes through the wizard's three steps with these values.</summary>
+    Private Shared Sub Wizard(ByVal f As frmWizard, ByVal po As String, ByVal day As Date, ByVal atStart As Boolean)
+        f.btnNext.PerformClick()
+        f.btnNext.PerformClick()
+        f.cmbPO.Text = po
+        f.cmbRef.Text = "REF-" & po
+        f.txtShipCost.Text = "25"
+        f.dateInvoice.Value = day
+        f.chkWizardStartup.Checked = atStart
+        f.btnNext.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub WizardValuesFillTheInvoiceAndItsStartChoiceIsKept()
+        Workbook.Run(AddressOf WizardRuns)
+    End Sub
+
+    Private Shared Sub WizardRuns()
+        Dialogs.Answer(Of frmWizard)(Sub(f) Wizard(f, "PO-7", #3/1/2026#, False))
+        Workbook.Start()
+        WizardFromMenu(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub WizardFromMenu(ByVal pane As acMenu)
+        Dim sheet = Globals.sheetTemplate3
+        Assert.Equal({"PO-7", "REF-PO-7", "25", "2026-03-01"}, {sheet.Range("PO_NO_TEXT3").Text, sheet.Range("REF_NO_TEXT3").Text, sheet.Range("SHIPPING_TEXT3").Value.ToString(), CDate(sheet.Range("INVOICE_DATE_TEXT3").Value).ToString("yyyy-MM-dd")})
+        Assert.Equal(0L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 2").Rows(0)(0))
+        Drive(Of frmWizard)(pane.ToolStripMenuItem8, Sub(f) Wizard(f, "PO-8", #3/2/2026#, True))
+        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_no_btn"), Button).PerformClick())
+        pane.ToolStripMenuItem6.PerformClick()
+        Assert.Equal({"PO-8", "REF-PO-8", "2026-03-02"}, {sheet.Range("PO_NO_TEXT3").Text, sheet.Range("REF_NO_TEXT3").Text, CDate(sheet.Range("INVOICE_DATE_TEXT3").Value).ToString("yyyy-MM-dd")})
+        Assert.Equal(1L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 2").Rows(0)(0))
+    End Sub
 End Class
