@@ -1,3 +1,5 @@
+Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
+
 ''' <summary>
 ''' Master data and settings, each form opened from the pane's menu as a user does: companies,
 ''' clients, products, the lookup lists, fields, labels, defaults, the wizard and print settings.
@@ -410,5 +412,48 @@ Public Class MasterDataTests
         pane.ToolStripMenuItem6.PerformClick()
         Assert.Equal({"PO-8", "REF-PO-8", "2026-03-02"}, {sheet.Range("PO_NO_TEXT3").Text, sheet.Range("REF_NO_TEXT3").Text, CDate(sheet.Range("INVOICE_DATE_TEXT3").Value).ToString("yyyy-MM-dd")})
         Assert.Equal(1L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 2").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub PrintAndExportSettingsReachThePrintAndExportCode()
+        Workbook.Run(AddressOf PrintSettings)
+    End Sub
+
+    Private Shared Sub PrintSettings()
+        Workbook.Start()
+        PrintAndExport(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub PrintAndExport(ByVal pane As acMenu)
+        Dim export As String = Path.Combine(Workbook.Folder, "1_" & Globals.sheetTemplate3.Range("INVOICE_DATE_TEXT3").Text & ".pdf")
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p) p.btnCancelExport.PerformClick())
+        pane.cmdExportAsInvoice.PerformClick()
+        Assert.Empty(Directory.GetFiles(Workbook.Folder, "*.pdf"))
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p)
+                                               p.lblSelectedDir.Text = Workbook.Folder
+                                               p.chkSuffixDate.Checked = True
+                                               p.btnExport.PerformClick()
+                                           End Sub)
+        pane.cmdExportAsInvoice.PerformClick()
+        Assert.Equal({Workbook.Folder, "True"}, {GlobalVariables.oExportOrPrint, GlobalVariables.oSuffixInvoiceDate.ToString()})
+        Assert.Contains("Demo Company 1", File.ReadAllText(export))
+
+        ' A saved invoice loaded from the search is printed with the settings chosen.
+        Call New InvoiceMainTableAdapter().Insert("1", "Demo Company 1", Date.Today, Date.Today, "PO-1", Date.Today, "1", "Cash", "", "", "", "", "", 100, "", "", "", "", 0, 0, 100, "Cash", "NA", "", "English", "", 0, 0, 100)
+        Call New InvoiceBodyTableAdapter().Insert("1", Date.Today, "1", "Pen", "2", "50", "100")
+        Dialogs.Answer(Of frmPrintSettings)(Sub(p)
+                                               p.txtPrintCopies.Value = 3
+                                               p.chkCollate.Checked = False
+                                               p.btnOk.PerformClick()
+                                           End Sub)
+        Drive(Of frmInvoice)(pane.cmdSearchAndPrintInvoice, Sub(f)
+                                                                f.gridInvoice.CurrentCell = f.gridInvoice.Rows(0).Cells(0)
+                                                                f.btnModify.PerformClick()
+                                                                f.btnLoadInvoice.PerformClick()
+                                                                If f.Visible Then f.Close()
+                                                            End Sub)
+        ' Mono lists no printers here (no CUPS), so no printer is chosen and the invoice is previewed.
+        Assert.Equal({"", "3", "False", "Print"}, {GlobalVariables.oPrinter, GlobalVariables.oPrintCopies.ToString(), GlobalVariables.oCollate.ToString(), GlobalVariables.oExportOrPrint})
+        Assert.StartsWith("--- PrintPreview: Sheet33 ---", File.ReadAllText(Path.Combine(Workbook.Folder, "printed.txt")))
     End Sub
 End Class
