@@ -456,4 +456,43 @@ Public Class MasterDataTests
         Assert.Equal({"", "3", "False", "Print"}, {GlobalVariables.oPrinter, GlobalVariables.oPrintCopies.ToString(), GlobalVariables.oCollate.ToString(), GlobalVariables.oExportOrPrint})
         Assert.StartsWith("--- PrintPreview: Sheet33 ---", File.ReadAllText(Path.Combine(Workbook.Folder, "printed.txt")))
     End Sub
+
+    <Fact>
+    Public Sub AChangeWithoutTheRightIsRefusedAndOffersTheLogin()
+        Workbook.Run(AddressOf Rights)
+    End Sub
+
+    Private Shared Sub Rights()
+        Workbook.Start()
+        ChangeWithoutRight(StartTests.Pane())
+    End Sub
+
+    Private Shared Sub ChangeWithoutRight(ByVal pane As acMenu)
+        Workbook.Query("INSERT INTO userMaster (Name, AccessLevel, Password, AllowEdit, AllowNew, AllowDelete, AllowView, AllowFull, EditOwnAccount, EditAdmin, EditOtherAccount, AllowUndo) VALUES ('Clerk', 'Custom', 'clerk', 0, 0, 0, 0, 0, 0, 0, 0, 0)")
+        Dialogs.Answer(Of frmLogin)(Sub(f) Workbook.LogInAs(f, "Clerk", "clerk"))
+        pane.LogInWithDifferentUserToolStripMenuItem.PerformClick()
+        Assert.Equal({"Clerk", "False"}, {GlobalVariables.loggedInUser, GlobalVariables.oAllowNew.ToString()})
+        Dim before As List(Of String) = Names("Currency", "Name")
+        Dim answers As New Queue(Of String)({"yesno_no_btn", "yesno_yes_btn"})
+        Dim refusals As New List(Of String)
+        Drive(Of frmCurrency)(pane.CurrencyListToolStripMenuItem, Sub(f)
+                                                                      For Each attempt As Integer In {1, 2}
+                                                                          Dialogs.Answer(Of message)(Sub(m)
+                                                                                                         refusals.Add(m.lblAlertText.Text)
+                                                                                                         CType(Workbook.Find(m, answers.Dequeue()), Button).PerformClick()
+                                                                                                     End Sub)
+                                                                          AddNew(f, "btnAdd")
+                                                                          Type(f.NameTextBox, "Yen")
+                                                                          Click(f, "btnSave")
+                                                                          If attempt = 1 Then Assert.Equal(before, Names("Currency", "Name"))
+                                                                          Dialogs.Answer(Of frmLogin)(Sub(l) Workbook.LogInAs(l, Workbook.Administrator, Workbook.AdministratorPassword))
+                                                                      Next
+                                                                      f.Close()
+                                                                  End Sub)
+        Assert.Equal(before.Concat({"Yen"}), Names("Currency", "Name"))
+        Assert.Equal("Administrator", GlobalVariables.loggedInUser)
+        Assert.Equal(2, refusals.Count)
+        Assert.All(refusals, Sub(m) Assert.StartsWith(New frmAlrtLbl().lblAlrtTxtCurncyDtlNotAuth.Text & "Add New", m))
+        Assert.Equal({New frmAlrtLbl().lblAlrtTextCurrencyAdd.Text}, Dialogs.Messages)
+    End Sub
 End Class
