@@ -54,13 +54,13 @@ Public Class MasterDataTests
     Private Shared Sub Drive(Of T As Form)(ByVal open As Action, ByVal action As Action(Of T))
         Dim failure As Exception = Nothing
         Dialogs.Answer(Of T)(Sub(f)
-                                 Try
-                                     action(f)
-                                 Catch ex As Exception
-                                     failure = ex
-                                     f.Close()
-                                 End Try
-                             End Sub)
+            Try
+                action(f)
+            Catch ex As Exception
+                failure = ex
+                f.Close()
+            End Try
+        End Sub)
         open()
         If failure IsNot Nothing Then Throw New Exception("In " & GetType(T).Name, failure)
     End Sub
@@ -70,14 +70,14 @@ Public Class MasterDataTests
     ''' </summary>
     Private Shared Sub PickFile(ByVal file As String)
         Dialogs.Answer(Of Form)(Sub(d)
-                                    Dim buttons = d.Controls.OfType(Of Button)()
-                                    If file Is Nothing Then
-                                        buttons.Single(Function(b) b.Text = "Cancel").PerformClick()
-                                    Else
-                                        d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                        buttons.Single(Function(b) b.Text = "Open").PerformClick()
-                                    End If
-                                End Sub)
+            Dim buttons = d.Controls.OfType(Of Button)()
+            If file Is Nothing Then
+                buttons.Single(Function(b) b.Text = "Cancel").PerformClick()
+            Else
+                d.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                buttons.Single(Function(b) b.Text = "Open").PerformClick()
+            End If
+        End Sub)
     End Sub
 
     Private Shared Function Names(ByVal table As String, ByVal column As String) As List(Of String)
@@ -97,21 +97,21 @@ Public Class MasterDataTests
         Dim steps As New List(Of List(Of String))
         Dim messages As Integer = Dialogs.Messages.Count
         Drive(Of T)(menu, Sub(f)
-                              Dim box As Control = Workbook.Find(f, nameBox)
-                              For Each name As String In before.Take(1).Concat({"Added"})
-                                  AddNew(f, "btnAdd")
-                                  Type(box, name)
-                                  Click(f, "btnSave")
-                                  steps.Add(Names(table, column))
-                              Next
-                              Type(box, "Edited")
-                              Click(f, "btnSave")
-                              steps.Add(Names(table, column))
-                              Click(f, "btnDelete")
-                              Click(f, "btnSave")
-                              steps.Add(Names(table, column))
-                              f.Close()
-                          End Sub)
+            Dim box As Control = Workbook.Find(f, nameBox)
+            For Each name As String In before.Take(1).Concat({"Added"})
+                AddNew(f, "btnAdd")
+                Type(box, name)
+                Click(f, "btnSave")
+                steps.Add(Names(table, column))
+            Next
+            Type(box, "Edited")
+            Click(f, "btnSave")
+            steps.Add(Names(table, column))
+            Click(f, "btnDelete")
+            Click(f, "btnSave")
+            steps.Add(Names(table, column))
+            f.Close()
+        End Sub)
         Assert.Equal(If(before.Count > 0, {before, before.Concat({"Added"})}, {before.Concat({"Added"})}).Concat({before.Concat({"Edited"}), before}), steps)
         Assert.Equal(steps.Count, Dialogs.Messages.Count - messages)
         Dim log As List(Of String) = Logged(part & ": Success")
@@ -151,16 +151,16 @@ Public Class MasterDataTests
         End Using
         Dim alert As New frmAlrtLbl
         Drive(Of frmCreateCompany)(pane.CompanyToolStripMenuItem, Sub(f)
-                                                                      For Each name As String In {"Demo Company 1", ""}
-                                                                          f.txtCompany.Text = name
-                                                                          f.btnCreateUser.PerformClick()
-                                                                      Next
-                                                                      f.txtCompany.Text = "Acme Traders"
-                                                                      f.txtAddress.Text = "1 Main Road"
-                                                                      PickFile(logo)
-                                                                      f.Button1.PerformClick()
-                                                                      f.btnCreateUser.PerformClick()
-                                                                  End Sub)
+            For Each name As String In {"Demo Company 1", ""}
+                f.txtCompany.Text = name
+                f.btnCreateUser.PerformClick()
+            Next
+            f.txtCompany.Text = "Acme Traders"
+            f.txtAddress.Text = "1 Main Road"
+            PickFile(logo)
+            f.Button1.PerformClick()
+            f.btnCreateUser.PerformClick()
+        End Sub)
         Assert.Equal({alert.lblAlrtTxtCmpnyNamALrdy.Text, alert.lblAlrtTxtLvCmpnyNamEmpty.Text, alert.lblAlrtTextCmpnySavSucs.Text}, Dialogs.Messages)
         Dim acme As DataRow = Workbook.Query("SELECT * FROM Company WHERE Name = 'Acme Traders'").Rows(0)
         Assert.Equal({"1 Main Road", "Cash", logo}, {acme("Address"), acme("PayMode"), acme("LogoPath")})
@@ -168,24 +168,24 @@ Public Class MasterDataTests
 
         Dim seen As New List(Of String)
         Drive(Of frmCompany)(pane.CompanyListToolStripMenuItem, Sub(f)
-                                                                    f.cmbRecordsBy.Text = "Acme"
-                                                                    f.btnFilter.PerformClick()
-                                                                    seen.Add(f.gridCompany.Rows.Count & " " & Globals.sheetTemplate3.Range("COMPANY_NAME3").Value)
-                                                                    Type(f.txtCompanyAddress, "2 High Street")
-                                                                    PickFile(Nothing)
-                                                                    f.Button1.PerformClick()
-                                                                    f.btnSave.PerformClick()
-                                                                    seen.Add(Globals.sheetTemplate3.Range("COMPANY_ADDRESS3").Value & " " & f.txtLogoPath.Text)
-                                                                    f.btnReset.PerformClick()
-                                                                    AddNew(f, "btnNew")
-                                                                    Type(f.txtCompanyName, "Beta Ltd")
-                                                                    f.btnSave.PerformClick()
-                                                                    seen.Add(String.Join(",", Names("Company", "Name")))
-                                                                    Click(f, "btnDelete")
-                                                                    f.btnSave.PerformClick()
-                                                                    seen.Add(String.Join(",", Names("Company", "Name")))
-                                                                    f.btnClose.PerformClick()
-                                                                End Sub)
+            f.cmbRecordsBy.Text = "Acme"
+            f.btnFilter.PerformClick()
+            seen.Add(f.gridCompany.Rows.Count & " " & Globals.sheetTemplate3.Range("COMPANY_NAME3").Value)
+            Type(f.txtCompanyAddress, "2 High Street")
+            PickFile(Nothing)
+            f.Button1.PerformClick()
+            f.btnSave.PerformClick()
+            seen.Add(Globals.sheetTemplate3.Range("COMPANY_ADDRESS3").Value & " " & f.txtLogoPath.Text)
+            f.btnReset.PerformClick()
+            AddNew(f, "btnNew")
+            Type(f.txtCompanyName, "Beta Ltd")
+            f.btnSave.PerformClick()
+            seen.Add(String.Join(",", Names("Company", "Name")))
+            Click(f, "btnDelete")
+            f.btnSave.PerformClick()
+            seen.Add(String.Join(",", Names("Company", "Name")))
+            f.btnClose.PerformClick()
+        End Sub)
         Assert.Equal({"1 Acme Traders", "2 High Street " & logo, "Demo Company 1,Acme Traders,Beta Ltd", "Demo Company 1,Acme Traders"}, seen)
         Assert.Equal("2 High Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
         Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success"}, Logged("Company Module: Success"))
@@ -205,11 +205,11 @@ Public Class MasterDataTests
         Dim alert As New frmAlrtLbl
         For Each name As String In {"", "Acme Stores", "Acme Stores"}
             Drive(Of frmCreateClient)(pane.ClientToolStripMenuItem, Sub(f)
-                                                                        f.txtClient.Text = name
-                                                                        f.txtCity.Text = "Pune"
-                                                                        f.btnCreateUser.PerformClick()
-                                                                        If f.Visible Then f.Close()
-                                                                    End Sub)
+                f.txtClient.Text = name
+                f.txtCity.Text = "Pune"
+                f.btnCreateUser.PerformClick()
+                If f.Visible Then f.Close()
+            End Sub)
         Next
         Assert.Equal({alert.lblAlrtTextLeavCklintEmpty.Text, alert.lblAlrtTextClentAddSucs.Text, alert.lblAlrtTxtNameAlready.Text}, Dialogs.Messages)
         Assert.Equal({"Cash", "Acme Stores"}, Names("Clients", "Name"))
@@ -217,23 +217,23 @@ Public Class MasterDataTests
 
         Dim seen As New List(Of String)
         Drive(Of frmClients)(pane.ClientListToolStripMenuItem, Sub(f)
-                                                                   f.cmbRecordsBy.Text = "Acme"
-                                                                   f.btnFilter.PerformClick()
-                                                                   seen.Add(f.gridClients.Rows.Count & " " & Globals.sheetTemplate3.Range("CLIENT_NAME3").Value)
-                                                                   Click(f, "tlbEdit")
-                                                                   Type(f.txtClientCity, "Mumbai")
-                                                                   Click(f, "btnSave")
-                                                                   seen.Add(Globals.sheetTemplate3.Range("CLIENT_CITY3").Value & " " & String.Join(",", Names("Clients", "City")))
-                                                                   f.btnReset.PerformClick()
-                                                                   AddNew(f, "btnNew")
-                                                                   Type(f.txtClientName, "Beta Mart")
-                                                                   Click(f, "btnSave")
-                                                                   seen.Add(String.Join(",", Names("Clients", "Name")))
-                                                                   Click(f, "btnDelete")
-                                                                   Click(f, "btnSave")
-                                                                   seen.Add(String.Join(",", Names("Clients", "Name")))
-                                                                   f.Close()
-                                                               End Sub)
+            f.cmbRecordsBy.Text = "Acme"
+            f.btnFilter.PerformClick()
+            seen.Add(f.gridClients.Rows.Count & " " & Globals.sheetTemplate3.Range("CLIENT_NAME3").Value)
+            Click(f, "tlbEdit")
+            Type(f.txtClientCity, "Mumbai")
+            Click(f, "btnSave")
+            seen.Add(Globals.sheetTemplate3.Range("CLIENT_CITY3").Value & " " & String.Join(",", Names("Clients", "City")))
+            f.btnReset.PerformClick()
+            AddNew(f, "btnNew")
+            Type(f.txtClientName, "Beta Mart")
+            Click(f, "btnSave")
+            seen.Add(String.Join(",", Names("Clients", "Name")))
+            Click(f, "btnDelete")
+            Click(f, "btnSave")
+            seen.Add(String.Join(",", Names("Clients", "Name")))
+            f.Close()
+        End Sub)
         Assert.Equal({"1 Acme Stores", "Mumbai NA,Mumbai", "Cash,Acme Stores,Beta Mart", "Cash,Acme Stores"}, seen)
         Assert.Equal({"Customer Edit - Client Module: Success", "New Customer Added - Client Module: Success", "Customer Deleted - Client Module: Success"}, Logged("Client Module: Success"))
     End Sub
@@ -252,13 +252,13 @@ Public Class MasterDataTests
         Dim alert As New frmAlrtLbl
         For Each entry As String() In {({"", "5"}), ({"Pen", "five"}), ({"Pen", "5"}), ({"Pen", "5"})}
             Drive(Of frmCreateProduct)(pane.ItemProductToolStripMenuItem, Sub(f)
-                                                                              f.txtName.Text = entry(0)
-                                                                              f.txtUnitPrice.Text = "12.5"
-                                                                              f.txtStockCount.Text = entry(1)
-                                                                              f.txtStockWarnAt.Text = "2"
-                                                                              f.btnCreateUser.PerformClick()
-                                                                              If f.Visible Then f.Close()
-                                                                          End Sub)
+                f.txtName.Text = entry(0)
+                f.txtUnitPrice.Text = "12.5"
+                f.txtStockCount.Text = entry(1)
+                f.txtStockWarnAt.Text = "2"
+                f.btnCreateUser.PerformClick()
+                If f.Visible Then f.Close()
+            End Sub)
         Next
         Assert.Equal({alert.lblAlrtTxtNotLvItemNameEmpty.Text, alert.lblAlrtTxtCorctStockCuont.Text, alert.lblAlrtTxtItmAddScs.Text, alert.lblAlrtTxtItmProdAlready.Text}, Dialogs.Messages)
         Dim pen As DataRow = Workbook.Query("SELECT * FROM Products").Rows.Cast(Of DataRow).Single()
@@ -266,10 +266,10 @@ Public Class MasterDataTests
         Assert.Contains("Pen", pane.lstProducts.Items.Cast(Of Object).Select(Function(i) pane.lstProducts.GetItemText(i)))
 
         Drive(Of frmProducts)(pane.ProductListToolStripMenuItem, Sub(f)
-                                                                     Type(f.txtCount, "7")
-                                                                     f.btnSaveProduct.PerformClick()
-                                                                     f.Close()
-                                                                 End Sub)
+            Type(f.txtCount, "7")
+            f.btnSaveProduct.PerformClick()
+            f.Close()
+        End Sub)
         Assert.Equal("7", Workbook.Query("SELECT StockCount FROM Products WHERE Name = 'Pen'").Rows(0)(0).ToString())
 
         pane.tlbTemp2.PerformClick()
@@ -280,14 +280,14 @@ Public Class MasterDataTests
         Dialogs.Answer(Of Form)(Sub(d) d.Controls.OfType(Of Button)().Single(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
         Dim prefilled As String = Nothing
         Drive(Of frmProducts)(Sub() Globals.sheetTemplate2.addProductFromCombo(Keys.Enter), Sub(f)
-                                                                                              prefilled = f.txtProductName.Text
-                                                                                              Type(f.txtProductName, f.txtProductName.Text)
-                                                                                              Type(f.txtProductUnitprice, "3")
-                                                                                              Type(f.txtCount, "4")
-                                                                                              Type(f.txtWarn, "1")
-                                                                                              f.btnSaveProduct.PerformClick()
-                                                                                              f.Close()
-                                                                                          End Sub)
+            prefilled = f.txtProductName.Text
+            Type(f.txtProductName, f.txtProductName.Text)
+            Type(f.txtProductUnitprice, "3")
+            Type(f.txtCount, "4")
+            Type(f.txtWarn, "1")
+            f.btnSaveProduct.PerformClick()
+            f.Close()
+        End Sub)
         Assert.Equal("Stapler", prefilled)
         Assert.Equal("Stapler", Globals.sheetTemplate2.Range("ITEM_TWO1").Value)
         Assert.Equal({"Pen", "Stapler"}, Names("Products", "Name"))
@@ -306,15 +306,15 @@ Public Class MasterDataTests
 
     Private Shared Sub AddFields(ByVal pane As acMenu)
         Drive(Of frmFields)(pane.TaxFieldListToolStripMenuItem, Sub(f)
-                                                                    For Each name As String In {"Freight", "Insurance"}
-                                                                        AddNew(f, "btnAdd")
-                                                                        Type(f.TypeTextBox, name)
-                                                                        f.txtHindi.Text = name & " (hi)"
-                                                                        f.txtMarathi.Text = name & " (mr)"
-                                                                        Click(f, "btnSave")
-                                                                    Next
-                                                                    f.Close()
-                                                                End Sub)
+            For Each name As String In {"Freight", "Insurance"}
+                AddNew(f, "btnAdd")
+                Type(f.TypeTextBox, name)
+                f.txtHindi.Text = name & " (hi)"
+                f.txtMarathi.Text = name & " (mr)"
+                Click(f, "btnSave")
+            Next
+            f.Close()
+        End Sub)
         For Each name As String In {"Freight", "Insurance"}
             Dim term As DataRow = Workbook.Query("SELECT Terms.* FROM Fields JOIN Terms ON Terms.ID = Fields.Terms_ID WHERE Fields.Type = ?", name).Rows.Cast(Of DataRow).Single()
             Assert.Equal({name, name & " (hi)", name & " (mr)", name}, {term("English"), term("Hindi"), term("Marathi"), term("Tamil")})
@@ -335,12 +335,12 @@ Public Class MasterDataTests
 
     Private Shared Sub EditLabel(ByVal pane As acMenu)
         Drive(Of frmLabels)(pane.InvoiceLabelsListToolStripMenuItem, Sub(f)
-                                                                         Dim row As Integer = f.TermsBindingSource.Find("Defined_Names", "AMOUNT_LABEL")
-                                                                         f.gridLabels.CurrentCell = f.gridLabels.Rows(row).Cells(0)
-                                                                         Type(f.txtEnglish, "Total Amount")
-                                                                         Click(f, "btnSave")
-                                                                         f.Close()
-                                                                     End Sub)
+            Dim row As Integer = f.TermsBindingSource.Find("Defined_Names", "AMOUNT_LABEL")
+            f.gridLabels.CurrentCell = f.gridLabels.Rows(row).Cells(0)
+            Type(f.txtEnglish, "Total Amount")
+            Click(f, "btnSave")
+            f.Close()
+        End Sub)
         Assert.Equal("Total Amount", Workbook.Query("SELECT English FROM Terms WHERE Defined_Names = 'AMOUNT_LABEL'").Rows(0)(0))
         Assert.Equal({"Edit - Lebels Module: Success"}, Logged("Lebels Module: Success"))
         pane.tlbInvoice.PerformClick()
@@ -363,15 +363,15 @@ Public Class MasterDataTests
         ' A second profile, as one saved before.
         Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
         Drive(Of frmDefault)(pane.cmdSetDefaultSettings, Sub(f)
-                                                             f.cmbProfile.SelectedIndex = 1
-                                                             For Each box As CheckBox In {f.chkPO, f.chkSalesRep}
-                                                                 box.Checked = False
-                                                                 Push(box)
-                                                             Next
-                                                             Type(f.txtNotes, "Thank you")
-                                                             f.btnSave.PerformClick()
-                                                             f.Close()
-                                                         End Sub)
+            f.cmbProfile.SelectedIndex = 1
+            For Each box As CheckBox In {f.chkPO, f.chkSalesRep}
+                box.Checked = False
+                Push(box)
+            Next
+            Type(f.txtNotes, "Thank you")
+            f.btnSave.PerformClick()
+            f.Close()
+        End Sub)
         Assert.Equal({New frmAlrtLbl().lblAlrtTxtSetDfltValue.Text}, Dialogs.Messages)
         Dim saved As DataTable = Workbook.Query("SELECT * FROM Defaults ORDER BY ID")
         Assert.Equal({True, True, True, "E.&.O.E."}, {saved.Rows(0)("poNo"), saved.Rows(0)("salesRep"), saved.Rows(0)("refNo"), saved.Rows(0)("notes")})
@@ -430,10 +430,10 @@ Public Class MasterDataTests
         pane.cmdExportAsInvoice.PerformClick()
         Assert.Empty(Directory.GetFiles(Workbook.Folder, "*.pdf"))
         Dialogs.Answer(Of frmPrintSettings)(Sub(p)
-                                               p.lblSelectedDir.Text = Workbook.Folder
-                                               p.chkSuffixDate.Checked = True
-                                               p.btnExport.PerformClick()
-                                           End Sub)
+            p.lblSelectedDir.Text = Workbook.Folder
+            p.chkSuffixDate.Checked = True
+            p.btnExport.PerformClick()
+        End Sub)
         pane.cmdExportAsInvoice.PerformClick()
         Assert.Equal({Workbook.Folder, "True"}, {GlobalVariables.oExportOrPrint, GlobalVariables.oSuffixInvoiceDate.ToString()})
         Assert.Contains("Demo Company 1", File.ReadAllText(export))
@@ -442,16 +442,16 @@ Public Class MasterDataTests
         Call New InvoiceMainTableAdapter().Insert("1", "Demo Company 1", Date.Today, Date.Today, "PO-1", Date.Today, "1", "Cash", "", "", "", "", "", 100, "", "", "", "", 0, 0, 100, "Cash", "NA", "", "English", "", 0, 0, 100)
         Call New InvoiceBodyTableAdapter().Insert("1", Date.Today, "1", "Pen", "2", "50", "100")
         Dialogs.Answer(Of frmPrintSettings)(Sub(p)
-                                               p.txtPrintCopies.Value = 3
-                                               p.chkCollate.Checked = False
-                                               p.btnOk.PerformClick()
-                                           End Sub)
+            p.txtPrintCopies.Value = 3
+            p.chkCollate.Checked = False
+            p.btnOk.PerformClick()
+        End Sub)
         Drive(Of frmInvoice)(pane.cmdSearchAndPrintInvoice, Sub(f)
-                                                                f.gridInvoice.CurrentCell = f.gridInvoice.Rows(0).Cells(0)
-                                                                f.btnModify.PerformClick()
-                                                                f.btnLoadInvoice.PerformClick()
-                                                                If f.Visible Then f.Close()
-                                                            End Sub)
+            f.gridInvoice.CurrentCell = f.gridInvoice.Rows(0).Cells(0)
+            f.btnModify.PerformClick()
+            f.btnLoadInvoice.PerformClick()
+            If f.Visible Then f.Close()
+        End Sub)
         ' Mono lists no printers here (no CUPS), so no printer is chosen and the invoice is previewed.
         Assert.Equal({"", "3", "False", "Print"}, {GlobalVariables.oPrinter, GlobalVariables.oPrintCopies.ToString(), GlobalVariables.oCollate.ToString(), GlobalVariables.oExportOrPrint})
         Assert.StartsWith("--- PrintPreview: Sheet33 ---", File.ReadAllText(Path.Combine(Workbook.Folder, "printed.txt")))
@@ -476,19 +476,19 @@ Public Class MasterDataTests
         Dim answers As New Queue(Of String)({"yesno_no_btn", "yesno_yes_btn"})
         Dim refusals As New List(Of String)
         Drive(Of frmCurrency)(pane.CurrencyListToolStripMenuItem, Sub(f)
-                                                                      For Each attempt As Integer In {1, 2}
-                                                                          Dialogs.Answer(Of message)(Sub(m)
-                                                                                                         refusals.Add(m.lblAlertText.Text)
-                                                                                                         CType(Workbook.Find(m, answers.Dequeue()), Button).PerformClick()
-                                                                                                     End Sub)
-                                                                          AddNew(f, "btnAdd")
-                                                                          Type(f.NameTextBox, "Yen")
-                                                                          Click(f, "btnSave")
-                                                                          If attempt = 1 Then Assert.Equal(before, Names("Currency", "Name"))
-                                                                          Dialogs.Answer(Of frmLogin)(Sub(l) Workbook.LogInAs(l, Workbook.Administrator, Workbook.AdministratorPassword))
-                                                                      Next
-                                                                      f.Close()
-                                                                  End Sub)
+            For Each attempt As Integer In {1, 2}
+                Dialogs.Answer(Of message)(Sub(m)
+                    refusals.Add(m.lblAlertText.Text)
+                    CType(Workbook.Find(m, answers.Dequeue()), Button).PerformClick()
+                End Sub)
+                AddNew(f, "btnAdd")
+                Type(f.NameTextBox, "Yen")
+                Click(f, "btnSave")
+                If attempt = 1 Then Assert.Equal(before, Names("Currency", "Name"))
+                Dialogs.Answer(Of frmLogin)(Sub(l) Workbook.LogInAs(l, Workbook.Administrator, Workbook.AdministratorPassword))
+            Next
+            f.Close()
+        End Sub)
         Assert.Equal(before.Concat({"Yen"}), Names("Currency", "Name"))
         Assert.Equal("Administrator", GlobalVariables.loggedInUser)
         Assert.Equal(2, refusals.Count)
