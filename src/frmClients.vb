@@ -53,8 +53,8 @@ Public Class frmClients
             txtClientContact.DataBindings.Add("Text", .ClientsBindingSource, "Contact")
             txtClientEmail.DataBindings.Add("Text", .ClientsBindingSource, "Email")
             txtClientStatus.DataBindings.Add("Text", .ClientsBindingSource, "Status")
-            ' Mono's DateTimePicker takes Text only in its own display format, so the date is bound by
-            ' Value; a row without a date shows today, as .NET's picker does for empty text.
+            ' Mono's DateTimePicker takes Text only in its own display format, so the date is bound
+            ' by Value; a row without a date shows today, as .NET's picker does for empty text.
             dateJoin.DataBindings.Add("Value", .ClientsBindingSource, "DateCreated", True, DataSourceUpdateMode.OnValidation, Now)
 
         End With

@@ -75,8 +75,8 @@ Public Class frmFields
                 ' A new label's Terms_ID is the Terms row count plus one, so 12 terms give 13. It
                 ' is set before EndEdit so it is saved with the row.
                 Terms_IDTextBox.Text = TermsBindingSource.Count + 1
-                ' Mono's EndEdit does not read the bound boxes as .NET's does, so the number is written
-                ' to the row here.
+                ' Mono's EndEdit does not read the bound boxes as .NET's does, so the number is
+                ' written to the row here.
                 Terms_IDTextBox.DataBindings("Text").WriteValue()
             End If
 
