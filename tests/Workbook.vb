@@ -3,35 +3,50 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts the program as Excel does. VSTO loads each customisation in an AppDomain of its own, so
-''' each test runs its body in a new domain: the program's shared state starts fresh, and the
-''' workbook document is copied into a new folder where the database is created beside it. The
-''' registry (Mono keeps it in files under HOME, which tests/run points at a temporary folder) is
-''' emptied for each new folder, so each test starts a new trial.
+''' Starts the program as Excel does, one program to a process: each test runs its body in a new
+''' process (this assembly is also a small program for that), so the program's shared state
+''' starts fresh, and the workbook document is copied into a new folder where the database is
+''' created beside it. The registry (Mono keeps it in files under HOME, which tests/run points at
+''' a temporary folder) is emptied for each new folder, so each test starts a new trial.
 ''' </summary>
 Public NotInheritable Class Workbook
-    Inherits MarshalByRefObject
 
     Friend Shared Folder As String
 
-    ''' <summary>Runs body, a Shared Sub of a test class, in a new program domain.</summary>
+    ''' <summary>Runs body, a Shared Sub of a test class, in a new program process.</summary>
     Public Shared Sub Run(ByVal body As Action, Optional ByVal inFolder As String = Nothing)
-        Dim appDir As String = Path.GetDirectoryName(GetType(Workbook).Assembly.Location)
         If inFolder Is Nothing Then
             inFolder = NewFolder()
             If Environment.GetEnvironmentVariable("HOME").StartsWith(Path.GetTempPath()) Then
                 Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software", False)
             End If
         End If
-        Dim setup As New AppDomainSetup With {.ApplicationBase = appDir}
-        Dim domain As AppDomain = AppDomain.CreateDomain("Workbook " & body.Method.Name, Nothing, setup)
-        ' The domain is not unloaded: Mono's WinForms crashes while finalizing an unloading domain.
-        Dim runner As Workbook = CType(domain.CreateInstanceAndUnwrap(GetType(Workbook).Assembly.FullName, GetType(Workbook).FullName), Workbook)
-        Dim failure As String = runner.Execute(body.Method.DeclaringType.AssemblyQualifiedName, body.Method.Name, inFolder)
-        If failure IsNot Nothing Then
-            Throw New Xunit.Sdk.XunitException(failure)
-        End If
+        Dim failureFile As String = Path.Combine(inFolder, "failure.txt")
+        File.Delete(failureFile)
+        Dim arguments As String = String.Join(" ", {GetType(Workbook).Assembly.Location, body.Method.DeclaringType.AssemblyQualifiedName, body.Method.Name, inFolder}.Select(Function(a) """" & a & """"))
+        Using program As Process = Process.Start(New ProcessStartInfo("mono", arguments) With {.UseShellExecute = False})
+            If Not program.WaitForExit(150000) Then
+                program.Kill()
+                Throw New Xunit.Sdk.XunitException("The program did not end.")
+            End If
+            If File.Exists(failureFile) Then
+                Throw New Xunit.Sdk.XunitException(File.ReadAllText(failureFile))
+            ElseIf program.ExitCode <> 0 Then
+                Throw New Xunit.Sdk.XunitException("The program ended with " & program.ExitCode & ".")
+            End If
+        End Using
     End Sub
+
+    ''' <summary>The program process: runs a test body and writes its failure beside the document.</summary>
+    Public Shared Function Main(ByVal args() As String) As Integer
+        Dim failure As String = Execute(args(0), args(1), args(2))
+        If failure IsNot Nothing Then
+            File.WriteAllText(Path.Combine(args(2), "failure.txt"), failure)
+        End If
+        ' Threads the program leaves behind would keep the process alive.
+        Environment.Exit(0)
+        Return 0
+    End Function
 
     ''' <summary>A new folder holding a copy of the workbook document.</summary>
     Public Shared Function NewFolder() As String
@@ -42,8 +57,8 @@ Public NotInheritable Class Workbook
         Return dir
     End Function
 
-    ''' <summary>Runs in the program's domain; returns the failure text, or Nothing.</summary>
-    Public Function Execute(ByVal typeName As String, ByVal methodName As String, ByVal inFolder As String) As String
+    ''' <summary>Runs in the program's process; returns the failure text, or Nothing.</summary>
+    Private Shared Function Execute(ByVal typeName As String, ByVal methodName As String, ByVal inFolder As String) As String
         Folder = inFolder
         Try
             Dialogs.Begin()
