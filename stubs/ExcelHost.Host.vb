@@ -54,35 +54,23 @@ Namespace ExcelHost
             Dim factory As New Global.Microsoft.Office.Tools.Excel.Factory(services)
             For Each type As Type In StartupTypes(customization)
                 Try
-                    services.HostItems.Add(Activator.CreateInstance(type, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
-                                                                    Nothing, New Object() {factory, services}, Nothing))
+                    services.HostItems.Add(DirectCast(Activator.CreateInstance(type, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
+                                                                    Nothing, New Object() {factory, services}, Nothing), Global.Microsoft.Office.Tools.Excel.IHostItem))
                 Catch ex As TargetInvocationException When ex.InnerException IsNot Nothing
                     System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
                 End Try
             Next
-            For Each item As Object In services.HostItems
-                If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).HostInitialize()
-                Else
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorksheetBase).HostInitialize()
-                End If
+            For Each item In services.HostItems
+                item.HostInitialize()
             Next
-            For Each item As Object In services.HostItems
-                If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).HostInitializeDataBindings()
-                Else
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorksheetBase).HostInitializeDataBindings()
-                End If
+            For Each item In services.HostItems
+                item.HostInitializeDataBindings()
             Next
-            For Each item As Object In services.HostItems
-                If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).HostFinishInitialization()
-                Else
-                    DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorksheetBase).HostFinishInitialization()
-                End If
+            For Each item In services.HostItems
+                item.HostFinishInitialization()
                 If _hasQuit Then Return services.App
             Next
-            For Each item As Object In services.HostItems
+            For Each item In services.HostItems
                 If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
                     DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).RaiseOpen()
                 End If
@@ -120,12 +108,7 @@ Namespace ExcelHost
             If services IsNot Nothing Then
                 For i As Integer = services.HostItems.Count - 1 To 0 Step -1
                     Try
-                        Dim item As Object = services.HostItems(i)
-                        If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
-                            DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).HostShutdown()
-                        Else
-                            DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorksheetBase).HostShutdown()
-                        End If
+                        services.HostItems(i).HostShutdown()
                     Catch ex As Exception
                         Console.Error.WriteLine("Excel stand-in: shutdown: " & ex.ToString())
                     End Try
@@ -213,7 +196,7 @@ Namespace ExcelHost
         Friend DocumentBook As Book
         Friend DocumentFolder As String
         Friend Window As ExcelWindow
-        Friend ReadOnly HostItems As New List(Of Object)
+        Friend ReadOnly HostItems As New List(Of Global.Microsoft.Office.Tools.Excel.IHostItem)
         Friend ReadOnly DataHost As New CachedData()
 
         Public Function GetService(ByVal serviceType As Type) As Object Implements IServiceProvider.GetService

@@ -12,8 +12,17 @@ Namespace Microsoft.Office.Tools.Excel
         DataBody = 1
     End Enum
 
+    ''' <summary>What the host calls on every host item, workbook or sheet, at start and at quit.</summary>
+    Friend Interface IHostItem
+        Sub HostInitialize()
+        Sub HostInitializeDataBindings()
+        Sub HostFinishInitialization()
+        Sub HostShutdown()
+    End Interface
+
     ''' <summary>The base of ThisWorkbook: the document workbook as a host item.</summary>
     Public Class WorkbookBase
+        Implements IHostItem
 
         Friend ReadOnly Services As Global.ExcelHost.HostServices
 
@@ -81,19 +90,19 @@ Namespace Microsoft.Office.Tools.Excel
             RaiseEvent Shutdown(Me, EventArgs.Empty)
         End Sub
 
-        Friend Sub HostInitialize()
+        Friend Sub HostInitialize() Implements IHostItem.HostInitialize
             Initialize()
         End Sub
 
-        Friend Sub HostInitializeDataBindings()
+        Friend Sub HostInitializeDataBindings() Implements IHostItem.HostInitializeDataBindings
             InitializeDataBindings()
         End Sub
 
-        Friend Sub HostFinishInitialization()
+        Friend Sub HostFinishInitialization() Implements IHostItem.HostFinishInitialization
             FinishInitialization()
         End Sub
 
-        Friend Sub HostShutdown()
+        Friend Sub HostShutdown() Implements IHostItem.HostShutdown
             OnShutdown()
         End Sub
 
@@ -105,6 +114,7 @@ Namespace Microsoft.Office.Tools.Excel
 
     ''' <summary>The base of the sheet classes: one worksheet of the document as a host item.</summary>
     Public Class WorksheetBase
+        Implements IHostItem
 
         Friend ReadOnly Services As Global.ExcelHost.HostServices
         Friend ReadOnly Sheet As XlApp.Worksheet
@@ -227,19 +237,19 @@ Namespace Microsoft.Office.Tools.Excel
             RaiseEvent Shutdown(Me, EventArgs.Empty)
         End Sub
 
-        Friend Sub HostInitialize()
+        Friend Sub HostInitialize() Implements IHostItem.HostInitialize
             Initialize()
         End Sub
 
-        Friend Sub HostInitializeDataBindings()
+        Friend Sub HostInitializeDataBindings() Implements IHostItem.HostInitializeDataBindings
             InitializeDataBindings()
         End Sub
 
-        Friend Sub HostFinishInitialization()
+        Friend Sub HostFinishInitialization() Implements IHostItem.HostFinishInitialization
             FinishInitialization()
         End Sub
 
-        Friend Sub HostShutdown()
+        Friend Sub HostShutdown() Implements IHostItem.HostShutdown
             OnShutdown()
         End Sub
 
