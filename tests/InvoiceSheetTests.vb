@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters
 
 ''' <summary>
@@ -10,11 +9,6 @@ Public Class InvoiceSheetTests
     Private Shared Function Cell(ByVal name As String) As Microsoft.Office.Interop.Excel.Range
         Return Globals.ThisWorkbook.Application.Range(name)
     End Function
-
-    ''' <summary>Raises a control's event through its protected raiser, as the user's action does.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal raiser As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(target, {If(e, EventArgs.Empty)})
-    End Sub
 
     ''' <summary>Answers the next Yes/No question, keeping its text in asked.</summary>
     Private Shared Sub Reply(ByVal yes As Boolean, Optional ByVal asked As List(Of String) = Nothing)
@@ -48,12 +42,12 @@ Public Class InvoiceSheetTests
     ''' <summary>Types a rate into a field box and leaves it.</summary>
     Private Shared Sub Rate(ByVal box As TextBox, ByVal value As String)
         box.Text = value
-        Raise(box, "OnLeave")
+        Workbook.Raise(box, "OnLeave")
     End Sub
 
     Private Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String)
         combo.SelectedIndex = combo.FindStringExact(text)
-        Raise(combo, "OnSelectionChangeCommitted")
+        Workbook.Raise(combo, "OnSelectionChangeCommitted")
     End Sub
 
     <Fact>
@@ -78,9 +72,9 @@ Public Class InvoiceSheetTests
         Assert.Equal({"Acme Ltd", "1 Main Street", "555-0100", "TIN-9"}, {Cell("COMPANY_NAME3").Text, Cell("COMPANY_ADDRESS3").Text, Cell("COMPANY_PHONE3").Text, Cell("TIN_NO3").Text})
         Choose(pane.cmbClients, "Beta Stores")
         Assert.Equal({"Beta Stores", "2 High Street", "Pune", "Bob Beta"}, {Cell("CLIENT_NAME3").Text, Cell("CLIENT_ADDRESS3").Text, Cell("CLIENT_CITY3").Text, Cell("CUSTOMER_ID_TEXT3").Text})
-        Raise(pane.chkClientID, "OnClick")
+        Workbook.Raise(pane.chkClientID, "OnClick")
         Assert.Equal("CL-0002", Cell("CUSTOMER_ID_TEXT3").Text)
-        Raise(pane.chkClientID, "OnClick")
+        Workbook.Raise(pane.chkClientID, "OnClick")
         Assert.Equal("Bob Beta", Cell("CUSTOMER_ID_TEXT3").Text)
         pane.dateInvoice.Value = New Date(2026, 3, 1)
         Assert.Equal(New Date(2026, 3, 1), CDate(Cell("INVOICE_DATE_TEXT3").Value).Date)
@@ -121,10 +115,10 @@ Public Class InvoiceSheetTests
         ' The grid and the list: a double-click on the product.
         pane.txtQty.Value = 2
         pane.gridProducts.CurrentCell = pane.gridProducts.Rows(1).Cells(1)
-        Raise(pane.gridProducts, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
+        Workbook.Raise(pane.gridProducts, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
         pane.txtQty.Value = 1
         pane.lstProducts.SelectedIndex = 0
-        Raise(pane.lstProducts, "OnDoubleClick")
+        Workbook.Raise(pane.lstProducts, "OnDoubleClick")
         Assert.Equal({"Pen", "3", "12.5", "37.5"}, Line(15))
         Assert.Equal({"Ink", "2", "4", "8"}, Line(16))
         Assert.Equal({"Pen", "1", "12.5", "12.5"}, Line(17))
@@ -181,7 +175,7 @@ Public Class InvoiceSheetTests
         AddLine(1, 2)
         ' Field one is VAT, "%" and "+" from the start; field three starts as a deduction.
         Rate(pane.txtField1, "5")
-        Raise(pane.chkField3, "OnClick")
+        Workbook.Raise(pane.chkField3, "OnClick")
         Choose(pane.cmbFieldFix3, "Fixed")
         Rate(pane.txtField3, "10")
         Assert.Equal(45.5, Cell("SUB_TOTAL_TEXT3").Value)
@@ -195,14 +189,14 @@ Public Class InvoiceSheetTests
         Assert.Equal({"वैट / VAT [5 %]", "छूट / Discount [10 Fixed]"}, {Cell("B30").Text, Cell("B32").Text})
 
         ' A deduction's name turns the sign to "-".
-        Raise(pane.chkField2, "OnClick")
+        Workbook.Raise(pane.chkField2, "OnClick")
         Choose(pane.cmbFieldName2, "Rebate")
         Rate(pane.txtField2, "2")
         Assert.Equal({"-", "0.91"}, {Cell("C31").Text, Format(Cell("D31").Value, "0.00")})
         ' Field one off with an empty rate: field four is still worked out.
         pane.txtField1.Text = ""
-        Raise(pane.chkField1, "OnClick")
-        Raise(pane.chkField4, "OnClick")
+        Workbook.Raise(pane.chkField1, "OnClick")
+        Workbook.Raise(pane.chkField4, "OnClick")
         Rate(pane.txtField4, "4")
         Assert.Equal({"", "1.82"}, {Cell("D30").Text, Format(Cell("D33").Value, "0.00")})
         Assert.Equal("=$D$29-$D$31-($D$32)+($D$33)+SHIPPING_TEXT3", Cell("GRAND_TOTAL_TEXT3").Formula)
@@ -242,23 +236,23 @@ Public Class InvoiceSheetTests
 
         ' Off: the rows go, the rows under them move up, the blank row stays at row 12.
         For Each box In {pane.chkPO, pane.chkRefNo, pane.chkInvoiceDueDate, pane.chkSalesRep}
-            Raise(box, "OnClick")
+            Workbook.Raise(box, "OnClick")
         Next
         Assert.Equal({"=#REF!", "=#REF!", "=#REF!", "=#REF!", "=Sheet33!$E$12:$F$12"}, {RefersTo("PO_NO_LABEL3"), RefersTo("REF_NO_TEXT3"), RefersTo("DUE_DATE_FIELD3"), RefersTo("SALES_REP_LABEL3"), RefersTo("BLANK_FIELD3")})
         Assert.True(Enumerable.Range(8, 5).All(Function(r) Cell("E" & r).Text = "" AndAlso Cell("F" & r).Text = ""))
         ' On again: each row comes back under the customer id with its label and text.
         For Each box In {pane.chkSalesRep, pane.chkPO, pane.chkInvoiceDueDate, pane.chkRefNo}
-            Raise(box, "OnClick")
+            Workbook.Raise(box, "OnClick")
         Next
         Assert.Equal({"PO-7", "R-9", "March 31, 2026", "Sam", "5"}, texts())
         Assert.Equal({"संदर्भ क्रमांक / Ref. No.", "देय तिथि / Due Date", "क्रय आदेश क्रमांक / P.O. No.", "विक्रय प्रतिनिधि / Sales Rep.", ""}, Enumerable.Range(8, 5).Select(Function(r) CStr(Cell("E" & r).Text)).ToArray())
         Assert.Equal({"=Sheet33!$E$10", "=Sheet33!$E$12:$F$12"}, {RefersTo("PO_NO_LABEL3"), RefersTo("BLANK_FIELD3")})
 
         ' Shipping off: the row hides and no longer counts; on: it shows and counts again.
-        Raise(pane.chkShipCost, "OnClick")
+        Workbook.Raise(pane.chkShipCost, "OnClick")
         Assert.True(CBool(Cell("SHIPPING_TEXT3").EntireRow.Hidden))
         Assert.Equal({"=($D$29+$D$30)", "37.5"}, {Cell("GRAND_TOTAL_TEXT3").Formula, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
-        Raise(pane.chkShipCost, "OnClick")
+        Workbook.Raise(pane.chkShipCost, "OnClick")
         Assert.False(CBool(Cell("SHIPPING_TEXT3").EntireRow.Hidden))
         Assert.Equal({"=($D$29+$D$30)+SHIPPING_TEXT3", "42.5"}, {Cell("GRAND_TOTAL_TEXT3").Formula, CStr(Cell("GRAND_TOTAL_TEXT3").Value)})
 
@@ -285,12 +279,12 @@ Public Class InvoiceSheetTests
         AddLine(0, 3)
         AddLine(1, 2)
         Rate(pane.txtField1, "5")
-        Raise(pane.chkField3, "OnClick")
+        Workbook.Raise(pane.chkField3, "OnClick")
         Choose(pane.cmbFieldFix3, "Fixed")
         Rate(pane.txtField3, "10")
         pane.cmbPO.Text = "PO-7"
         pane.tlbUpdateInvoiceDetail.PerformClick()
-        Raise(pane.chkRefNo, "OnClick")
+        Workbook.Raise(pane.chkRefNo, "OnClick")
 
         ' Each template shows the items, the PO row, no ref row and the fields of the one before.
         Dim carried = Sub(sheet As String, suffix As String, total As String)

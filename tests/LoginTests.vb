@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>Login, users and passwords (wrong password and exit at login: StartTests).</summary>
 Public Class LoginTests
@@ -56,7 +55,7 @@ Public Class LoginTests
     ''' <summary>A user picks an access level from the list.</summary>
     Private Shared Sub PickLevel(ByVal f As frmNewUser, ByVal level As String)
         f.txtAccessLevel.SelectedIndex = f.txtAccessLevel.Items.IndexOf(level)
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.txtAccessLevel, {EventArgs.Empty})
+        Workbook.Raise(f.txtAccessLevel, "OnSelectionChangeCommitted")
     End Sub
 
     Private Shared Sub CreateUser(ByVal f As frmNewUser, ByVal name As String, ByVal level As String)
@@ -96,7 +95,7 @@ Public Class LoginTests
                                              deletable.Add(f.tlbItemDel.Enabled)
                                          Next
                                          f.gridUsers.CurrentCell = f.gridUsers.Rows(1).Cells(1)
-                                         Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+                                         Dialogs.Press("yesno_yes_btn")
                                          f.tlbItemDel.PerformClick()
                                          ' This page has no close button: the window's own closes it.
                                          f.Close()

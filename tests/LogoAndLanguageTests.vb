@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>The company logo picked for the sheet, and the pane's language kept for the next start.</summary>
 Public Class LogoAndLanguageTests
@@ -33,7 +32,7 @@ Public Class LogoAndLanguageTests
         Assert.Equal(png, Workbook.Query("SELECT LogoPath FROM Company WHERE Name = 'Demo Company 1'").Rows(0)(0))
         ' A click on the sheet's logo picks another.
         png = PickPicture("other.png", 9)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Globals.sheetTemplate3.logoBox3, {EventArgs.Empty})
+        Workbook.Raise(Globals.sheetTemplate3.logoBox3, "OnClick")
         Assert.Equal(9, Globals.sheetTemplate3.logoBox3.Image.Width)
         Assert.Equal(png, Workbook.Query("SELECT LogoPath FROM Company WHERE Name = 'Demo Company 1'").Rows(0)(0))
     End Sub
@@ -41,9 +40,6 @@ Public Class LogoAndLanguageTests
     <Fact>
     Public Sub PaneLanguageIsStoredAndUsedAtTheNextStart()
         Dim folder As String = Workbook.NewFolder()
-        If Environment.GetEnvironmentVariable("HOME").StartsWith(Path.GetTempPath()) Then
-            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software", False)
-        End If
         Workbook.Run(AddressOf ChooseHindi, folder)
         Workbook.Run(AddressOf StartAgain, folder)
     End Sub
@@ -52,7 +48,7 @@ Public Class LogoAndLanguageTests
         Workbook.Start()
         Dim languages = StartTests.Pane().cmbLanguages
         languages.PerformClick()
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+        Dialogs.Press("yesno_yes_btn")
         languages.SelectedIndex = 1
         CheckStored()
     End Sub

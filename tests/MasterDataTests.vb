@@ -44,25 +44,16 @@ Public Class MasterDataTests
     End Function
 
     ''' <summary>
-    ''' Opens a form through the menu item and drives it with action; a failure inside the dialog
-    ''' closes it and is thrown here.
+    ''' Opens a form through the menu item and drives it with action (a failure inside the dialog
+    ''' closes it and fails the test, as every answer does).
     ''' </summary>
     Private Shared Sub Drive(Of T As Form)(ByVal menu As ToolStripItem, ByVal action As Action(Of T))
         Drive(AddressOf menu.PerformClick, action)
     End Sub
 
     Private Shared Sub Drive(Of T As Form)(ByVal open As Action, ByVal action As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dialogs.Answer(Of T)(Sub(f)
-            Try
-                action(f)
-            Catch ex As Exception
-                failure = ex
-                f.Close()
-            End Try
-        End Sub)
+        Dialogs.Answer(Of T)(action)
         open()
-        If failure IsNot Nothing Then Throw New Exception("In " & GetType(T).Name, failure)
     End Sub
 
     ''' <summary>
@@ -408,7 +399,7 @@ Public Class MasterDataTests
         Assert.Equal({"PO-7", "REF-PO-7", "25", "2026-03-01"}, {sheet.Range("PO_NO_TEXT3").Text, sheet.Range("REF_NO_TEXT3").Text, sheet.Range("SHIPPING_TEXT3").Value.ToString(), CDate(sheet.Range("INVOICE_DATE_TEXT3").Value).ToString("yyyy-MM-dd")})
         Assert.Equal(0L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 2").Rows(0)(0))
         Drive(Of frmWizard)(pane.ToolStripMenuItem8, Sub(f) Wizard(f, "PO-8", #3/2/2026#, True))
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_no_btn"), Button).PerformClick())
+        Dialogs.Press("yesno_no_btn")
         pane.ToolStripMenuItem6.PerformClick()
         Assert.Equal({"PO-8", "REF-PO-8", "2026-03-02"}, {sheet.Range("PO_NO_TEXT3").Text, sheet.Range("REF_NO_TEXT3").Text, CDate(sheet.Range("INVOICE_DATE_TEXT3").Value).ToString("yyyy-MM-dd")})
         Assert.Equal(1L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 2").Rows(0)(0))

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -13,14 +12,11 @@ Public Class RegistrationTests
     End Function
 
     ''' <summary>
-    ''' Two starts of one copy: first in a new folder with an empty registry (as Workbook.Run
-    ''' does), then again in the same folder with what the first left.
+    ''' Two starts of one copy: first in a new folder with an empty registry (Workbook.NewFolder
+    ''' makes it), then again in the same folder with what the first left.
     ''' </summary>
     Friend Shared Sub RunTwice(ByVal first As Action, ByVal second As Action)
         Dim folder As String = Workbook.NewFolder()
-        If Environment.GetEnvironmentVariable("HOME").StartsWith(Path.GetTempPath()) Then
-            Registry.CurrentUser.DeleteSubKeyTree("Software", False)
-        End If
         Workbook.Run(first, folder)
         Workbook.Run(second, folder)
     End Sub
@@ -117,7 +113,7 @@ Public Class RegistrationTests
     End Sub
 
     Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Workbook.Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
     End Sub
 
     Private Shared Sub Deactivate()
@@ -125,7 +121,7 @@ Public Class RegistrationTests
         Assert.Equal({"Asha", "Rao", "asha.rao@example.com", "98765", "India"}, {"fname", "lname", "email", "contact", "country"}.Select(Function(n) userInfo.GetValue(n)))
         Assert.Null(ProductKey().GetValue("Actd"))
         Assert.False(GlobalVariables.IsRegistered)
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+        Dialogs.Press("yesno_yes_btn")
         Dim type As Object = ProductKey().GetValue("Type")
         ' The item is shown only in a registered copy; its handler is the same.
         StartTests.Pane().tlbDeactivate.PerformClick()

@@ -232,7 +232,7 @@ Public Class ReportTests
         Assert.Contains("--- PrintPreview: Event Log ---", Printed())
         Dialogs.Answer(Of eventReports)(Sub(f)
                                             f.cmbDurationSR.SelectedIndex = 2
-                                            Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+                                            Dialogs.Press("yesno_yes_btn")
                                             f.btnClearLog.PerformClick()
                                             f.btnClose.PerformClick()
                                         End Sub)

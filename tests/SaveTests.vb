@@ -94,12 +94,12 @@ Public Class SaveTests
         Pay("30")
         pane.tlbPrint.PerformClick()
         ' No: the stored invoice is only previewed again.
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "no_button"), Button).PerformClick())
+        Dialogs.Press("no_button")
         pane.tlbPrint.PerformClick()
         Assert.Equal(2, Printed().Split({"--- PrintPreview"}, StringSplitOptions.None).Length - 1)
         Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM InvoiceMain").Rows(0)(0))
         ' Yes: the sheet takes the next number and is saved under it.
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yes_button"), Button).PerformClick())
+        Dialogs.Press("yes_button")
         Pay("55.05")
         pane.tlbPrint.PerformClick()
         Assert.Equal("2", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)

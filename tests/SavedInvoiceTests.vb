@@ -29,18 +29,11 @@ Public Class SavedInvoiceTests
 
     ''' <summary>Opens the search dialog from the pane; search runs inside it.</summary>
     Private Shared Sub OpenSearch(ByVal search As Action(Of frmInvoice))
-        Dim failure As Exception = Nothing
         Dialogs.Answer(Of frmInvoice)(Sub(f)
-                                         Try
-                                             search(f)
-                                         Catch ex As Exception
-                                             failure = ex
-                                         Finally
-                                             If f.Visible Then f.Close()
-                                         End Try
+                                         search(f)
+                                         If f.Visible Then f.Close()
                                      End Sub)
         StartTests.Pane().cmdSearchAndPrintInvoice.PerformClick()
-        If failure IsNot Nothing Then Throw New Exception("In the search dialog", failure)
     End Sub
 
     Private Shared Function Found(ByVal f As frmInvoice) As String()
@@ -113,7 +106,7 @@ Public Class SavedInvoiceTests
         ' The filter list: payment status Cash over the dates, then excluded, then narrowing.
         Dim pick = Sub(list As Integer, name As String)
                        f.cmbFilter.SelectedIndex = list
-                       GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cmbFilter, {EventArgs.Empty})
+                       Workbook.Raise(f.cmbFilter, "OnSelectionChangeCommitted")
                        f.NameListBox.Text = name
                        f.btnFilterList.PerformClick()
                    End Sub
@@ -206,7 +199,7 @@ Public Class SavedInvoiceTests
         Workbook.Start()
         LoadFirstFound()
         ' Saving the loaded invoice again: its number is taken, and Cancel renumbers the sheet.
-        Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "cancel_button"), Button).PerformClick())
+        Dialogs.Press("cancel_button")
         StartTests.Pane().tlbFireInvoice.PerformClick()
         CheckRenumbered()
     End Sub
@@ -319,11 +312,10 @@ Public Class SavedInvoiceTests
 
     Private Shared Sub EditInvoice2(ByVal f As frmInvoice, ByVal seen As List(Of String))
         Modify(f, 1)
-        Dim yes = Sub() Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
         EditorSaves("txtPaidAmount", "500")
         f.tlbPayEdit.PerformClick()
         seen.Add(Totals("2") & " " & CStr(Workbook.Query("SELECT PaidAmount || '/' || BalanceDue FROM InvoicePayment WHERE InvoiceID = '2'").Rows(0)(0)))
-        yes()
+        Dialogs.Press("yesno_yes_btn")
         f.tlbPayDel.PerformClick()
         seen.Add(Totals("2"))
         EditorSaves("txtShipCharge", "80")
@@ -335,13 +327,13 @@ Public Class SavedInvoiceTests
         EditorSaves("txtFieldRate", "10")
         f.tlbFieldEdit.PerformClick()
         seen.Add(Totals("2"))
-        yes()
+        Dialogs.Press("yesno_yes_btn")
         f.tlbFieldDel.PerformClick()
         seen.Add(Totals("2"))
-        yes()
+        Dialogs.Press("yesno_yes_btn")
         f.tlbItemDel.PerformClick()
         seen.Add(Totals("2"))
-        yes()
+        Dialogs.Press("yesno_yes_btn")
         f.tlbShipDel.PerformClick()
         seen.Add(Totals("2"))
         ' Nothing left to delete: each grid says so.

@@ -35,7 +35,7 @@ Public Class StartTests
     Private Shared Sub WrongPassword()
         Dialogs.Answer(Of frmLogin)(Sub(f)
                                        Workbook.LogInAs(f, Workbook.Administrator, "wrong")
-                                       Dialogs.Answer(Of message)(Sub(m) CType(Workbook.Find(m, "yesno_yes_btn"), Button).PerformClick())
+                                       Dialogs.Press("yesno_yes_btn")
                                        f.btnClose.PerformClick()
                                    End Sub)
         Workbook.Start(login:=False)

@@ -17,9 +17,6 @@ Public NotInheritable Class Workbook
     Public Shared Sub Run(ByVal body As Action, Optional ByVal inFolder As String = Nothing)
         If inFolder Is Nothing Then
             inFolder = NewFolder()
-            If Environment.GetEnvironmentVariable("HOME").StartsWith(Path.GetTempPath()) Then
-                Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software", False)
-            End If
         End If
         Dim failureFile As String = Path.Combine(inFolder, "failure.txt")
         File.Delete(failureFile)
@@ -48,8 +45,14 @@ Public NotInheritable Class Workbook
         Return 0
     End Function
 
-    ''' <summary>A new folder holding a copy of the workbook document.</summary>
+    ''' <summary>
+    ''' A new folder holding a copy of the workbook document, with the registry emptied: the
+    ''' first start of a new copy.
+    ''' </summary>
     Public Shared Function NewFolder() As String
+        If Environment.GetEnvironmentVariable("HOME").StartsWith(Path.GetTempPath()) Then
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software", False)
+        End If
         Dim appDir As String = Path.GetDirectoryName(GetType(Workbook).Assembly.Location)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ExcelWorkbook6-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
@@ -125,6 +128,14 @@ Public NotInheritable Class Workbook
         Return f.Controls.Find(name, True).Single()
     End Function
 
+    ''' <summary>
+    ''' Raises a control's event through its protected On... method, as the control does when the
+    ''' user acts on it (for controls a click can't reach here, e.g. the sheet's).
+    ''' </summary>
+    Friend Shared Sub Raise(ByVal target As Object, ByVal raiser As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(target, {If(e, EventArgs.Empty)})
+    End Sub
+
     ''' <summary>The database beside the document, for checking what a job left.</summary>
     Friend Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Folder, "Excel_Invoice_Manager_DB1.mdb"))
@@ -183,6 +194,11 @@ Friend NotInheritable Class Dialogs
 
     Friend Shared Sub Answer(Of T As Form)(ByVal action As Action(Of T))
         answers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T))))
+    End Sub
+
+    ''' <summary>Answers the next message by pressing its button of that name.</summary>
+    Friend Shared Sub Press(ByVal button As String)
+        Answer(Of message)(Sub(m) CType(Workbook.Find(m, button), Button).PerformClick())
     End Sub
 
     ''' <summary>Drops the answers no dialog took.</summary>
