@@ -159,8 +159,8 @@ Partial Public NotInheritable Class ThisWorkbook
             Try
                 chngLanguage()
                 GlobalVariables.IsRegistered = GlobalClass.RegistrationValidation
-                ' frmBuy is modal, and startup continues to login once it closes, whatever
-                ' IsRegistered then holds.
+                ' frmBuy is modal. Closed without a trial or a registration, it sets oCloseApp
+                ' as Quit does.
                 If GlobalVariables.IsRegistered = False Then
                     Dim objfrm As New frmBuy
                     objfrm.ShowDialog()
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class ThisWorkbook
         ' The ribbon is hidden through an Excel 4 macro call.
         Application.ExecuteExcel4Macro("Show.ToolBar(""Ribbon"",False)")
         chkRegistration()
-        ' frmBuy's Quit sets oCloseApp, which frmLogin's Load would clear again.
+        ' frmBuy sets oCloseApp, which frmLogin's Load would clear again.
         If GlobalVariables.oCloseApp = True Then
             Globals.ThisWorkbook.Application.Quit()
             Exit Sub

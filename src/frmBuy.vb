@@ -171,8 +171,9 @@ Partial Public Class frmBuy
     End Sub
 
     Private Sub BuyForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyClass.FormClosing
+        ' Closed without a started trial or a registration, the program ends as with Quit.
         If GlobalVariables.EvaluateON = False Then
-
+            GlobalVariables.oCloseApp = True
         End If
     End Sub
 
@@ -184,8 +185,8 @@ Partial Public Class frmBuy
     End Sub
 
     ''' <summary>
-    ''' oCloseApp is reset on every load. Only tlbQuit sets it to True before closing, so any other
-    ''' way of closing leaves it False.
+    ''' oCloseApp is reset on every load. tlbQuit sets it to True before closing, and so does
+    ''' closing while EvaluateON is still False.
     ''' </summary>
     Private Sub BuyForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         GlobalVariables.oCloseApp = False

@@ -82,8 +82,28 @@ Public Class RegistrationTests
         CheckNotLoggedIn()
     End Sub
 
-    Private Shared Sub CheckNotLoggedIn()
+    <Fact>
+    Public Sub ClosingTheDialogWithoutATrialEndsTheProgram()
+        Workbook.Run(AddressOf ClosedWithoutATrial)
+        RunTwice(AddressOf TrialOfLastMonth, AddressOf ClosedWithoutATrial)
+    End Sub
+
+    ''' <summary>The dialog closed by its close box, on a new copy and on an expired trial.</summary>
+    Private Shared Sub ClosedWithoutATrial()
+        Dialogs.Answer(Of frmBuy)(Sub(f) f.Close())
+        Workbook.Start(startTrial:=False, login:=False)
+        Assert.True(ExcelHost.Host.HasQuit)
+        CheckNoUser()
+    End Sub
+
+    ''' <summary>Apart from the start: Mono initialises GlobalVariables, which needs the workbook,
+    ''' when it compiles a method that reads it.</summary>
+    Private Shared Sub CheckNoUser()
         Assert.Equal("Guest", GlobalVariables.loggedInUser)
+    End Sub
+
+    Private Shared Sub CheckNotLoggedIn()
+        CheckNoUser()
         ' Only the first start logged in.
         Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM logEnties WHERE EventDescription = 'User Logged In'").Rows(0)(0))
     End Sub
