@@ -136,6 +136,9 @@ Public Class ReportTests
                     "103|{2}|Demo Company 1|PO-103|Ravi|50|5|2|Alpha Ltd|53",
                     "|||||150|15|7|Alpha Ltd Total|158",
                     "|||||150|15|7|Grand Total|158")
+        ' The named totals leave out the subtotal rows; the totals' labels print with Discount unticked.
+        Assert.Equal({"150", "15", "7", "158"}, {"M4", "M5", "M6", "M7"}.Select(AddressOf Cell))
+        Assert.Contains("Tax / Discount", Printed())
     End Sub
 
     <Fact>
