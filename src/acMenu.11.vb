@@ -316,6 +316,10 @@ Partial Public Class acMenu
                 ' GlobalVariables are seeded here and read back after the dialog closes, so
                 ' whatever the dialog leaves in them replaces these values. If nothing changes
                 ' them, the invoice is saved as fully paid with a zero balance.
+                GlobalVariables.oPaymentMark = "Pending"
+                GlobalVariables.oShipmentMark = "No Shipment"
+                GlobalVariables.oPaymentDT = Nothing
+                GlobalVariables.oShipmentDT = Nothing
                 Dim oPayMode As String = GlobalVariables.oPaymentMark
                 Dim oShipMode As String = GlobalVariables.oShipmentMark
                 Dim oPaymentDD As Date = Today

@@ -183,4 +183,25 @@ Public Class SaveTests
         Assert.Equal({"Pending", "NA", 55.05, 0.0}, {main("PaymentStatus"), main("ShipmentStatus"), main("TotalPaidAmount"), main("TotalBalanceDue")})
         Assert.Equal(0L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
     End Sub
+
+    <Fact>
+    Public Sub EachSaveStoresOnlyItsOwnShipmentAndPayment()
+        Workbook.Run(AddressOf TwoSavesBody)
+    End Sub
+
+    Private Shared Sub TwoSavesBody()
+        Workbook.Start()
+        BuildInvoice()
+        Pay("30")
+        Dim pane = StartTests.Pane()
+        pane.tlbFireInvoice.PerformClick()
+        ' The second invoice: no shipping, a paid amount of 0 refused; Yes numbers it 2.
+        Workbook.Raise(pane.chkShipCost, "OnClick")
+        Dialogs.Press("yes_button")
+        Pay("0")
+        pane.tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = '2'").Rows(0)
+        Assert.Equal({"Pending", "No Shipment"}, {main("PaymentStatus"), main("ShipmentStatus")})
+        Assert.Equal(2L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
+    End Sub
 End Class
