@@ -61,7 +61,7 @@ Friend Class GlobalVariables
     Public Shared oCollate As Boolean = True
     Public Shared oExportOrPrint As String = ""
     Public Shared oSuffixInvoiceDate As Boolean = True
-    Public Shared oShipCharge As Integer = 0
+    Public Shared oShipCharge As Double = 0
     Public Shared oShowWizard As Boolean = True
     Public Shared oPaymentDT As DataTable
     Public Shared oShipmentDT As DataTable

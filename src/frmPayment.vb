@@ -212,9 +212,7 @@ Public Class frmPayment
 
             End If
 
-            ' CInt rounds to a whole number with banker's rounding, so 12.5 becomes 12 and 13.5
-            ' becomes 14.
-            GlobalVariables.oShipCharge = CInt(shipCharge)
+            GlobalVariables.oShipCharge = shipCharge
 
             GlobalVariables.oShipmentDT = GetShipmentTable()
 
@@ -242,7 +240,7 @@ Public Class frmPayment
 
         If i > 0 Then
             GlobalVariables.oShipmentMark = shipMark
-            GlobalVariables.oShipCharge = CInt(shipCharge)
+            GlobalVariables.oShipCharge = shipCharge
         Else
             ' "NA" marks that no shipment row was recorded.
             GlobalVariables.oShipmentMark = "NA"

@@ -20,12 +20,12 @@ Public Class SaveTests
         Next
     End Sub
 
-    ''' <summary>The lines, VAT 10 % and shipping 5, then the invoice built.</summary>
-    Friend Shared Sub BuildInvoice()
+    ''' <summary>The lines, VAT 10 % and shipping (5 unless told), then the invoice built.</summary>
+    Friend Shared Sub BuildInvoice(Optional ByVal shipping As String = "5")
         AddLines()
         Dim pane = StartTests.Pane()
         pane.txtField1.Text = "10"
-        pane.txtShipCost.Text = "5"
+        pane.txtShipCost.Text = shipping
         pane.tlbInvoice.PerformClick()
     End Sub
 
@@ -203,5 +203,19 @@ Public Class SaveTests
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = '2'").Rows(0)
         Assert.Equal({"Pending", "No Shipment"}, {main("PaymentStatus"), main("ShipmentStatus")})
         Assert.Equal(2L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AShippingCostWithDecimalsIsKept()
+        Workbook.Run(AddressOf DecimalShippingBody)
+    End Sub
+
+    Private Shared Sub DecimalShippingBody()
+        Workbook.Start()
+        BuildInvoice("6.5")
+        Pay("30")
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
+        Assert.Equal({6.5, 6.5, 56.55}, {CDbl(Globals.sheetTemplate3.Range("SHIPPING_TEXT3").Value), main("ShipmentAmount"), main("GrandTotal")})
     End Sub
 End Class
