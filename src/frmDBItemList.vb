@@ -35,12 +35,9 @@ Public Class frmDBItemList
             Dim itemID As Object = gridRecords.SelectedRows(0).Cells(0).Value
             itemName = gridRecords.SelectedRows(0).Cells(1).Value
             Dim invoiceIDNow As Integer = txtItemQty.Text
-            ' Converting to Integer rounds a fractional unit price, so 2.5 becomes 2 before
-            ' pricing.
-            Dim costPerItem As Integer = gridRecords.SelectedRows(0).Cells(2).Value
-            ' Line total is quantity times unit price, e.g. 3 × 12 = 36; an Integer overflow
-            ' throws and is caught.
-            Dim priceOfQuentity As Integer = invoiceIDNow * costPerItem
+            Dim costPerItem As Double = gridRecords.SelectedRows(0).Cells(2).Value
+            ' Line total is quantity times unit price, e.g. 3 × 12.5 = 37.5.
+            Dim priceOfQuentity As Double = invoiceIDNow * costPerItem
             currentInvoiceBodyRecordID = Me.TableAdapterManager.InvoiceBodyTableAdapter.Insert(itemID,
                                 FormatDateTime(txtInvoiceDate.Value, DateFormat.ShortDate),
                               txtInvoiceID.Text, itemName, invoiceIDNow.ToString, costPerItem.ToString, priceOfQuentity.ToString)

@@ -216,6 +216,16 @@ Public Class SavedInvoiceTests
         f.btnModify.PerformClick()
     End Sub
 
+    ''' <summary>Adds the product in row of the item list, with quantity, to the open invoice.</summary>
+    Private Shared Sub AddItem(ByVal f As frmInvoice, ByVal row As Integer, ByVal quantity As String)
+        Dialogs.Answer(Of frmDBItemList)(Sub(d)
+                                            d.gridRecords.Rows(row).Selected = True
+                                            d.txtItemQty.Text = quantity
+                                            d.btnAddRecord.PerformClick()
+                                        End Sub)
+        f.tlbItemAdd.PerformClick()
+    End Sub
+
     ''' <summary>The totals InvoiceMain holds for an invoice.</summary>
     Private Shared Function Totals(ByVal invoiceNo As String) As String
         Dim r As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = ?", invoiceNo).Rows(0)
@@ -247,12 +257,7 @@ Public Class SavedInvoiceTests
         f.txtPO.DataBindings("Text").WriteValue()
         f.btnUpdateInvoice.PerformClick()
         seen.Add(CStr(Workbook.Query("SELECT PONo FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0)))
-        Dialogs.Answer(Of frmDBItemList)(Sub(d)
-                                            d.gridRecords.Rows(0).Selected = True
-                                            d.txtItemQty.Text = "3"
-                                            d.btnAddRecord.PerformClick()
-                                        End Sub)
-        f.tlbItemAdd.PerformClick()
+        AddItem(f, 0, "3")
         seen.Add(Totals("1"))
         Dialogs.Answer(Of frmDBEditor)(Sub(d)
                                           d.txtFieldName.Text = "Discount"
@@ -280,6 +285,23 @@ Public Class SavedInvoiceTests
         seen.Add(Totals("1"))
         seen.Add(f.lblPayTotal.Text & " " & f.lblBalanceDue.Text & " " & f.gridItems.Rows.Count & " " & f.gridFields.Rows.Count & " " & f.gridShipment.Rows.Count & " " & f.gridPayment.Rows.Count)
         seen.Add(String.Join("|", Workbook.Query("SELECT EventDescription || ':' || Remarks FROM logEnties WHERE InvoiceID = '1'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub AnItemAddedToASavedInvoiceKeepsItsPrice()
+        Workbook.Run(AddressOf AddItemWithCents)
+    End Sub
+
+    Private Shared Sub AddItemWithCents()
+        Workbook.Start()
+        SaveInvoices()
+        Call New ProductsTableAdapter().Insert("Nib", "12.50", "15", True, "Pen nib", "Yes", 10, 2)
+        OpenSearch(Sub(f)
+                       Modify(f, 0)
+                       AddItem(f, 1, "2")
+                   End Sub)
+        Assert.Equal("Nib 2 12.5 25", CStr(Workbook.Query("SELECT Items || ' ' || Quantities || ' ' || UnitPrice || ' ' || Amount FROM InvoiceBody WHERE Items = 'Nib'").Rows(0)(0)))
+        Assert.Equal(225.0, Workbook.Query("SELECT SubTotal FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0))
     End Sub
 
     <Fact>
