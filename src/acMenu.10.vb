@@ -84,6 +84,8 @@ Partial Public Class acMenu
             '-----STEP 3 - Transfer Customer data from labels into the new template
             'MID INVOICE
             oXl.Range("INVOICE_NO_TEXT" & oDefinedNameSuffix).Value = Me.Excel_Billing_Software_DB1DataSet.InvoiceMain.Rows.Count + 1
+            oXl.Range("INVOICE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value
+            If chkShipCost.Checked Then oXl.Range("SHIPPING_TEXT" & oDefinedNameSuffix).Value = txtShipCost.Text
             transferProductsRange(oSheetTo, oSheetFrom)
 
             ' A defined name whose value contains "#REF" has lost its cells, which marks the field

@@ -218,4 +218,19 @@ Public Class SaveTests
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
         Assert.Equal({6.5, 6.5, 56.55}, {CDbl(Globals.sheetTemplate3.Range("SHIPPING_TEXT3").Value), main("ShipmentAmount"), main("GrandTotal")})
     End Sub
+
+    <Fact>
+    Public Sub SavingAfterATemplateChangeStoresTheDateAndShipping()
+        Workbook.Run(AddressOf TemplateChangeBody)
+    End Sub
+
+    Private Shared Sub TemplateChangeBody()
+        Workbook.Start()
+        BuildInvoice()
+        StartTests.Pane().tlbTemp1.PerformClick()
+        Pay("30")
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
+        Assert.Equal({Date.Today, 5.0, 55.05}, {CDate(main("InvoiceDate")), main("ShipmentAmount"), main("GrandTotal")})
+    End Sub
 End Class
