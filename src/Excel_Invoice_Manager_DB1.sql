@@ -260,7 +260,8 @@ INSERT INTO Fields (ID, Type, Terms_ID) VALUES (8, 'Rebate', '8');
 INSERT INTO Fields (ID, Type, Terms_ID) VALUES (9, 'Discount', '9');
 
 -- Terms 1 to 9 are the texts of the fields above; the rest are the invoice labels, found by
--- the defined name of the label less its sheet suffix.
+-- the defined name of the label less its sheet suffix, but for 11, which names no cell:
+-- AMOUNT_WORDS_LABEL holds the amount in words itself.
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (1, 'NA', 'NA', 'Tax', 'कर', 'कर', 'કર', 'ਟੈਕਸ', 'কর', 'పన్ను', 'வரி');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (2, 'NA', 'NA', 'VAT', 'वैट', 'व्हॅट', 'વેટ', 'ਵੈਟ', 'ভ্যাট', 'వ్యాట్', 'வாட்');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (3, 'NA', 'NA', 'Service Tax', 'सेवा कर', 'सेवा कर', 'સેવા કર', 'ਸੇਵਾ ਟੈਕਸ', 'সেবা কর', 'సేవా పన్ను', 'சேவை வரி');
@@ -271,7 +272,7 @@ INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Guja
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (8, 'NA', 'NA', 'Rebate', 'रियायत', 'सवलत', 'વળતર', 'ਰਿਆਇਤ', 'রেয়াত', 'రిబేట్', 'சலுகை');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (9, 'NA', 'NA', 'Discount', 'छूट', 'सूट', 'વટાવ', 'ਛੋਟ', 'ছাড়', 'డిస్కౌంట్', 'தள்ளுபடி');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (10, 'AMOUNT_LABEL', 'NA', 'Amount', 'राशि', 'रक्कम', 'રકમ', 'ਰਕਮ', 'পরিমাণ', 'మొత్తం', 'தொகை');
-INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (11, 'AMOUNT_WORDS_LABEL', 'NA', 'Amount in Words', 'शब्दों में राशि', 'अक्षरी रक्कम', 'શબ્દોમાં રકમ', 'ਸ਼ਬਦਾਂ ਵਿੱਚ ਰਕਮ', 'কথায় পরিমাণ', 'అక్షరాల్లో మొత్తం', 'எழுத்தில் தொகை');
+INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (11, 'NA', 'NA', 'Amount in Words', 'शब्दों में राशि', 'अक्षरी रक्कम', 'શબ્દોમાં રકમ', 'ਸ਼ਬਦਾਂ ਵਿੱਚ ਰਕਮ', 'কথায় পরিমাণ', 'అక్షరాల్లో మొత్తం', 'எழுத்தில் தொகை');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (12, 'BILL_TO_LABEL', 'NA', 'Bill To', 'बिल प्राप्तकर्ता', 'बिल घेणार', 'બિલ મેળવનાર', 'ਬਿੱਲ ਪ੍ਰਾਪਤਕਰਤਾ', 'বিল প্রাপক', 'బిల్లు గ్రహీత', 'பெறுநர்');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (13, 'CUSTOMER_ID_LABEL', 'NA', 'Customer ID', 'ग्राहक आईडी', 'ग्राहक क्रमांक', 'ગ્રાહક નંબર', 'ਗਾਹਕ ਆਈਡੀ', 'গ্রাহক আইডি', 'కస్టమర్ ఐడి', 'வாடிக்கையாளர் எண்');
 INSERT INTO Terms (ID, Defined_Names, CellAddress, English, Hindi, Marathi, Gujarati, Punjabi, Bengali, Telugu, Tamil) VALUES (14, 'DESCRIPTION_LABEL', 'NA', 'Description', 'विवरण', 'तपशील', 'વિગત', 'ਵੇਰਵਾ', 'বিবরণ', 'వివరణ', 'விவரம்');

@@ -328,4 +328,16 @@ Public Class InvoiceSheetTests
         Assert.Equal({"વિગત", "तपशील", "બિલ નંબર / बीजक क्रमांक", "વેટ / व्हॅट [0 %]"}, labels())
         Assert.Empty(Dialogs.Messages)
     End Sub
+
+    <Fact>
+    Public Sub ALanguageChangeKeepsTheAmountInWords()
+        Workbook.Run(AddressOf WordsKept)
+    End Sub
+
+    Private Shared Sub WordsKept()
+        Workbook.Start()
+        SaveTests.BuildInvoice()
+        StartTests.Pane().lstLanguagePri.SelectedIndex = 3
+        Assert.Equal("Fifty-Five and Five Paisa Only", Cell("AMOUNT_WORDS_LABEL3").Text)
+    End Sub
 End Class
