@@ -20,12 +20,12 @@ Public Class SaveTests
         Next
     End Sub
 
-    ''' <summary>The lines, VAT 10 % and shipping 5, then the invoice built.</summary>
-    Friend Shared Sub BuildInvoice()
+    ''' <summary>The lines, VAT 10 % and shipping (5 unless told), then the invoice built.</summary>
+    Friend Shared Sub BuildInvoice(Optional ByVal shipping As String = "5")
         AddLines()
         Dim pane = StartTests.Pane()
         pane.txtField1.Text = "10"
-        pane.txtShipCost.Text = "5"
+        pane.txtShipCost.Text = shipping
         pane.tlbInvoice.PerformClick()
     End Sub
 
@@ -182,5 +182,55 @@ Public Class SaveTests
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Pending", "NA", 55.05, 0.0}, {main("PaymentStatus"), main("ShipmentStatus"), main("TotalPaidAmount"), main("TotalBalanceDue")})
         Assert.Equal(0L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub EachSaveStoresOnlyItsOwnShipmentAndPayment()
+        Workbook.Run(AddressOf TwoSavesBody)
+    End Sub
+
+    Private Shared Sub TwoSavesBody()
+        Workbook.Start()
+        BuildInvoice()
+        Pay("30")
+        Dim pane = StartTests.Pane()
+        pane.tlbFireInvoice.PerformClick()
+        ' The second invoice: no shipping, a paid amount of 0 refused; Yes numbers it 2.
+        Workbook.Raise(pane.chkShipCost, "OnClick")
+        Dialogs.Press("yes_button")
+        Pay("0")
+        pane.tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = '2'").Rows(0)
+        Assert.Equal({"Pending", "No Shipment"}, {main("PaymentStatus"), main("ShipmentStatus")})
+        Assert.Equal(2L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AShippingCostWithDecimalsIsKept()
+        Workbook.Run(AddressOf DecimalShippingBody)
+    End Sub
+
+    Private Shared Sub DecimalShippingBody()
+        Workbook.Start()
+        BuildInvoice("6.5")
+        Pay("30")
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
+        Assert.Equal({6.5, 6.5, 56.55}, {CDbl(Globals.sheetTemplate3.Range("SHIPPING_TEXT3").Value), main("ShipmentAmount"), main("GrandTotal")})
+    End Sub
+
+    <Fact>
+    Public Sub SavingAfterATemplateChangeStoresTheDateAndShipping()
+        Workbook.Run(AddressOf TemplateChangeBody)
+    End Sub
+
+    Private Shared Sub TemplateChangeBody()
+        Workbook.Start()
+        BuildInvoice()
+        StartTests.Pane().tlbTemp1.PerformClick()
+        Pay("30")
+        StartTests.Pane().tlbFireInvoice.PerformClick()
+        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
+        Assert.Equal({Date.Today, 5.0, 55.05}, {CDate(main("InvoiceDate")), main("ShipmentAmount"), main("GrandTotal")})
     End Sub
 End Class
