@@ -206,31 +206,17 @@ Public Class SaveTests
     End Sub
 
     <Fact>
-    Public Sub AShippingCostWithDecimalsIsKept()
-        Workbook.Run(AddressOf DecimalShippingBody)
-    End Sub
-
-    Private Shared Sub DecimalShippingBody()
-        Workbook.Start()
-        BuildInvoice("6.5")
-        Pay("30")
-        StartTests.Pane().tlbFireInvoice.PerformClick()
-        Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
-        Assert.Equal({6.5, 6.5, 56.55}, {CDbl(Globals.sheetTemplate3.Range("SHIPPING_TEXT3").Value), main("ShipmentAmount"), main("GrandTotal")})
-    End Sub
-
-    <Fact>
-    Public Sub SavingAfterATemplateChangeStoresTheDateAndShipping()
+    Public Sub SavingAfterATemplateChangeStoresTheDateAndTheShippingWithDecimals()
         Workbook.Run(AddressOf TemplateChangeBody)
     End Sub
 
     Private Shared Sub TemplateChangeBody()
         Workbook.Start()
-        BuildInvoice()
+        BuildInvoice("6.5")
         StartTests.Pane().tlbTemp1.PerformClick()
         Pay("30")
         StartTests.Pane().tlbFireInvoice.PerformClick()
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows(0)
-        Assert.Equal({Date.Today, 5.0, 55.05}, {CDate(main("InvoiceDate")), main("ShipmentAmount"), main("GrandTotal")})
+        Assert.Equal({Date.Today, 6.5, 56.55, 6.5}, {CDate(main("InvoiceDate")), main("ShipmentAmount"), main("GrandTotal"), CDbl(Globals.sheetTemplate1.Range("SHIPPING_TEXT1").Value)})
     End Sub
 End Class

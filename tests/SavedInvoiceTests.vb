@@ -9,7 +9,7 @@ Public Class SavedInvoiceTests
     ''' <summary>
     ''' Three saved invoices: 1 from today (Alpha Traders, two items, a 5 % VAT field), 2 from
     ''' three days ago (one item, a 5 % VAT field, a shipment of 50, a payment of 400), 3 from
-    ''' forty days ago (client Cash); and a product to add.
+    ''' forty days ago (client Cash); and a product to add (Pen at 12.50).
     ''' </summary>
     Private Shared Sub SaveInvoices()
         Dim main As New InvoiceMainTableAdapter, body As New InvoiceBodyTableAdapter
@@ -24,7 +24,7 @@ Public Class SavedInvoiceTests
         Call New InvoicePaymentTableAdapter().Insert("2", Date.Today.AddDays(-3), 1100, "Cash", Date.Today, 400, 700, "", "Beta Stores")
         main.Insert("3", "Demo Company 1", Date.Today.AddDays(-40), Date.Today, "PO-33", Date.Today, "C-1", "Cash", "Cash", "1 Main St", "Pune", "555", "Ravi", 55.5, "", "", "India", "R-3", 0, 0, 55.5, "Pending", "NA", "", "English", "", 0, 0, 55.5)
         body.Insert("2", Date.Today.AddDays(-40), "3", "Ink", "2", "27.75", "55.5")
-        Call New ProductsTableAdapter().Insert("Pen", "50", "60", True, "Blue pen", "Yes", 100, 5)
+        Call New ProductsTableAdapter().Insert("Pen", "12.50", "15", True, "Blue pen", "Yes", 100, 5)
     End Sub
 
     ''' <summary>Opens the search dialog from the pane; search runs inside it.</summary>
@@ -216,16 +216,6 @@ Public Class SavedInvoiceTests
         f.btnModify.PerformClick()
     End Sub
 
-    ''' <summary>Adds the product in row of the item list, with quantity, to the open invoice.</summary>
-    Private Shared Sub AddItem(ByVal f As frmInvoice, ByVal row As Integer, ByVal quantity As String)
-        Dialogs.Answer(Of frmDBItemList)(Sub(d)
-                                            d.gridRecords.Rows(row).Selected = True
-                                            d.txtItemQty.Text = quantity
-                                            d.btnAddRecord.PerformClick()
-                                        End Sub)
-        f.tlbItemAdd.PerformClick()
-    End Sub
-
     ''' <summary>The totals InvoiceMain holds for an invoice.</summary>
     Private Shared Function Totals(ByVal invoiceNo As String) As String
         Dim r As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = ?", invoiceNo).Rows(0)
@@ -243,11 +233,11 @@ Public Class SavedInvoiceTests
         Dim seen As New List(Of String)
         OpenSearch(Sub(f) EditInvoice1(f, seen))
         Assert.Equal({"PO-99",
-                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=0 ShipmentAmount=0 GrandTotal=367.5 TotalPaidAmount=0 TotalBalanceDue=367.5",
-                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=0 GrandTotal=332.5 TotalPaidAmount=0 TotalBalanceDue=332.5",
-                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=40 GrandTotal=372.5 TotalPaidAmount=0 TotalBalanceDue=372.5",
-                      "SubTotal=350 TaxAmount=17.5 DiscountAmount=35 ShipmentAmount=40 GrandTotal=372.5 TotalPaidAmount=100 TotalBalanceDue=272.5",
-                      "372.5 272.5 3 2 1 1",
+                      "SubTotal=225 TaxAmount=11.25 DiscountAmount=0 ShipmentAmount=0 GrandTotal=236.25 TotalPaidAmount=0 TotalBalanceDue=236.25",
+                      "SubTotal=225 TaxAmount=11.25 DiscountAmount=22.5 ShipmentAmount=0 GrandTotal=213.75 TotalPaidAmount=0 TotalBalanceDue=213.75",
+                      "SubTotal=225 TaxAmount=11.25 DiscountAmount=22.5 ShipmentAmount=40 GrandTotal=253.75 TotalPaidAmount=0 TotalBalanceDue=253.75",
+                      "SubTotal=225 TaxAmount=11.25 DiscountAmount=22.5 ShipmentAmount=40 GrandTotal=253.75 TotalPaidAmount=100 TotalBalanceDue=153.75",
+                      "253.75 153.75 3 2 1 1",
                       "An Existing Invoice Saved:Success|A New Item (Pen) is added in Existing Invoice:Success|A Field (Discount) Detail is added in Existing Invoice:Success|A Shipment Mode (Courier) Detail is added in Existing Invoice:Success|Payment Mode (Cash) Detail is added in Existing Invoice:Success"}, seen)
     End Sub
 
@@ -257,7 +247,12 @@ Public Class SavedInvoiceTests
         f.txtPO.DataBindings("Text").WriteValue()
         f.btnUpdateInvoice.PerformClick()
         seen.Add(CStr(Workbook.Query("SELECT PONo FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0)))
-        AddItem(f, 0, "3")
+        Dialogs.Answer(Of frmDBItemList)(Sub(d)
+                                            d.gridRecords.Rows(0).Selected = True
+                                            d.txtItemQty.Text = "2"
+                                            d.btnAddRecord.PerformClick()
+                                        End Sub)
+        f.tlbItemAdd.PerformClick()
         seen.Add(Totals("1"))
         Dialogs.Answer(Of frmDBEditor)(Sub(d)
                                           d.txtFieldName.Text = "Discount"
@@ -285,23 +280,6 @@ Public Class SavedInvoiceTests
         seen.Add(Totals("1"))
         seen.Add(f.lblPayTotal.Text & " " & f.lblBalanceDue.Text & " " & f.gridItems.Rows.Count & " " & f.gridFields.Rows.Count & " " & f.gridShipment.Rows.Count & " " & f.gridPayment.Rows.Count)
         seen.Add(String.Join("|", Workbook.Query("SELECT EventDescription || ':' || Remarks FROM logEnties WHERE InvoiceID = '1'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
-    End Sub
-
-    <Fact>
-    Public Sub AnItemAddedToASavedInvoiceKeepsItsPrice()
-        Workbook.Run(AddressOf AddItemWithCents)
-    End Sub
-
-    Private Shared Sub AddItemWithCents()
-        Workbook.Start()
-        SaveInvoices()
-        Call New ProductsTableAdapter().Insert("Nib", "12.50", "15", True, "Pen nib", "Yes", 10, 2)
-        OpenSearch(Sub(f)
-                       Modify(f, 0)
-                       AddItem(f, 1, "2")
-                   End Sub)
-        Assert.Equal("Nib 2 12.5 25", CStr(Workbook.Query("SELECT Items || ' ' || Quantities || ' ' || UnitPrice || ' ' || Amount FROM InvoiceBody WHERE Items = 'Nib'").Rows(0)(0)))
-        Assert.Equal(225.0, Workbook.Query("SELECT SubTotal FROM InvoiceMain WHERE InvoiceNo = '1'").Rows(0)(0))
     End Sub
 
     <Fact>
