@@ -555,6 +555,13 @@ Friend Class GlobalClass
         End Try
         Return result
     End Function
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew stays on the current row, so after the navigator's New has
+    ''' added the row this goes to it, the last one.
+    ''' </summary>
+    Friend Shared Sub moveToNewRow(ByVal navigator As BindingNavigator)
+        AddHandler navigator.AddNewItem.Click, Sub() navigator.BindingSource.MoveLast()
+    End Sub
     Friend Shared Sub logEntry(ByVal eventDesc As String, ByVal dateTimeLogIn As DateTime, ByVal dateTimeLogOut As DateTime, ByVal invoiceID As String, ByVal remarks As String, ByVal userID As String)
         Try
             Globals.sheetTemplate3.LogEntiesTableAdapter.Insert(eventDesc, dateTimeLogIn, dateTimeLogOut, userID, invoiceID, remarks)

@@ -28,6 +28,7 @@ Public Class frmClients
             .Application.ScreenUpdating = False
 
             Me.bnClients.BindingSource = .ClientsBindingSource
+            GlobalClass.moveToNewRow(bnClients)
             Me.gridClients.DataSource = .ClientsBindingSource
             ' Bound to the same source, so picking an entry moves the current record.
             cmbRecordsBy.DataSource = .ClientsBindingSource

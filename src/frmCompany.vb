@@ -33,6 +33,7 @@ Public Class frmCompany
             ' The navigator, grid and search combo share the sheet's binding source, so moving,
             ' filtering and editing here also change the sheet's current record.
             Me.bnCompany.BindingSource = .CompanyBindingSource
+            GlobalClass.moveToNewRow(bnCompany)
             Me.gridCompany.DataSource = .CompanyBindingSource
             Me.cmbRecordsBy.DataSource = .CompanyBindingSource
             Me.cmbRecordsBy.DisplayMember = "Name"

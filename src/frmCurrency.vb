@@ -8,6 +8,7 @@ Public Class frmCurrency
 
     Private Sub frmCurrency_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.CurrencyTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Currency)
+        GlobalClass.moveToNewRow(bnCurrency)
     End Sub
     ''' <summary>
     ''' Returns True at once if the flag is granted. Otherwise it offers a login and returns True

@@ -8,6 +8,7 @@ Public Class frmDefault
         Me.CurrencyTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Currency)
         Me.ProfileTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Profile)
         Me.DefaultsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Defaults)
+        GlobalClass.moveToNewRow(bnProfile)
 
         With Me
             ' Seed the controls only when no Defaults row exists.

@@ -9,6 +9,7 @@ Public Class frmFields
         ' Terms is loaded first so its count is ready for numbering new labels.
         Me.TermsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Terms)
         Me.FieldsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Fields)
+        GlobalClass.moveToNewRow(bnFields)
 
     End Sub
     Public Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean

@@ -134,6 +134,7 @@ Public Class frmLabels
 
     Private Sub frmLabels_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TermsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Terms)
+        GlobalClass.moveToNewRow(bnLabel)
     End Sub
 
     Private Sub btnClose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

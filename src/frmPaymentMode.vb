@@ -6,6 +6,7 @@ Public Class frmPaymentMode
 
     Private Sub frmPM_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.PaymentModeTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.PaymentMode)
+        GlobalClass.moveToNewRow(bnPM)
     End Sub
 
 #Region "Authenticate User"

@@ -31,6 +31,7 @@ Public Class frmProducts
         oSheet.Application.EnableEvents = False
         oSheet.Application.ScreenUpdating = False
         Me.bnProducts.BindingSource() = oSheet.ProductsBindingSource
+        GlobalClass.moveToNewRow(bnProducts)
         gridProducts.DataSource = oSheet.ProductsBindingSource
         Me.cmbRecordsBy.DataSource = oSheet.ProductsBindingSource
         Me.cmbRecordsBy.DisplayMember = "Name"
@@ -62,8 +63,6 @@ Public Class frmProducts
 
         If oAddProduct And oProductName <> "" Then
             btnNewProduct.PerformClick()
-            ' Mono's BindingSource.AddNew stays on the current row; the new row is the last one.
-            Globals.sheetTemplate3.ProductsBindingSource.MoveLast()
             txtProductName.Text = oProductName
             txtProductName.Focus()
             txtProductName.SelectAll()

@@ -11,6 +11,7 @@ Public Class frmSalesReps
 
     Private Sub frmSR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SalesPersonalsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.SalesPersonals)
+        GlobalClass.moveToNewRow(bnSR)
 
     End Sub
 

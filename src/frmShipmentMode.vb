@@ -9,6 +9,7 @@ Public Class frmShipmentMode
 
     Private Sub frmPM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.ShipmentModeTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.ShipmentMode)
+        GlobalClass.moveToNewRow(bnSM)
     End Sub
 
     Function chkAuthorization(oAccessLevel As Boolean, msgToshow As String) As Boolean

@@ -17,15 +17,6 @@ Public Class MasterDataTests
         strips.SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).Single(Function(i) i.Name = name).PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Adds a row with the navigator's add button, then goes to it as a user does on Mono, whose
-    ''' BindingSource.AddNew stays on the current row.
-    ''' </summary>
-    Private Shared Sub AddNew(ByVal f As Control, ByVal name As String)
-        Click(f, name)
-        AllControls(f).OfType(Of BindingNavigator)().Single().MoveLastItem.PerformClick()
-    End Sub
-
     ''' <summary>Types text into a box and leaves it, which writes the text to the bound row.</summary>
     Private Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text
@@ -90,7 +81,7 @@ Public Class MasterDataTests
         Drive(Of T)(menu, Sub(f)
             Dim box As Control = Workbook.Find(f, nameBox)
             For Each name As String In before.Take(1).Concat({"Added"})
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(box, name)
                 Click(f, "btnSave")
                 steps.Add(Names(table, column))
@@ -168,7 +159,7 @@ Public Class MasterDataTests
             f.btnSave.PerformClick()
             seen.Add(Globals.sheetTemplate3.Range("COMPANY_ADDRESS3").Value & " " & f.txtLogoPath.Text)
             f.btnReset.PerformClick()
-            AddNew(f, "btnNew")
+            Click(f, "btnNew")
             Type(f.txtCompanyName, "Beta Ltd")
             f.btnSave.PerformClick()
             seen.Add(String.Join(",", Names("Company", "Name")))
@@ -216,7 +207,7 @@ Public Class MasterDataTests
             Click(f, "btnSave")
             seen.Add(Globals.sheetTemplate3.Range("CLIENT_CITY3").Value & " " & String.Join(",", Names("Clients", "City")))
             f.btnReset.PerformClick()
-            AddNew(f, "btnNew")
+            Click(f, "btnNew")
             Type(f.txtClientName, "Beta Mart")
             Click(f, "btnSave")
             seen.Add(String.Join(",", Names("Clients", "Name")))
@@ -298,7 +289,7 @@ Public Class MasterDataTests
     Private Shared Sub AddFields(ByVal pane As acMenu)
         Drive(Of frmFields)(pane.TaxFieldListToolStripMenuItem, Sub(f)
             For Each name As String In {"Freight", "Insurance"}
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(f.TypeTextBox, name)
                 f.txtHindi.Text = name & " (hi)"
                 f.txtMarathi.Text = name & " (mr)"
@@ -472,7 +463,7 @@ Public Class MasterDataTests
                     refusals.Add(m.lblAlertText.Text)
                     CType(Workbook.Find(m, answers.Dequeue()), Button).PerformClick()
                 End Sub)
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(f.NameTextBox, "Yen")
                 Click(f, "btnSave")
                 If attempt = 1 Then Assert.Equal(before, Names("Currency", "Name"))
