@@ -263,8 +263,9 @@ Partial Class frmSalesReps
         'dateJoin
         '
         resources.ApplyResources(Me.dateJoin, "dateJoin")
-        Me.dateJoin.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SalesPersonalsBindingSource, "JoiningDate", True))
-        Me.dateJoin.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalesPersonalsBindingSource, "JoiningDate", True))
+        ' Mono's DateTimePicker takes Text only in its own display format, so the date is bound
+        ' by Value; a row without a date shows today, as .NET's picker does for empty text.
+        Me.dateJoin.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SalesPersonalsBindingSource, "JoiningDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Now))
         Me.dateJoin.Name = "dateJoin"
         '
         'EmployeeIDTextBox

@@ -117,6 +117,25 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
+    Public Sub ASecondSalesRepIsAdded()
+        Workbook.Run(AddressOf SalesReps)
+    End Sub
+
+    Private Shared Sub SalesReps()
+        Workbook.Start()
+        Drive(Of frmSalesReps)(StartTests.Pane().ToolStripMenuItem4, Sub(f)
+            For Each name As String In {"Asha", "Ravi"}
+                Click(f, "btnAdd")
+                Type(f.NameTextBox, name)
+                Click(f, "btnSave")
+            Next
+            f.Close()
+        End Sub)
+        Assert.Equal({"Asha", "Ravi"}, Names("SalesPersonals", "Name"))
+        Assert.Equal(Enumerable.Repeat(New frmAlrtLbl().lblAlrtTxtSaleRepAddScs.Text, 2), Dialogs.Messages)
+    End Sub
+
+    <Fact>
     Public Sub CompaniesAreCreatedAndManagedAndThePaneAndSheetFollow()
         Workbook.Run(AddressOf Companies)
     End Sub
