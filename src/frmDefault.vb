@@ -9,6 +9,15 @@ Public Class frmDefault
         Me.ProfileTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Profile)
         Me.DefaultsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Defaults)
         GlobalClass.moveToNewRow(bnProfile)
+        ' A new profile starts from the values the Add button seeds, as its lists and check boxes
+        ' can't show DBNull.
+        With Me.Excel_Billing_Software_DB1DataSet.Defaults
+            .primaryLanguageIDColumn.DefaultValue = "1"
+            .secondaryLanguageIDColumn.DefaultValue = "0"
+            For Each column As DataColumn In {.salesRepColumn, .dueDaysColumn, .clientIDColumn, .poNoColumn, .refNoColumn, .shipCostColumn}
+                column.DefaultValue = False
+            Next
+        End With
 
         With Me
             ' Seed the controls only when no Defaults row exists.

@@ -381,6 +381,24 @@ Public Class MasterDataTests
         Assert.Equal({False, False, True}, {pane.chkPO.Checked, pane.chkSalesRep.Checked, pane.chkRefNo.Checked})
     End Sub
 
+    <Fact>
+    Public Sub ASecondProfileIsMadeAndChosen()
+        Workbook.Run(AddressOf NewProfile)
+    End Sub
+
+    Private Shared Sub NewProfile()
+        Workbook.Start()
+        Drive(Of frmDefault)(StartTests.Pane().cmdSetDefaultSettings, Sub(f)
+            Click(f, "tlbAdd")
+            Type(f.txtNotes, "Shop")
+            f.btnSave.PerformClick()
+            f.Close()
+        End Sub)
+        Dim saved As DataTable = Workbook.Query("SELECT * FROM Defaults ORDER BY ID")
+        Assert.Equal({True, "E.&.O.E.", False, "Shop"}, {saved.Rows(0)("poNo"), saved.Rows(0)("notes"), saved.Rows(1)("poNo"), saved.Rows(1)("notes")})
+        Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
+    End Sub
+
     ''' <summary>Goes through the wizard's three steps with these values.</summary>
     Private Shared Sub Wizard(ByVal f As frmWizard, ByVal po As String, ByVal day As Date, ByVal atStart As Boolean)
         f.btnNext.PerformClick()
