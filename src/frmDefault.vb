@@ -96,6 +96,8 @@ Public Class frmDefault
         End If
 
         ProfileTableAdapter.Update(GlobalVariables.defaultProfileID, 1, txtCurrentID.Text)
+        ' Refilled so that the next choice is matched against the value now stored.
+        ProfileTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Profile)
 
     End Sub
 

@@ -359,10 +359,14 @@ Public Class MasterDataTests
         SetDefaults(StartTests.Pane())
     End Sub
 
+    ''' <summary>A second profile, as one saved before.</summary>
+    Private Shared Sub SecondProfile()
+        Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
+    End Sub
+
     Private Shared Sub SetDefaults(ByVal pane As acMenu)
         Assert.True(pane.chkPO.Checked)
-        ' A second profile, as one saved before.
-        Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
+        SecondProfile()
         Drive(Of frmDefault)(pane.cmdSetDefaultSettings, Sub(f)
             f.cmbProfile.SelectedIndex = 1
             For Each box As CheckBox In {f.chkPO, f.chkSalesRep}
@@ -379,6 +383,24 @@ Public Class MasterDataTests
         Assert.Equal({False, False, True, "Thank you"}, {saved.Rows(1)("poNo"), saved.Rows(1)("salesRep"), saved.Rows(1)("refNo"), saved.Rows(1)("notes")})
         Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
         Assert.Equal({False, False, True}, {pane.chkPO.Checked, pane.chkSalesRep.Checked, pane.chkRefNo.Checked})
+    End Sub
+
+    <Fact>
+    Public Sub EachProfileChoiceIsStored()
+        Workbook.Run(AddressOf ProfileChoices)
+    End Sub
+
+    Private Shared Sub ProfileChoices()
+        Workbook.Start()
+        SecondProfile()
+        Drive(Of frmDefault)(StartTests.Pane().cmdSetDefaultSettings, Sub(f)
+            For Each index As Integer In {1, 0}
+                f.cmbProfile.SelectedIndex = index
+                f.btnSave.PerformClick()
+            Next
+            f.Close()
+        End Sub)
+        Assert.Equal(1L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
     End Sub
 
     <Fact>
