@@ -260,7 +260,8 @@ Public Class frmCompany
         openFD.Title = "Select Logo Image"
         openFD.Filter = "Image Files(*.BMP;*.JPG;*.GIF;*.PNG)|*.bmp;*.jpg;*.gif;*.png"
         openFD.Multiselect = False
-        openFD.ShowDialog()
+        ' Cancelling keeps the logo path already there.
+        If openFD.ShowDialog() <> DialogResult.OK Then Return
         Dim oImagePath As String = openFD.FileName
         If oImagePath <> "" Then
             txtLogoPath.Text = oImagePath

@@ -193,6 +193,24 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
+    Public Sub CancelInTheLogoDialogKeepsTheLogoPath()
+        Workbook.Run(AddressOf LogoCancel)
+    End Sub
+
+    Private Shared Sub LogoCancel()
+        Workbook.Start()
+        Drive(Of frmCompany)(StartTests.Pane().CompanyListToolStripMenuItem, Sub(f)
+            Type(f.txtLogoPath, "logo.png")
+            PickFile(Nothing)
+            f.Button1.PerformClick()
+            Push(f.txtLogoPath)
+            f.btnSave.PerformClick()
+            f.Close()
+        End Sub)
+        Assert.Equal("logo.png", Workbook.Query("SELECT LogoPath FROM Company").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub ClientsAreCreatedAndManagedAndTheSheetFollows()
         Workbook.Run(AddressOf Clients)
     End Sub
