@@ -33,6 +33,7 @@ Public Class frmCompany
             ' The navigator, grid and search combo share the sheet's binding source, so moving,
             ' filtering and editing here also change the sheet's current record.
             Me.bnCompany.BindingSource = .CompanyBindingSource
+            GlobalClass.moveToNewRow(bnCompany)
             Me.gridCompany.DataSource = .CompanyBindingSource
             Me.cmbRecordsBy.DataSource = .CompanyBindingSource
             Me.cmbRecordsBy.DisplayMember = "Name"
@@ -259,7 +260,8 @@ Public Class frmCompany
         openFD.Title = "Select Logo Image"
         openFD.Filter = "Image Files(*.BMP;*.JPG;*.GIF;*.PNG)|*.bmp;*.jpg;*.gif;*.png"
         openFD.Multiselect = False
-        openFD.ShowDialog()
+        ' Cancelling keeps the logo path already there.
+        If openFD.ShowDialog() <> DialogResult.OK Then Return
         Dim oImagePath As String = openFD.FileName
         If oImagePath <> "" Then
             txtLogoPath.Text = oImagePath

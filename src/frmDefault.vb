@@ -8,6 +8,16 @@ Public Class frmDefault
         Me.CurrencyTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Currency)
         Me.ProfileTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Profile)
         Me.DefaultsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Defaults)
+        GlobalClass.moveToNewRow(bnProfile)
+        ' A new profile starts from the values the Add button seeds, as its lists and check boxes
+        ' can't show DBNull.
+        With Me.Excel_Billing_Software_DB1DataSet.Defaults
+            .primaryLanguageIDColumn.DefaultValue = "1"
+            .secondaryLanguageIDColumn.DefaultValue = "0"
+            For Each column As DataColumn In {.salesRepColumn, .dueDaysColumn, .clientIDColumn, .poNoColumn, .refNoColumn, .shipCostColumn}
+                column.DefaultValue = False
+            Next
+        End With
 
         With Me
             ' Seed the controls only when no Defaults row exists.
@@ -86,6 +96,8 @@ Public Class frmDefault
         End If
 
         ProfileTableAdapter.Update(GlobalVariables.defaultProfileID, 1, txtCurrentID.Text)
+        ' Refilled so that the next choice is matched against the value now stored.
+        ProfileTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Profile)
 
     End Sub
 

@@ -17,15 +17,6 @@ Public Class MasterDataTests
         strips.SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).Single(Function(i) i.Name = name).PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Adds a row with the navigator's add button, then goes to it as a user does on Mono, whose
-    ''' BindingSource.AddNew stays on the current row.
-    ''' </summary>
-    Private Shared Sub AddNew(ByVal f As Control, ByVal name As String)
-        Click(f, name)
-        AllControls(f).OfType(Of BindingNavigator)().Single().MoveLastItem.PerformClick()
-    End Sub
-
     ''' <summary>Types text into a box and leaves it, which writes the text to the bound row.</summary>
     Private Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text
@@ -90,7 +81,7 @@ Public Class MasterDataTests
         Drive(Of T)(menu, Sub(f)
             Dim box As Control = Workbook.Find(f, nameBox)
             For Each name As String In before.Take(1).Concat({"Added"})
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(box, name)
                 Click(f, "btnSave")
                 steps.Add(Names(table, column))
@@ -123,6 +114,25 @@ Public Class MasterDataTests
         LookupList(Of frmPaymentMode)(pane.PaymentModeListToolStripMenuItem, "TypeTextBox", "PaymentMode", "Type", "Payment Mode Module")
         LookupList(Of frmShipmentMode)(pane.ToolStripMenuItem3, "TypeTextBox", "ShipmentMode", "Type", "Shipment Mode Module")
         LookupList(Of frmSalesReps)(pane.ToolStripMenuItem4, "NameTextBox", "SalesPersonals", "Name", "Sales Representative Module")
+    End Sub
+
+    <Fact>
+    Public Sub ASecondSalesRepIsAdded()
+        Workbook.Run(AddressOf SalesReps)
+    End Sub
+
+    Private Shared Sub SalesReps()
+        Workbook.Start()
+        Drive(Of frmSalesReps)(StartTests.Pane().ToolStripMenuItem4, Sub(f)
+            For Each name As String In {"Asha", "Ravi"}
+                Click(f, "btnAdd")
+                Type(f.NameTextBox, name)
+                Click(f, "btnSave")
+            Next
+            f.Close()
+        End Sub)
+        Assert.Equal({"Asha", "Ravi"}, Names("SalesPersonals", "Name"))
+        Assert.Equal(Enumerable.Repeat(New frmAlrtLbl().lblAlrtTxtSaleRepAddScs.Text, 2), Dialogs.Messages)
     End Sub
 
     <Fact>
@@ -168,7 +178,7 @@ Public Class MasterDataTests
             f.btnSave.PerformClick()
             seen.Add(Globals.sheetTemplate3.Range("COMPANY_ADDRESS3").Value & " " & f.txtLogoPath.Text)
             f.btnReset.PerformClick()
-            AddNew(f, "btnNew")
+            Click(f, "btnNew")
             Type(f.txtCompanyName, "Beta Ltd")
             f.btnSave.PerformClick()
             seen.Add(String.Join(",", Names("Company", "Name")))
@@ -180,6 +190,24 @@ Public Class MasterDataTests
         Assert.Equal({"1 Acme Traders", "2 High Street " & logo, "Demo Company 1,Acme Traders,Beta Ltd", "Demo Company 1,Acme Traders"}, seen)
         Assert.Equal("2 High Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
         Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success"}, Logged("Company Module: Success"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelInTheLogoDialogKeepsTheLogoPath()
+        Workbook.Run(AddressOf LogoCancel)
+    End Sub
+
+    Private Shared Sub LogoCancel()
+        Workbook.Start()
+        Drive(Of frmCompany)(StartTests.Pane().CompanyListToolStripMenuItem, Sub(f)
+            Type(f.txtLogoPath, "logo.png")
+            PickFile(Nothing)
+            f.Button1.PerformClick()
+            Push(f.txtLogoPath)
+            f.btnSave.PerformClick()
+            f.Close()
+        End Sub)
+        Assert.Equal("logo.png", Workbook.Query("SELECT LogoPath FROM Company").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -216,7 +244,7 @@ Public Class MasterDataTests
             Click(f, "btnSave")
             seen.Add(Globals.sheetTemplate3.Range("CLIENT_CITY3").Value & " " & String.Join(",", Names("Clients", "City")))
             f.btnReset.PerformClick()
-            AddNew(f, "btnNew")
+            Click(f, "btnNew")
             Type(f.txtClientName, "Beta Mart")
             Click(f, "btnSave")
             seen.Add(String.Join(",", Names("Clients", "Name")))
@@ -298,7 +326,7 @@ Public Class MasterDataTests
     Private Shared Sub AddFields(ByVal pane As acMenu)
         Drive(Of frmFields)(pane.TaxFieldListToolStripMenuItem, Sub(f)
             For Each name As String In {"Freight", "Insurance"}
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(f.TypeTextBox, name)
                 f.txtHindi.Text = name & " (hi)"
                 f.txtMarathi.Text = name & " (mr)"
@@ -349,10 +377,14 @@ Public Class MasterDataTests
         SetDefaults(StartTests.Pane())
     End Sub
 
+    ''' <summary>A second profile, as one saved before.</summary>
+    Private Shared Sub SecondProfile()
+        Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
+    End Sub
+
     Private Shared Sub SetDefaults(ByVal pane As acMenu)
         Assert.True(pane.chkPO.Checked)
-        ' A second profile, as one saved before.
-        Workbook.Query("INSERT INTO Defaults SELECT 2, templateID, primaryLanguageID, secondaryLanguageID, companyName, clientName, salesRep, poNo, refNo, shipCost, dueDays, notes, userBy, dateChange, currency, 'Shop', clientID FROM Defaults")
+        SecondProfile()
         Drive(Of frmDefault)(pane.cmdSetDefaultSettings, Sub(f)
             f.cmbProfile.SelectedIndex = 1
             For Each box As CheckBox In {f.chkPO, f.chkSalesRep}
@@ -369,6 +401,42 @@ Public Class MasterDataTests
         Assert.Equal({False, False, True, "Thank you"}, {saved.Rows(1)("poNo"), saved.Rows(1)("salesRep"), saved.Rows(1)("refNo"), saved.Rows(1)("notes")})
         Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
         Assert.Equal({False, False, True}, {pane.chkPO.Checked, pane.chkSalesRep.Checked, pane.chkRefNo.Checked})
+    End Sub
+
+    <Fact>
+    Public Sub EachProfileChoiceIsStored()
+        Workbook.Run(AddressOf ProfileChoices)
+    End Sub
+
+    Private Shared Sub ProfileChoices()
+        Workbook.Start()
+        SecondProfile()
+        Drive(Of frmDefault)(StartTests.Pane().cmdSetDefaultSettings, Sub(f)
+            For Each index As Integer In {1, 0}
+                f.cmbProfile.SelectedIndex = index
+                f.btnSave.PerformClick()
+            Next
+            f.Close()
+        End Sub)
+        Assert.Equal(1L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ASecondProfileIsMadeAndChosen()
+        Workbook.Run(AddressOf NewProfile)
+    End Sub
+
+    Private Shared Sub NewProfile()
+        Workbook.Start()
+        Drive(Of frmDefault)(StartTests.Pane().cmdSetDefaultSettings, Sub(f)
+            Click(f, "tlbAdd")
+            Type(f.txtNotes, "Shop")
+            f.btnSave.PerformClick()
+            f.Close()
+        End Sub)
+        Dim saved As DataTable = Workbook.Query("SELECT * FROM Defaults ORDER BY ID")
+        Assert.Equal({True, "E.&.O.E.", False, "Shop"}, {saved.Rows(0)("poNo"), saved.Rows(0)("notes"), saved.Rows(1)("poNo"), saved.Rows(1)("notes")})
+        Assert.Equal(2L, Workbook.Query("SELECT defaultProfile FROM Profile WHERE ID = 1").Rows(0)(0))
     End Sub
 
     ''' <summary>Goes through the wizard's three steps with these values.</summary>
@@ -472,7 +540,7 @@ Public Class MasterDataTests
                     refusals.Add(m.lblAlertText.Text)
                     CType(Workbook.Find(m, answers.Dequeue()), Button).PerformClick()
                 End Sub)
-                AddNew(f, "btnAdd")
+                Click(f, "btnAdd")
                 Type(f.NameTextBox, "Yen")
                 Click(f, "btnSave")
                 If attempt = 1 Then Assert.Equal(before, Names("Currency", "Name"))
