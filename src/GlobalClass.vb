@@ -557,10 +557,19 @@ Friend Class GlobalClass
     End Function
     ''' <summary>
     ''' Mono's BindingSource.AddNew stays on the current row, so after the navigator's New has
-    ''' added the row this goes to it, the last one.
+    ''' added the row this goes to it, the last one. Mono's tool strip validates no box either, and
+    ''' its EndEdit takes no text that was not validated, so before any item of the navigator acts
+    ''' the box still holding the focus writes what was typed to its row.
     ''' </summary>
     Friend Shared Sub moveToNewRow(ByVal navigator As BindingNavigator)
         AddHandler navigator.AddNewItem.Click, Sub() navigator.BindingSource.MoveLast()
+        AddHandler navigator.ItemClicked, Sub()
+                                               Dim box As Control = navigator.FindForm().ActiveControl
+                                               If box Is Nothing Then Exit Sub
+                                               For Each b As Binding In box.DataBindings
+                                                   b.WriteValue()
+                                               Next
+                                           End Sub
     End Sub
     Friend Shared Sub logEntry(ByVal eventDesc As String, ByVal dateTimeLogIn As DateTime, ByVal dateTimeLogOut As DateTime, ByVal invoiceID As String, ByVal remarks As String, ByVal userID As String)
         Try

@@ -27,6 +27,9 @@ Partial Public Class acMenu
             If oXl Is Nothing Then
                 Exit Sub
             End If
+            ' Mono's NumericUpDown can miss every other typed change and keep its last Value, so
+            ' the quantity is the number the box shows.
+            If IsNumeric(txtQty.Text) Then txtQty.Value = Math.Min(Math.Max(CDec(txtQty.Text), txtQty.Minimum), txtQty.Maximum)
 
             ' Any failure in this stock check, such as no selected grid row or a non-numeric stock
             ' cell, is swallowed, and adding carries on without a warning.

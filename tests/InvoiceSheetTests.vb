@@ -159,6 +159,25 @@ Public Class InvoiceSheetTests
     End Sub
 
     <Fact>
+    Public Sub EachLineTakesTheQuantityTypedInTheBox()
+        Workbook.Run(AddressOf TypedQuantities)
+    End Sub
+
+    ''' <summary>Pen with 3 typed into the quantity box, then Ink with 2.</summary>
+    Private Shared Sub TypedQuantities()
+        Workbook.Start()
+        CreateProducts()
+        Dim pane = StartTests.Pane()
+        For Each product As Integer In {0, 1}
+            pane.lstProducts.SelectedIndex = product
+            pane.txtQty.Text = CStr(3 - product)
+            pane.tlbAddToInvoice.PerformClick()
+        Next
+        Assert.Equal({"Pen", "3"}, Line(15).Take(2))
+        Assert.Equal({"Ink", "2"}, Line(16).Take(2))
+    End Sub
+
+    <Fact>
     Public Sub TaxAndDiscountFieldsGiveTheGrandTotalByFormula()
         Workbook.Run(AddressOf Fields)
     End Sub

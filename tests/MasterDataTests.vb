@@ -30,6 +30,15 @@ Public Class MasterDataTests
         Next
     End Sub
 
+    ''' <summary>Clicks a tool strip item with the mouse: under Mono, PerformClick raises no ItemClicked.</summary>
+    Private Shared Sub MouseClick(ByVal strip As ToolStrip, ByVal name As String)
+        Dim bounds As System.Drawing.Rectangle = strip.Items(name).Bounds
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2, 0)
+        For Each raiser As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            Workbook.Raise(strip, raiser, e)
+        Next
+    End Sub
+
     Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
@@ -255,6 +264,25 @@ Public Class MasterDataTests
         End Sub)
         Assert.Equal({"1 Acme Stores", "Mumbai NA,Mumbai", "Cash,Acme Stores,Beta Mart", "Cash,Acme Stores"}, seen)
         Assert.Equal({"Customer Edit - Client Module: Success", "New Customer Added - Client Module: Success", "Customer Deleted - Client Module: Success"}, Logged("Client Module: Success"))
+    End Sub
+
+    <Fact>
+    Public Sub TheBoxTypedLastIsSavedByTheNavigatorsSave()
+        Workbook.Run(AddressOf TypedLast)
+    End Sub
+
+    ''' <summary>The e-mail is typed last and still holds the focus when Save is clicked.</summary>
+    Private Shared Sub TypedLast()
+        Workbook.Start()
+        Drive(Of frmClients)(StartTests.Pane().ClientListToolStripMenuItem, Sub(f)
+            Click(f, "btnNew")
+            Type(f.txtClientName, "Meera Stores")
+            f.txtClientEmail.Focus()
+            f.txtClientEmail.Text = "meera@example.com"
+            MouseClick(f.bnClients, "btnSave")
+            f.Close()
+        End Sub)
+        Assert.Equal("meera@example.com", Workbook.Query("SELECT Email FROM Clients WHERE Name = 'Meera Stores'").Rows(0)(0).ToString())
     End Sub
 
     <Fact>
