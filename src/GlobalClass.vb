@@ -566,8 +566,12 @@ Friend Class GlobalClass
         AddHandler navigator.ItemClicked, Sub()
                                                Dim box As Control = navigator.FindForm().ActiveControl
                                                If box Is Nothing Then Exit Sub
+                                               ' A text its column can't take leaves the row as it is.
                                                For Each b As Binding In box.DataBindings
-                                                   b.WriteValue()
+                                                   Try
+                                                       b.WriteValue()
+                                                   Catch ex As Exception
+                                                   End Try
                                                Next
                                            End Sub
     End Sub

@@ -57,6 +57,11 @@ Public Class frmProducts
         Me.txtProductDesc.DataBindings.Add("Text", oSheet.ProductsBindingSource, "Description")
         Me.txtWarn.DataBindings.Add("Text", oSheet.ProductsBindingSource, "StockWarnAt")
         Me.txtCount.DataBindings.Add("Text", oSheet.ProductsBindingSource, "StockCount")
+        ' Mono writes every bound box back when it is left, changed or not, and an empty text is
+        ' no Integer: the empty stock boxes are taken as no value, so that the focus can leave them.
+        For Each stockBox As TextBox In {Me.txtWarn, Me.txtCount}
+            AddHandler stockBox.DataBindings(0).Parse, Sub(s As Object, ev As ConvertEventArgs) If ev.Value.ToString() = "" Then ev.Value = DBNull.Value
+        Next
         oSheet = Nothing
         Me.cmbRecordsBy.Focus()
         Me.cmbRecordsBy.SelectAll()

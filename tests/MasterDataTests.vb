@@ -286,6 +286,48 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyStockBoxLetsTheFocusGoAndIsStoredAsNoValue()
+        Workbook.Run(AddressOf EmptyStockBox)
+    End Sub
+
+    ''' <summary>
+    ''' Each box takes the focus before it is typed into, and the navigator is clicked with the
+    ''' mouse. The first product's stock count is typed last; the second product's Warn at stock
+    ''' is left empty and still holds the focus at Save; then a count that is no whole number is
+    ''' saved.
+    ''' </summary>
+    Private Shared Sub EmptyStockBox()
+        Workbook.Start()
+        Dim nameTookFocus As Boolean
+        Drive(Of frmProducts)(StartTests.Pane().ProductListToolStripMenuItem, Sub(f)
+            For Each product As String() In {({"Pen", "Blue pen", "12", "10", "5", "100"}), ({"Ink", "Black ink", "30", "25", Nothing, "50"})}
+                MouseClick(f.bnProducts, "btnNewProduct")
+                f.txtProductName.Focus()
+                If product(0) = "Ink" Then nameTookFocus = f.txtProductName.Focused
+                f.txtProductName.Text = product(0)
+                Dim boxes As Control() = {f.txtProductDesc, f.txtProductMRP, f.txtProductUnitprice, f.txtWarn, f.txtCount}
+                For i As Integer = 0 To boxes.Length - 1
+                    If product(i + 1) IsNot Nothing Then
+                        boxes(i).Focus()
+                        boxes(i).Text = product(i + 1)
+                    End If
+                Next
+                If product(4) Is Nothing Then f.txtWarn.Focus()
+                MouseClick(f.bnProducts, "btnSaveProduct")
+            Next
+            ' A count its column can't take leaves the row as it is.
+            f.txtCount.Focus()
+            f.txtCount.Text = "5.5"
+            MouseClick(f.bnProducts, "btnSaveProduct")
+            f.Close()
+        End Sub)
+        Assert.True(nameTookFocus)
+        Dim rows = Workbook.Query("SELECT Name, StockCount, StockWarnAt FROM Products ORDER BY ID").Rows.Cast(Of DataRow)
+        Assert.Equal({"Pen 100 5", "Ink 50 "}, rows.Select(Function(r) r(0) & " " & r(1).ToString() & " " & r(2).ToString()))
+        Assert.False(ExcelHost.Host.HasQuit)
+    End Sub
+
+    <Fact>
     Public Sub ProductsAreCreatedAndManagedAndAddedFromTheSheet()
         Workbook.Run(AddressOf Products)
     End Sub
