@@ -6,6 +6,7 @@ Friend Class GlobalClass
     Friend Shared Sub fillLang(ByVal lst As Object)
         Try
             Dim l As LangStruct
+            LanguagesID.Clear()
             LanguagesID.Add(New LangStruct("en", "English [en]"))
             LanguagesID.Add(New LangStruct("hi", "हिंदी [hi]"))
             If GetType(ListView) Is lst.GetType Then
