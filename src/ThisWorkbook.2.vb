@@ -266,7 +266,7 @@ Partial Public NotInheritable Class ThisWorkbook
                     End If
                 End With
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
 
