@@ -90,9 +90,13 @@ Friend Class WebConnectClass
     Public Shared Function getURLSource(ByVal url As String) As String
         Try
             Dim objRequest As HttpWebRequest = CType(WebRequest.Create(url), HttpWebRequest)
-            Dim objResponse As WebResponse = objRequest.GetResponse()
-            Dim objStream As Stream = objResponse.GetResponseStream()
-            Return New StreamReader(objStream).ReadToEnd()
+            Using objResponse As WebResponse = objRequest.GetResponse()
+                Using objStream As Stream = objResponse.GetResponseStream()
+                    Using objReader As New StreamReader(objStream)
+                        Return objReader.ReadToEnd()
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             Return ex.Message
         End Try
