@@ -11,11 +11,11 @@ Class WinInstaller
     ''' "Install". Returns avail unchanged, and worksheet errors reach the caller.
     ''' </summary>
     Friend Shared Function InstalledAction(ByVal avail As Boolean) As Boolean
+        Dim wksReports As Excel.Worksheet
+        getWorksheet(GlobalVariables.reportsName, wksReports)
+        ' Protection is lifted only for the caption change and restored after it.
+        wksReports.Unprotect(GlobalVariables.sheetPassword)
         Try
-            Dim wksReports As Excel.Worksheet
-            getWorksheet(GlobalVariables.reportsName, wksReports)
-            ' Protection is lifted only for the caption change and restored after it.
-            wksReports.Unprotect(GlobalVariables.sheetPassword)
 
             If avail Then
                 wksReports.Buttons("installButton").Text = "Re-install"
@@ -23,9 +23,8 @@ Class WinInstaller
                 wksReports.Buttons("installButton").Text = "Install"
             End If
 
-            wksReports.Protect(GlobalVariables.sheetPassword)
         Finally
-
+            wksReports.Protect(GlobalVariables.sheetPassword)
         End Try
         Return avail
     End Function
