@@ -191,6 +191,8 @@ Partial Public Class acMenu
             Call message.Show(oForm.lblAlertText.Text, MessageBoxButtons.OK)
             oForm = Nothing
         Finally
+            oXl.EnableEvents = True
+            oXl.ScreenUpdating = True
             ' This runs after a failure as well, and it protects whichever sheet is active at that
             ' moment.
             oXl.ActiveSheet.Protect(GlobalVariables.oRandomPass)
