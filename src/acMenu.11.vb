@@ -367,6 +367,7 @@ Partial Public Class acMenu
                     ' The result of the dialog is not checked, so saving goes on however the
                     ' payment form is closed.
                     .ShowDialog()
+                    .Dispose()
                 End With
 
                 'Get Shipment, Payentment and balance Amt for later entry pup
@@ -387,7 +388,7 @@ Partial Public Class acMenu
                         oApp.Range("SHIPPING_TEXT" & oSheetIndex).Cells(1).Value = GlobalVariables.oShipCharge
                         shipChargeOnOff(True)
                     ElseIf GlobalVariables.oShipCharge = 0 Then
-                        If txtShipCost.Text <> 0 Then
+                        If txtShipCost.Text <> "" AndAlso txtShipCost.Text <> 0 Then
                             oApp.Range("SHIPPING_TEXT" & oSheetIndex).Cells(1).Value = 0
                         Else
 
