@@ -305,12 +305,18 @@ Partial Public Class acMenu
     Private Sub chkInvoiceDueDate_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkInvoiceDueDate.Click
         On Error Resume Next
 
+        Dim dueDays As Double
+        If Not Double.TryParse(txtDueDaysAllowance.Text, dueDays) AndAlso chkInvoiceDueDate.Checked Then
+            chkInvoiceDueDate.Checked = Not chkInvoiceDueDate.Checked
+            Exit Sub
+        End If
+
 
         oXl.EnableEvents = False
         oXl.ScreenUpdating = False
 
         'uses the onOffFieldMid function, where in it is sending the due date value and due date prompt value
-        onOffFieldMid("DUE_DATE_FIELD", "DUE_DATE_LABEL", "DUE_DATE_TEXT", DirectCast(sender, CheckBox), dateInvoice.Value.AddDays(txtDueDaysAllowance.Text))
+        onOffFieldMid("DUE_DATE_FIELD", "DUE_DATE_LABEL", "DUE_DATE_TEXT", DirectCast(sender, CheckBox), dateInvoice.Value.AddDays(dueDays))
 
         oXl.EnableEvents = True
         oXl.ScreenUpdating = True
