@@ -80,7 +80,7 @@ Partial Public Class acMenu
             ' Clears the last invoice's items, so a shorter item list leaves no stale lines.
             .ITEM_RANGE3.ClearContents()
             ' Grid row 0 goes to the named range ITEM_THREE1, row 1 to ITEM_THREE2, and so on.
-            ' Rows beyond the defined names fail and are skipped.
+            ' Rows beyond the defined names fail, and the invoice is then not printed.
             For rowIndexChild = 0 To gridItems.Rows.Count - 1
                 .Range("ITEM_THREE" & (rowIndexChild + 1)).Value = gridItems.Rows(rowIndexChild).Cells(0).Value
                 .Range("ITEM_THREE" & (rowIndexChild + 1)).Offset(0, 1).Value = gridItems.Rows(rowIndexChild).Cells(1).Value
@@ -89,6 +89,12 @@ Partial Public Class acMenu
                 ' gets "=$B$5*$C$5", since Address returns absolute references.
                 .Range("ITEM_THREE" & (rowIndexChild + 1)).Offset(0, 3).Formula = "=" & .Range("ITEM_THREE" & (rowIndexChild + 1)).Offset(0, 1).Address & "*" & .Range("ITEM_THREE" & (rowIndexChild + 1)).Offset(0, 2).AddressLocal
             Next
+            If Err.Number <> 0 Then
+                message.Show(Err.Description, MessageBoxButtons.OK)
+                oStopProcess = True
+                .Protect(oRandomPass)
+                Exit Sub
+            End If
 
             .INVOICE_NO_TEXT3.Value = invoiceID
             .INVOICE_DATE_TEXT3.Value = gridInvoice.Rows(rowIndex).Cells(1).Value
@@ -246,6 +252,7 @@ Partial Public Class acMenu
 
         ' oExportOrPrint is "Print", empty (the run was cancelled), or any other text, which
         ' is used as the target folder for PDF export.
+        Err.Clear()
         If oExportOrPrint = "Print" Then
 
             ' An empty printer name means a preview is shown instead of printing.
@@ -265,9 +272,13 @@ Partial Public Class acMenu
             ' suffix. invDate is the cell's displayed text, not its value.
             Dim exportPath As String = oExportOrPrint & "\" & invoiceID
             If oSuffixInvoiceDate = True Then
-                exportPath = exportPath & "_" & invDate & ".pdf"
+                exportPath = exportPath & "_" & invDate.Replace("/", "-").Replace("\", "-") & ".pdf"
             End If
             oXl.ActiveSheet.ExportAsFixedFormat(Type:=Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, Filename:=exportPath, Quality:=Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, IncludeDocProperties:=False, IgnorePrintAreas:=False, OpenAfterPublish:=False)
+        End If
+        If Err.Number <> 0 Then
+            message.Show(Err.Description, MessageBoxButtons.OK)
+            oStopProcess = True
         End If
 
     End Sub
@@ -347,7 +358,7 @@ Partial Public Class acMenu
         ' the schema is unchanged.
         ProfileBindingSource.ResetBindings(False)
 
-        ' Errors while loading defaults are swallowed and nothing is shown.
+        ' Errors while loading defaults are reported in a message.
         Try
             DefaultsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Defaults)
             ' The filter is removed so Count covers every defaults row.
@@ -363,7 +374,7 @@ Partial Public Class acMenu
             End If
 
         Catch ex As Exception
-
+            message.Show(ex.Message, MessageBoxButtons.OK)
         End Try
     End Sub
 
