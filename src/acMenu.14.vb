@@ -59,7 +59,7 @@ Partial Class acMenu
         ' "Out\13"; Text is the cell as displayed, so the name follows the sheet's number and date
         ' formatting.
         Dim strFileName As String = CStr(oExportOrPrint & "\" & oInvoiceNo)
-        If oSuffixInvoiceDate Then strFileName = strFileName & "_" & dtInvoiceDate & ".pdf"
+        If oSuffixInvoiceDate Then strFileName = strFileName & "_" & CStr(dtInvoiceDate).Replace("/", "-") & ".pdf"
         oXl.ActiveSheet.ExportAsFixedFormat(Type:=Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, Filename:=strFileName, Quality:=Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, IncludeDocProperties:=False, IgnorePrintAreas:=False, OpenAfterPublish:=False)
     End Sub
     'List of Clients, Clients can be put in the list by going to Company Menu of File Tab in Ribbon  
@@ -380,9 +380,17 @@ Partial Class acMenu
                 .Range("INVOICE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value
                 If chkPO.Checked Then .Range("PO_NO_TEXT" & oDefinedNameSuffix).Value = cmbPO.Text
                 ' The text is converted to a number of days, so an invoice date plus "15" gives a
-                ' due date 15 days later; empty or non-numeric text throws and skips the later
-                ' writes.
-                If chkInvoiceDueDate.Checked Then .Range("DUE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value.AddDays(txtDueDaysAllowance.Text)
+                ' due date 15 days later; empty or non-numeric text shows the error message and
+                ' the later writes still run.
+                If chkInvoiceDueDate.Checked Then
+                    Try
+                        .Range("DUE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value.AddDays(txtDueDaysAllowance.Text)
+                    Catch ex As Exception
+                        message.ErrorFlag = True
+                        message.ErrorMessage = ex.ToString()
+                        message.Show(New frmAlrtLbl().lblAlertText.Text, MessageBoxButtons.OK)
+                    End Try
+                End If
                 If chkRefNo.Checked Then .Range("REF_NO_TEXT" & oDefinedNameSuffix).Value = cmbRef.Text
                 If chkSalesRep.Checked Then .Range("SALES_REP_TEXT" & oDefinedNameSuffix).Value = cmbSalesRep.Text
                 If chkShipCost.Checked Then .Range("SHIPPING_TEXT" & oDefinedNameSuffix).Value = txtShipCost.Text
