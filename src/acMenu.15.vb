@@ -8,26 +8,31 @@ Partial Public Class acMenu
             openFD.Title = "Select Logo Image"
             openFD.Filter = "Image Files(*.BMP;*.JPG;*.GIF;*.PNG)|*.bmp;*.jpg;*.gif;*.png"
             openFD.Multiselect = False
-            openFD.ShowDialog()
+            If openFD.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             Dim imageLocation As String = openFD.FileName
             If imageLocation <> "" Then
                 ' Each template gets its own Image loaded from the file, so the three pictures are
                 ' separate objects. Image.FromFile keeps the file locked while any of them is
                 ' alive.
+                Dim oldImage As System.Drawing.Image = Globals.sheetTemplate1.logoBox1.Image
                 Globals.sheetTemplate1.logoBox1.Image = System.Drawing.Image.FromFile(imageLocation)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+                oldImage = Globals.sheetTemplate2.logoBox2.Image
                 Globals.sheetTemplate2.logoBox2.Image = System.Drawing.Image.FromFile(imageLocation)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+                oldImage = Globals.sheetTemplate3.logoBox3.Image
                 Globals.sheetTemplate3.logoBox3.Image = System.Drawing.Image.FromFile(imageLocation)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
             Try
                 ' This save runs outside the empty-path check and is keyed by the selected
-                ' company's value. A failed database write is swallowed, leaving the new logo
-                ' shown on the templates but not stored.
+                ' company's value. A failed database write is reported to the user.
                 Me.CompanyTableAdapter.UpdateLogoPath(imageLocation, cmbCompany.SelectedValue)
             Catch ex As Exception
-
+                System.Windows.Forms.MessageBox.Show("The logo could not be saved: " & ex.Message)
             End Try
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show("The logo could not be loaded: " & ex.Message)
         End Try
     End Sub
 
