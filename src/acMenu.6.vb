@@ -65,6 +65,11 @@ Partial Public Class acMenu
             End If
 
         Catch ex As Exception
+            Dim lbl As New frmAlrtLbl
+            message.ErrorFlag = True
+            message.ErrorMessage = ex.ToString
+            message.Show(lbl.lblAlertText.Text, MessageBoxButtons.OK)
+            lbl = Nothing
         Finally
             ' This runs in Finally so events and screen updating come back even when a toggle
             ' fails.
@@ -337,6 +342,9 @@ Partial Public Class acMenu
         oXl.ActiveSheet.Unprotect(oRandomPass)
         oXl.Range("INVOICE_DATE_TEXT" & oDefinedNameSuffix).Select()
         oXl.Range("INVOICE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value
+        If chkInvoiceDueDate.Checked AndAlso IsNumeric(txtDueDaysAllowance.Text) Then
+            oXl.Range("DUE_DATE_TEXT" & oDefinedNameSuffix).Value = dateInvoice.Value.AddDays(txtDueDaysAllowance.Text)
+        End If
         oXl.ActiveSheet.Protect(oRandomPass)
 
 setDueDays:
