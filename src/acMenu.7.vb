@@ -144,13 +144,13 @@ Partial Public Class acMenu
                 ' If the total cannot be read or spelled, the error is ignored and the previous
                 ' words stay on the sheet.
                 Try
-                    Dim tmp As String = FormatNumber(.Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix).Value, 2)
+                    Dim tmp As String = FormatNumber(oXl.Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix).Value, 2)
                     Dim tmpAmountInWords = Spell.SpellAmount.InWrods(CDec(tmp))
                     ' Keeps only the text after the last "Taka" plus one separator, since 5 is its
                     ' length plus one; if "Taka" is absent, LastIndexOf gives -1 and the first
                     ' four characters are cut instead.
                     tmpAmountInWords = tmpAmountInWords.Substring(tmpAmountInWords.LastIndexOf("Taka") + 5)
-                    .Range("AMOUNT_WORDS_LABEL" & oDefinedNameSuffix).Value = tmpAmountInWords
+                    oXl.Range("AMOUNT_WORDS_LABEL" & oDefinedNameSuffix).Value = tmpAmountInWords
                 Catch ex As Exception
 
                 End Try
