@@ -59,7 +59,7 @@ Partial Public Class acMenu
             ' password.
             .ActiveSheet.Unprotect(GlobalVariables.oRandomPass)
 
-            ' The first failing write aborts the rest silently. For example, a non-numeric
+            ' The first failing write aborts the rest and is reported. For example, a non-numeric
             ' due-days value makes CDbl throw, so reference, sales rep and shipping are not
             ' written.
             Try
@@ -83,6 +83,17 @@ Partial Public Class acMenu
                 End If
 
             Catch ex As Exception
+                Dim alrtLbl As New frmAlrtLbl
+
+                message.ErrorFlag = True
+                message.ErrorMessage = alrtLbl.lblAlertText.Text + vbCrLf + vbCrLf + ex.ToString
+
+                'Shows user the error message
+                message.Show(alrtLbl.lblAlertText.Text, MessageBoxButtons.OK)
+
+                alrtLbl = Nothing
+                .ActiveSheet.Protect(GlobalVariables.oRandomPass)
+                Exit Sub
             End Try
 
             .ActiveSheet.Protect(GlobalVariables.oRandomPass)
