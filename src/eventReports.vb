@@ -64,7 +64,7 @@ Public Class eventReports
         End If
         ''
         Return String.Format(stringToFormat, a2, a1, dateOrID)
-        '{2} >= #{0:M/dd/yyyy}# AND {2} <= #{1:M/dd/yyyy}#
+        '{2} >= #{0:M/dd/yyyy}# AND {2} <= #{1:M/dd/yyyy} 23:59:59#
     End Function
     Private Function isMaxDate(ByVal TargetDate As String, ByVal SecondaryDate As String) As Boolean
         Dim date1, date2 As DateTime
@@ -75,7 +75,7 @@ Public Class eventReports
         Return (DateTime.Compare(date1, date2) > 0)
     End Function
     Public Sub searchInvoice()
-        Dim filterStr1 As String = oQueryBetween(dateFromSR.Value, dateToSR.Value, "DateTimeIn", "{2} >= #{0:M/dd/yyyy}# AND {2} <= #{1:M/dd/yyyy}#")
+        Dim filterStr1 As String = oQueryBetween(dateFromSR.Value, dateToSR.Value, "DateTimeIn", "{2} >= #{0:M/dd/yyyy}# AND {2} <= #{1:M/dd/yyyy} 23:59:59#")
         '
         If cmbDurationSR.Text.Trim <> "" Then
             ' The filter applies only while a period is chosen. An empty combo shows every entry.
