@@ -66,28 +66,31 @@ Public Class frmClients
 
     Private Sub gridClients_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridClients.CellContentDoubleClick
 
-        ' Case values follow the grid's bound column order; column 0 and columns past 7 do
-        ' nothing.
+        ' Case values follow the grid's bound column order; column 0, the country and zip code
+        ' columns, and columns past 10 do nothing.
         Select Case e.ColumnIndex
             Case 1 'name
                 txtClientName.Focus()
                 txtClientName.SelectAll()
-            Case 2 'address
+            Case 2 'contact person
+                txtContactPerson.Focus()
+                txtContactPerson.SelectAll()
+            Case 3 'address
                 txtClientAddress.Focus()
                 txtClientAddress.SelectAll()
-            Case 3 'city
+            Case 4 'city
                 txtClientCity.Focus()
                 txtClientCity.SelectAll()
-            Case 4 'state
+            Case 5 'state
                 txtClientState.Focus()
                 txtClientState.SelectAll()
-            Case 5 'contact
+            Case 8 'contact
                 txtClientContact.Focus()
                 txtClientContact.SelectAll()
-            Case 6 'email
+            Case 9 'email
                 txtClientEmail.Focus()
                 txtClientEmail.SelectAll()
-            Case 7 'status
+            Case 10 'status
                 txtClientStatus.Focus()
                 txtClientStatus.SelectAll()
             Case Else
