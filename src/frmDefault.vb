@@ -20,8 +20,9 @@ Public Class frmDefault
         End With
 
         With Me
-            ' Seed the controls only when no Defaults row exists.
+            ' When no Defaults row exists, add one and seed its controls.
             If .DefaultsBindingSource.Count = 0 Then
+                .DefaultsBindingSource.AddNew()
                 .lstLanguagePri.SelectedIndex = "1"
                 .lstLanguageSec.SelectedIndex = "0"
                 .cmbTemplate.Text = "Template 3 - [Size : A5, Orientation : Portrait]"
