@@ -55,8 +55,12 @@ Partial Class frmInvoice
             panelDate.Visible = True
             panelDate.BringToFront()
             ' Index 2 is "This Week". Changing it raises cmbDuration_SelectedIndexChanged, which
-            ' runs the search. If it is already 2, the search does not run.
-            cmbDuration.SelectedIndex = 2
+            ' runs the search. If it is already 2, the search is run directly.
+            If cmbDuration.SelectedIndex = 2 Then
+                searchInvoice()
+            Else
+                cmbDuration.SelectedIndex = 2
+            End If
 
         Else
             panelOperator.Visible = True
