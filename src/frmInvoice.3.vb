@@ -354,36 +354,37 @@ Partial Public Class frmInvoice
         If chkClearFilter.Checked Then
             Select Case cmbFilter.SelectedIndex
                 Case 0
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text, "InvoiceDate", "CustomerCompany", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "CustomerCompany", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 1
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text, "InvoiceDate", "CompanyName", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "CompanyName", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 2
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text, "InvoiceDate", "SalesRep", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "SalesRep", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 3
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text, "InvoiceDate", "PaymentStatus", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "PaymentStatus", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 4
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text, "InvoiceDate", "ShipmentStatus", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "ShipmentStatus", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
             End Select
 
         Else
+            Dim _and As String = If(String.IsNullOrEmpty(InvoiceMainBindingSource.Filter), "", " AND ")
             Select Case cmbFilter.SelectedIndex
                 Case 0
-                    ' The appended clause begins with AND, so this branch expects a filter already
-                    ' in place to extend.
-                    InvoiceMainBindingSource.Filter &= " AND CustomerCompany" & _operator & "'" & NameListBox.Text & "'"
+                    ' The appended clause begins with AND only when a filter is already in place
+                    ' to extend.
+                    InvoiceMainBindingSource.Filter &= _and & "CustomerCompany" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
                 Case 1
-                    InvoiceMainBindingSource.Filter &= " AND CompanyName" & _operator & "'" & NameListBox.Text & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "CompanyName" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
                 Case 2
-                    InvoiceMainBindingSource.Filter &= " AND SalesRep" & _operator & "'" & NameListBox.Text & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "SalesRep" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
                 Case 3
-                    InvoiceMainBindingSource.Filter &= " AND PaymentStatus" & _operator & "'" & NameListBox.Text & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "PaymentStatus" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
                 Case 4
-                    InvoiceMainBindingSource.Filter &= " AND ShipmentStatus" & _operator & "'" & NameListBox.Text & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "ShipmentStatus" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
             End Select
         End If
 
@@ -525,6 +526,7 @@ Partial Public Class frmInvoice
             .TableAdapterManager.InvoicePaymentTableAdapter = InvoicePaymentTableAdapter
             .ShowDialog()
         End With
+        editor.Dispose()
 
         If GlobalVariables.oSaveDBEditor Then
             ' Reloading from the database before updatePayment lets the balance calculation see
@@ -600,6 +602,7 @@ Partial Public Class frmInvoice
             ' Logged only after a save, so a cancelled edit leaves no entry.
             GlobalClass.logEntry("Payment detail edited in Existing Invoice", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), txtInvoiceID.Text, "Success", GlobalVariables.loggedInUser)
         End If
+        editor.Dispose()
         alert = Nothing
     End Sub
     Private Sub tlbPayDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbPayDel.Click
