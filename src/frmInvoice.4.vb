@@ -37,8 +37,8 @@ Partial Public Class frmInvoice
     End Sub
     ''' <summary>
     ''' Recomputes total and balance after a shipment is added, edited or deleted, writes them to
-    ''' InvoiceMain and InvoicePayment, then reloads both tables. Any exception ends the method with
-    ''' no message, even if one of the writes has already run.
+    ''' InvoiceMain and InvoicePayment, then reloads both tables. Any exception is passed on to the
+    ''' caller, even if one of the writes has already run.
     ''' </summary>
     Public Sub updateShipment(ByVal requestDelete As Boolean)
         Try
@@ -73,6 +73,7 @@ Partial Public Class frmInvoice
             Me.InvoiceMainBindingSource.Filter = "InvoiceNo = '" & invoiceNo & "'"
             Me.InvoicePaymentBindingSource.Filter = "InvoiceID = '" & invoiceNo & "'"
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
@@ -114,7 +115,13 @@ Partial Public Class frmInvoice
             If oSaveDBEditor = True Then
                 Me.InvoiceShipmentTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.InvoiceShipment)
                 Me.InvoiceShipmentBindingSource.ResetBindings(False)
-                updateShipment(False)
+                Try
+                    updateShipment(False)
+                Catch ex As Exception
+                    message.ErrorFlag = True
+                    message.ErrorMessage = ex.ToString
+                    message.Show(alrt.lblAlertText.Text, MessageBoxButtons.OK)
+                End Try
             End If
 
             alrt = Nothing
@@ -174,8 +181,16 @@ Partial Public Class frmInvoice
                     Me.InvoiceShipmentBindingSource.ResetBindings(False)
                 End With
                 ' Runs after the shipment row is saved, so row 0 already holds the new charge.
-                updateShipment(False)
-                GlobalClass.logEntry("Shipment Detail edited in Existing Invoice", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), Me.txtInvoiceID.Text, "Success", loggedInUser)
+                Dim inserted As String = "Success"
+                Try
+                    updateShipment(False)
+                Catch ex As Exception
+                    inserted = "Failed"
+                    message.ErrorFlag = True
+                    message.ErrorMessage = ex.ToString
+                    message.Show(alrt.lblAlertText.Text, MessageBoxButtons.OK)
+                End Try
+                GlobalClass.logEntry("Shipment Detail edited in Existing Invoice", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), Me.txtInvoiceID.Text, inserted, loggedInUser)
             End If
 
 
@@ -397,6 +412,7 @@ Partial Public Class frmInvoice
             End With
 
             If oSaveDBEditor = True Then
+                Dim inserted As String = "Success"
                 Try
 
                     With Me
@@ -407,13 +423,20 @@ Partial Public Class frmInvoice
                     ' If the subtotal label is empty or not a number, CDbl throws. The fallback
                     ' then recomputes the subtotal from the item rows before recalculating the
                     ' fields.
-                    Dim sBTotal As Double = CDbl(lblSubTotal.Text)
-                    calculateFieldsFinally(sBTotal)
+                    Try
+                        Dim sBTotal As Double = CDbl(lblSubTotal.Text)
+                        calculateFieldsFinally(sBTotal)
+                    Catch ex As Exception
+                        calculateInvoiceFinally()
+                    End Try
 
                 Catch ex As Exception
-                    calculateInvoiceFinally()
+                    inserted = "Failed"
+                    message.ErrorFlag = True
+                    message.ErrorMessage = ex.ToString
+                    message.Show(alrt.lblAlertText.Text, MessageBoxButtons.OK)
                 End Try
-                GlobalClass.logEntry("TAX/Discount Field edited in Existing Invoice", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), Me.txtInvoiceID.Text, "Success", loggedInUser)
+                GlobalClass.logEntry("TAX/Discount Field edited in Existing Invoice", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), Me.txtInvoiceID.Text, inserted, loggedInUser)
             End If
             alrt = Nothing
         End If
