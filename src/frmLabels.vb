@@ -19,6 +19,7 @@ Public Class frmLabels
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim objLogin As New frmLogin()
                 objLogin.ShowDialog()
+                objLogin.Dispose()
                 ' After a login, any of these three levels grants the action; the per-action flag
                 ' is not read again.
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
