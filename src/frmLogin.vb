@@ -28,7 +28,7 @@ Public Class frmLogin
                 oEditOtherAccount = gridUser.Rows.Item(RowIndex).Cells(11).Value
                 oCreateNewUser = gridUser.Rows.Item(RowIndex).Cells(12).Value
 
-                DefaultUserTableAdapter.UpdateUser(oUserID, oPassword, chkSavePass.Checked, chkAutoLogin.Checked, 1)
+                DefaultUserTableAdapter.UpdateUser(oUserID, If(chkSavePass.Checked, oPassword, ""), chkSavePass.Checked, chkAutoLogin.Checked, 1)
                 loggedInUser = oUserID
                 logEntry("User Logged In", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), "NA", "Success", oUserID)
                 oCloseApp = False
@@ -78,6 +78,7 @@ Public Class frmLogin
                 txtPassword.Text = ""
             End If
         Catch ex As Exception
+            message.Show(ex.Message, MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -188,7 +189,7 @@ Public Class frmLogin
             message.Show(frmAlrtLbl.lblAlrtTxtNewCnfrmPsw.Text, MessageBoxButtons.OK)
             frmAlrtLbl = Nothing
             Exit Sub
-        ElseIf txtNewPass1.Text.Trim <> txtNewPass2.Text.Trim Then
+        ElseIf txtNewPass1.Text <> txtNewPass2.Text Then
             Dim frmAlrtLbl As New frmAlrtLbl
             message.Show(frmAlrtLbl.lblAlrtTxtCnfrmPswNotMatch.Text, MessageBoxButtons.OK)
             frmAlrtLbl = Nothing
@@ -215,7 +216,7 @@ Public Class frmLogin
                     message.Show(frmAlrtLbl.lblAlrtTxtPswUpdtSucs.Text & vbCrLf & frmAlrtLbl.lblAlrtTxtOkToLogin.Text, MessageBoxButtons.OK)
                     frmAlrtLbl = Nothing
                     loggedInUser = oUserID
-                    DefaultUserTableAdapter.UpdateUser(oUserID, txtNewPass1.Text, chkSavePass.Checked, chkAutoLogin.Checked, 1)
+                    DefaultUserTableAdapter.UpdateUser(oUserID, If(chkSavePass.Checked, txtNewPass1.Text, ""), chkSavePass.Checked, chkAutoLogin.Checked, 1)
                     logEntry("User Password Changed", FormatDateTime(Now, DateFormat.ShortDate), FormatDateTime(Now, DateFormat.GeneralDate), "NA", "Success", oUserID)
                     oClose = True
                     Close()

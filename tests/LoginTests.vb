@@ -133,7 +133,8 @@ Public Class LoginTests
         Dialogs.Answer(Of frmLogin)(Sub(f) ChangePassword(f, "Administrator", "admin", "secret"))
         StartTests.Pane().ChangePasswordsToolStripMenuItem.PerformClick()
         Dim saved As DataRow = Workbook.Query("SELECT * FROM defaultUser WHERE ID = 1").Rows(0)
-        Assert.Equal({"Administrator", "secret"}, {saved("UserName"), saved("Password")})
+        ' The password is not saved for the next login, so none is stored.
+        Assert.Equal({"Administrator", ""}, {saved("UserName"), saved("Password")})
 
         ' A User may change a User's password, not an Admin's.
         Dim users As New Excel_Billing_Software_DB1DataSetTableAdapters.userMasterTableAdapter

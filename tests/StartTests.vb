@@ -17,6 +17,8 @@ Public Class StartTests
 
     Private Shared Sub CheckPane()
         Assert.Equal("Administrator", GlobalVariables.loggedInUser)
+        ' The login did not save the password, so none is stored.
+        Assert.Equal("", Workbook.Query("SELECT Password FROM defaultUser").Rows(0)(0))
         Assert.Equal("Sheet33", Globals.ThisWorkbook.ActiveSheet.Name)
         Assert.Empty(Dialogs.Messages)
         Assert.Equal("1", Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Text)
