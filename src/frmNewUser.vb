@@ -35,7 +35,7 @@ Public Class frmNewUser
             Dim obj As New frmAlrtLbl
             message.Show(obj.lblAlrtTxtNewCnfrmPsw.Text, MessageBoxButtons.OK)
             obj = Nothing
-        ElseIf txtNewPass1.Text.Trim <> txtNewPass2.Text.Trim Then
+        ElseIf txtNewPass1.Text <> txtNewPass2.Text Then
             Dim obj As New frmAlrtLbl
             message.Show(obj.lblAlrtTxtCnfrmPswNotMatch.Text, MessageBoxButtons.OK)
             obj = Nothing
@@ -179,8 +179,8 @@ Public Class frmNewUser
             'Log
             logEntry("An User " & itemName & " Deleted", FormatDateTime(Now(), DateFormat.ShortDate), FormatDateTime(Now(), DateFormat.GeneralDate), "NA", activityStatus, GlobalVariables.loggedInUser)
             'Log End
+            tlbItemDel.Enabled = False
         End If
-        tlbItemDel.Enabled = False
         msgObject = Nothing
 
     End Sub
