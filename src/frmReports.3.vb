@@ -10,6 +10,7 @@ Partial Public Class frmReports
     Public Sub searchInvoiceAllTime()
         InvoiceMainBindingSource.Filter = Nothing
         InvoiceBodyBindingSource.Filter = Nothing
+        InvoicePaymentBindingSource.Filter = Nothing
 
         Select Case tabReports.SelectedIndex
             Case 0
