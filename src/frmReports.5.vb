@@ -433,6 +433,7 @@ Partial Public Class frmReports
             .tabLists.TabPages.RemoveAt(1)
             .tabLists.TabPages.RemoveAt(1)
             .ShowDialog()
+            .Dispose()
         End With
         listNames(Me.lstCustomer)
 
@@ -452,6 +453,7 @@ Partial Public Class frmReports
             .tabLists.TabPages.RemoveAt(1)
             .tabLists.TabPages.RemoveAt(1)
             .ShowDialog()
+            .Dispose()
         End With
         listNames(Me.lstSalesRep)
     End Sub
@@ -466,6 +468,7 @@ Partial Public Class frmReports
             .tabLists.TabPages.RemoveAt(0)
             .tabLists.TabPages.RemoveAt(1)
             .ShowDialog()
+            .Dispose()
         End With
         listNames(Me.lstItems)
     End Sub
