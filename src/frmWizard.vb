@@ -74,11 +74,13 @@ Public Class frmWizard
     Private Sub tlbCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbCompany.Click
         Dim frm As New frmCompany
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim frm As New frmClients
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class
