@@ -18,7 +18,7 @@ Public Class message
     Private Shared msg As message = Nothing
 
     Private Sub message_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        dialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
     Public Shared Sub Show(ByVal Message As String)
@@ -36,6 +36,7 @@ Public Class message
         msg.ok_button.Visible = True
         msg.checkBox1.Visible = IsQuitPressed
         msg.ShowDialog()
+        msg.Dispose()
     End Sub
 
     Public Shared Sub Show(ByVal Message As String, ByVal btn As MessageBoxButtons)
@@ -72,11 +73,13 @@ Public Class message
             msg.yesno_no_btn.Visible = True
             msg.ShowDialog()
         End If
+        msg.Dispose()
     End Sub
 
     Public Shared Sub Show(ByVal Message As String, ByVal btn As MessageBoxButtons, ByVal title As String)
 
         msg = New message
+        msg.lblAlertHeader.Text = title
         If Message <> "" Then
             msg.lblAlertText.Text = Message
         End If
@@ -109,6 +112,7 @@ Public Class message
             msg.yesno_no_btn.Visible = True
             msg.ShowDialog()
         End If
+        msg.Dispose()
     End Sub
 
     Private Sub yes_button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles yes_button.Click
