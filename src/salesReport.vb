@@ -14,6 +14,7 @@ Partial Public Class salesReport
 
             End If
         Catch ex As Exception
+            MsgBox("The sales report data could not be loaded: " & ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
     End Sub
