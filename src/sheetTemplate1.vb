@@ -205,9 +205,9 @@ Partial Public Class sheetTemplate1
         oCell.Select()
         cmbProducts.Visible = False
 
-        ' If the text has not changed since the list opened, nothing is rewritten and oEnter is
-        ' not set.
-        If selectedText = cmbProducts.Text Then
+        ' If the text has not changed since the list opened and the cell already holds it, nothing
+        ' is rewritten and oEnter is not set.
+        If selectedText = cmbProducts.Text AndAlso Convert.ToString(Globals.ThisWorkbook.Application.ActiveCell.Value) = cmbProducts.Text Then
             Exit Sub
         End If
 
