@@ -46,10 +46,10 @@ Partial Public Class sheetTemplate2
 
 #Region "Dropdown Stuff"
     ''' <summary>
-    ''' This handles double-clicks on any cell of the sheet, not only ITEM_TWO1. Cancel stops Excel
+    ''' This handles double-clicks on cells of ITEM_TWO1 only. Cancel stops Excel
     ''' from entering in-cell edit mode.
     ''' </summary>
-    Private Sub ITEM_TWO1_BeforeDoubleClick(ByVal Target As Excel.Range, ByRef Cancel As Boolean) Handles Me.BeforeDoubleClick
+    Private Sub ITEM_TWO1_BeforeDoubleClick(ByVal Target As Excel.Range, ByRef Cancel As Boolean) Handles ITEM_TWO1.BeforeDoubleClick
         Cancel = True
         oCell = Target
         productDynamicFilling()
