@@ -36,7 +36,7 @@ Partial Public Class sheetTemplate3
             .CLIENT_CITY3.DataBindings.Add("Value2", .ClientsBindingSource, "City")
             .CLIENT_STATE3.DataBindings.Add("Value2", .ClientsBindingSource, "State")
             .CLIENT_ZIP3.DataBindings.Add("Value2", .ClientsBindingSource, "Zip_Code")
-            .CLIENT_CONTACT3.DataBindings.Add("Value2", .ClientsBindingSource, "Country")
+            .CLIENT_CONTACT3.DataBindings.Add("Value2", .ClientsBindingSource, "Contact")
             oPB.Value = 90
             'Company
             .COMPANY_NAME3.DataBindings.Add("Value2", .CompanyBindingSource, "Name")
@@ -154,18 +154,26 @@ Partial Public Class sheetTemplate3
             Dim FILENAME As String = openFD.FileName
             If FILENAME <> "" Then
                 ' Each template loads its own Image from the file.
-                Globals.sheetTemplate1.logoBox1.Image = System.Drawing.Image.FromFile(FILENAME)
-                Globals.sheetTemplate2.logoBox2.Image = System.Drawing.Image.FromFile(FILENAME)
-                Globals.sheetTemplate3.logoBox3.Image = System.Drawing.Image.FromFile(FILENAME)
+                SetLogo(Globals.sheetTemplate1.logoBox1, FILENAME)
+                SetLogo(Globals.sheetTemplate2.logoBox2, FILENAME)
+                SetLogo(Globals.sheetTemplate3.logoBox3, FILENAME)
+                Try
+                    Globals.sheetTemplate3.CompanyTableAdapter.UpdateLogoPath(FILENAME, CInt(cmbCompany.SelectedValue))
+                Catch ex As Exception
+                    MessageBox.Show("The logo path could not be saved: " & ex.Message)
+                End Try
             End If
-            Try
-                Globals.sheetTemplate3.CompanyTableAdapter.UpdateLogoPath(FILENAME, CInt(cmbCompany.SelectedValue))
-            Catch ex As Exception
-
-            End Try
         Catch Ex As Exception
-
+            MessageBox.Show("The logo could not be loaded: " & Ex.Message)
         End Try
+    End Sub
+
+    Private Sub SetLogo(ByVal box As System.Windows.Forms.PictureBox, ByVal path As String)
+        Dim old As System.Drawing.Image = box.Image
+        Using img As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+            box.Image = New System.Drawing.Bitmap(img)
+        End Using
+        If old IsNot Nothing AndAlso old IsNot box.ErrorImage AndAlso old IsNot box.InitialImage Then old.Dispose()
     End Sub
 #End Region
 
