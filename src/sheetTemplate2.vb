@@ -143,9 +143,9 @@ Partial Public Class sheetTemplate2
         ' The writes below go through ActiveCell, so the target cell must be selected first.
         oCell.Select()
         Me.cmbProducts.Visible = False
-        ' The text captured in DropDown is unchanged, so closing without a new choice leaves the
-        ' row alone.
-        If selectedText = Me.cmbProducts.Text Then Exit Sub
+        ' The text captured in DropDown is unchanged and the cell already holds it, so closing
+        ' without a new choice leaves the row alone.
+        If selectedText = Me.cmbProducts.Text AndAlso Convert.ToString(Globals.ThisWorkbook.Application.ActiveCell.Value) = Me.cmbProducts.Text Then Exit Sub
         With Globals.ThisWorkbook.Application.ActiveCell
             .Application.ScreenUpdating = False
             .Value = Me.cmbProducts.Text
