@@ -17,6 +17,7 @@ Partial Public Class frmReports
             .tabLists.TabPages.RemoveAt(0)
             .tabLists.TabPages.RemoveAt(0)
             .ShowDialog()
+            .Dispose()
         End With
 
         ' This runs once ShowDialog returns, whatever the dialog result, so a cancelled dialog
