@@ -205,6 +205,7 @@ Partial Class acMenu
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim oFrm As New frmLogin()
                 oFrm.ShowDialog()
+                oFrm.Dispose()
                 ' After the login dialog closes, success is read back from oAllowViewLists
                 ' whatever flag was passed in.
                 If oAllowViewLists Then chkAuthorization = True

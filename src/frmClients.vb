@@ -115,6 +115,7 @@ Public Class frmClients
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim fLogin As New frmLogin
                 fLogin.ShowDialog()
+                fLogin.Dispose()
                 ' After a login, any of these three levels is accepted; the specific allow flag is
                 ' not checked again.
                 If GlobalVariables.oAccessLevel = "Admin" Or

@@ -111,6 +111,7 @@ Public Class frmCompany
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim frmLogin As New frmLogin
                 frmLogin.ShowDialog()
+                frmLogin.Dispose()
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
                     canEdit = True
                 End If

@@ -28,6 +28,7 @@ Public Class frmCurrency
         If message.dialogResult = DialogResult.Yes Then
             Dim oLogin As New frmLogin
             oLogin.ShowDialog()
+            oLogin.Dispose()
             If (GlobalVariables.oAccessLevel = "Admin") Or (GlobalVariables.oAccessLevel = "Superuser") Or (GlobalVariables.oAccessLevel = "User") Then
                 chkAuthorization = True
             End If

@@ -26,6 +26,7 @@ Public Class frmFields
 
                 Dim oFrmLogin As New frmLogin()
                 oFrmLogin.ShowDialog()
+                oFrmLogin.Dispose()
 
                 ' Access rests on the level held once the login dialog closes.
                 If GlobalVariables.oAccessLevel = "Admin" Or

@@ -106,6 +106,7 @@ Partial Public Class frmInvoice
 
                 Dim f As New frmLogin
                 f.ShowDialog()
+                f.Dispose()
                 If (GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User") Then
                     chkAuthorization = True
                 End If

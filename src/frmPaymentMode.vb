@@ -28,6 +28,7 @@ Public Class frmPaymentMode
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim frmlog As New frmLogin
                 frmlog.ShowDialog()
+                frmlog.Dispose()
                 ' After the login dialog only these three access levels grant the change; any
                 ' other value, including an empty one, still refuses it.
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then

@@ -90,6 +90,7 @@ Public Class frmProducts
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim frmLogin As New frmLogin()
                 frmLogin.ShowDialog()
+                frmLogin.Dispose()
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then chkAuthorization = True
             End If
         End If

@@ -19,6 +19,7 @@ Partial Public Class frmReports
             If message.dialogResult = Windows.Forms.DialogResult.Yes Then
                 Dim frm As New frmLogin
                 frm.ShowDialog()
+                frm.Dispose()
                 ' The permission flag is read again after the login dialog closes, so the form
                 ' stays open only if the flag is set by then.
                 If Not oAllowViewReports Then

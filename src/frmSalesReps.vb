@@ -30,6 +30,7 @@ Public Class frmSalesReps
             If message.dialogResult = DialogResult.Yes Then
                 Dim frm As New frmLogin
                 frm.ShowDialog()
+                frm.Dispose()
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
                     result = True
                 End If

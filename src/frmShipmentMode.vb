@@ -23,6 +23,7 @@ Public Class frmShipmentMode
             If message.dialogResult = DialogResult.Yes Then
                 Dim oLogin As New frmLogin
                 oLogin.ShowDialog()
+                oLogin.Dispose()
                 ' After a fresh login, any of these three roles is accepted. Declining the prompt
                 ' or logging in with another role returns False.
                 If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
