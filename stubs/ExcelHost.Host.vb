@@ -30,7 +30,7 @@ Namespace ExcelHost
         ''' and loads the customization into it: shows the Excel window, creates every class
         ''' marked StartupObjectAttribute in index order with New(factory, serviceProvider), runs
         ''' Initialize, InitializeDataBindings and FinishInitialization (Startup) on each, then
-        ''' raises the workbook's Open. Returns the Application; the caller runs the message loop
+        ''' raises the workbook's Open (with events on). Returns the Application; the caller runs the message loop
         ''' (Application.Run) unless HasQuit. Dialogs the customization shows at start are modal
         ''' and run their own loop.
         ''' </summary>
@@ -70,8 +70,9 @@ Namespace ExcelHost
                 item.HostFinishInitialization()
                 If _hasQuit Then Return services.App
             Next
+            ' Excel raises Open only while events are on.
             For Each item In services.HostItems
-                If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase Then
+                If TypeOf item Is Global.Microsoft.Office.Tools.Excel.WorkbookBase AndAlso services.App.EnableEvents Then
                     DirectCast(item, Global.Microsoft.Office.Tools.Excel.WorkbookBase).RaiseOpen()
                 End If
             Next
