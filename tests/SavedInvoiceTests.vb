@@ -67,9 +67,10 @@ Public Class SavedInvoiceTests
     Private Shared Sub SearchOperators()
         Workbook.Start()
         SaveInvoices()
+        Call New ClientsTableAdapter().Insert("O'Brien", "Pat", "3 Hill Road", "Pune", "MH", "India", "411002", "555-0300", "pat@obrien.example", "Active", Date.Today)
         Dim seen As New List(Of String)
         OpenSearch(Sub(f) SearchBy(f, seen))
-        Assert.Equal({"2", "2,3", "2,3", "1,2", "1,2", "1,2", "1,3", "3", "2", "1", "1,2", "1,2,3", "2|Status: 1 Invoice Found | Last Filter : Payment status=Cash", "1,3", "1|Status: 1 Invoice Found | Last Filter : Clients<>Cash"}, seen)
+        Assert.Equal({"2", "2,3", "2,3", "1,2", "1,2", "1,2", "1,3", "3", "2", "1", "1,2", "1,2,3", "2|Status: 1 Invoice Found | Last Filter : Payment status=Cash", "1,3", "1|Status: 1 Invoice Found | Last Filter : Clients<>Cash", "1,2,3", "1,2"}, seen)
         Assert.Equal({New frmAlrtLbl().lblAlrtTxtEnterNumValu.Text}, Dialogs.Messages)
     End Sub
 
@@ -119,6 +120,14 @@ Public Class SavedInvoiceTests
         f.chkClearFilter.Checked = False
         pick(0, "Cash")
         seen.Add(String.Join(",", Found(f)) & "|" & f.lblStatus.Text)
+        ' A name with an apostrophe, then narrowing after the filter is cleared.
+        f.chkClearFilter.Checked = True
+        pick(0, "O'Brien")
+        seen.Add(String.Join(",", Found(f)))
+        f.ToolStripButton1.PerformClick()
+        f.chkClearFilter.Checked = False
+        pick(0, "Cash")
+        seen.Add(String.Join(",", Found(f)))
     End Sub
 
     <Fact>
