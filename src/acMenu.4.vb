@@ -1,4 +1,0 @@
-Partial Public Class acMenu
-    Inherits System.Windows.Forms.UserControl
-
-End Class
