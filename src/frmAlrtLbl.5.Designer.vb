@@ -1,4 +1,0 @@
-Partial Class frmAlrtLbl
-    Inherits System.Windows.Forms.Form
-
-End Class
