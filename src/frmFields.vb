@@ -86,7 +86,7 @@ Public Class frmFields
 
         Dim iresult As Integer
         Dim oLogStatus As String = "Success"
-        Dim error_msg As String = ""
+        Dim oFieldName As String = ""
         Try
             Me.Validate()
             FieldsBindingSource.EndEdit()
@@ -95,24 +95,24 @@ Public Class frmFields
             If iresult > 0 Then
                 ' The label text is kept here because resetDataToGrid reloads the table and may
                 ' leave the bound text boxes on another row.
-                error_msg = TypeTextBox.Text
+                oFieldName = TypeTextBox.Text
                 resetDataToGrid()
                 If oEvent = "Add New" Then
 
-                    Dim oMarathi As String = txtHindi.Text
-                    Dim oHindi As String = txtMarathi.Text
+                    Dim oHindi As String = txtHindi.Text
+                    Dim oMarathi As String = txtMarathi.Text
 
                     ' An empty translation falls back to the label text.
-                    If oMarathi = "" Then
-                        oMarathi = error_msg
-                    End If
                     If oHindi = "" Then
-                        oHindi = error_msg
+                        oHindi = oFieldName
+                    End If
+                    If oMarathi = "" Then
+                        oMarathi = oFieldName
                     End If
 
                     ' The Terms row is written only after the Fields update saved at least one
                     ' row.
-                    TermsTableAdapter.Insert("NA", "NA", error_msg, oMarathi, oHindi, error_msg, error_msg, error_msg, error_msg, error_msg)
+                    TermsTableAdapter.Insert("NA", "NA", oFieldName, oHindi, oMarathi, oFieldName, oFieldName, oFieldName, oFieldName, oFieldName)
                     ' Refilled so that the next new field is numbered after this Terms row.
                     TermsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Terms)
                     message.Show(oAlrtLbls.lblAlrtTxtTaxDisAddSucs.Text, MessageBoxButtons.OK)
