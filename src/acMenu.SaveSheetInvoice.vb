@@ -24,7 +24,7 @@ Partial Public Class acMenu
         ' Named ranges carry the sheet index as a suffix, so index 3 reads "INVOICE_NO_TEXT3".
         Dim oInvID As String = oApp.Range("INVOICE_NO_TEXT" & oSheetIndex).Cells(1).Text
         Dim oInvDate As Date = oApp.Range("INVOICE_DATE_TEXT" & oSheetIndex).Cells(1).Value
-        Dim oInvColdx As Object
+        Dim oCustomerID As Object
 
         'Paid amount and balance due taken back from the payment form
         Dim oBalDue, oPaidAmt As Object
@@ -51,9 +51,9 @@ Partial Public Class acMenu
 
                 ' The cell six columns to the right holds the product id, and an empty cell is
                 ' stored as 0.
-                Dim isUnique As Object = oApp.ActiveCell.Offset(0, 6).Value
-                If isUnique Is Nothing Then
-                    isUnique = 0
+                Dim oProductID As Object = oApp.ActiveCell.Offset(0, 6).Value
+                If oProductID Is Nothing Then
+                    oProductID = 0
                 Else
 
                 End If
@@ -62,7 +62,7 @@ Partial Public Class acMenu
                 With invoiceInfo.Rows
                     ' The values are positional, so their order must match the columns of the
                     ' table returned by GetInvoiceBodyTable.
-                    .Add(isUnique.ToString, FormatDateTime(oInvDate, DateFormat.ShortDate), oInvID, oApp.ActiveCell.Text, oApp.ActiveCell.Offset(0, 1).Text, oApp.ActiveCell.Offset(0, 2).Text, oXl.WorksheetFunction.Trim(oApp.ActiveCell.Offset(0, 3).Text))
+                    .Add(oProductID.ToString, FormatDateTime(oInvDate, DateFormat.ShortDate), oInvID, oApp.ActiveCell.Text, oApp.ActiveCell.Offset(0, 1).Text, oApp.ActiveCell.Offset(0, 2).Text, oXl.WorksheetFunction.Trim(oApp.ActiveCell.Offset(0, 3).Text))
                 End With
             End If
             'Selecting the item list next cell for starting next iteration
@@ -83,20 +83,20 @@ Partial Public Class acMenu
             'Invoice Fields infor Filling
             Try
                 If chkField1.Checked = True Then
-                    Dim fieldName1 As Object = oApp.Range("FIELD_ONE_TEXT" & oSheetIndex).Cells(1).Value
-                    Dim fieldValue1 As Object = oApp.Range("FIELD_ONE_RATE1").Cells(1).Value
+                    Dim fieldAmount1 As Object = oApp.Range("FIELD_ONE_TEXT" & oSheetIndex).Cells(1).Value
+                    Dim fieldRate1 As Object = oApp.Range("FIELD_ONE_RATE1").Cells(1).Value
 
                     ' A missing or non-numeric value becomes 0, so CDbl below cannot fail on it.
-                    If fieldName1 Is Nothing Or Not IsNumeric(fieldName1) Then
-                        fieldName1 = 0
+                    If fieldAmount1 Is Nothing Or Not IsNumeric(fieldAmount1) Then
+                        fieldAmount1 = 0
                     End If
-                    If fieldValue1 Is Nothing Or Not IsNumeric(fieldValue1) Then
-                        fieldValue1 = 0
+                    If fieldRate1 Is Nothing Or Not IsNumeric(fieldRate1) Then
+                        fieldRate1 = 0
                     End If
                     With invoiceFieldInfo.Rows
                         ' The row order is InvoiceID, Name, Fix, Plus, Rate, Value. The sheet
                         ' amount goes into Value and the rate goes into Rate.
-                        .Add(oInvID, cmbFieldName1.Text, cmbFieldFix1.Text, cmbFieldPlus1.Text, CDbl(fieldValue1), CDbl(fieldName1))
+                        .Add(oInvID, cmbFieldName1.Text, cmbFieldFix1.Text, cmbFieldPlus1.Text, CDbl(fieldRate1), CDbl(fieldAmount1))
                     End With
 
                 Else
@@ -105,17 +105,17 @@ Partial Public Class acMenu
 
 
                 If chkField2.Checked = True Then
-                    Dim fieldName2 As Object = oApp.Range("FIELD_TWO_TEXT" & oSheetIndex).Cells(1).Value
-                    Dim fieldValue2 As Object = oApp.Range("FIELD_TWO_RATE1").Cells(1).Value
-                    If fieldName2 Is Nothing Or Not IsNumeric(fieldName2) Then
-                        fieldName2 = 0
+                    Dim fieldAmount2 As Object = oApp.Range("FIELD_TWO_TEXT" & oSheetIndex).Cells(1).Value
+                    Dim fieldRate2 As Object = oApp.Range("FIELD_TWO_RATE1").Cells(1).Value
+                    If fieldAmount2 Is Nothing Or Not IsNumeric(fieldAmount2) Then
+                        fieldAmount2 = 0
                     End If
-                    If fieldValue2 Is Nothing Or Not IsNumeric(fieldValue2) Then
-                        fieldValue2 = 0
+                    If fieldRate2 Is Nothing Or Not IsNumeric(fieldRate2) Then
+                        fieldRate2 = 0
                     End If
 
                     With invoiceFieldInfo.Rows
-                        .Add(oInvID, cmbFieldName2.Text, cmbFieldFix2.Text, cmbFieldPlus2.Text, CDbl(fieldValue2), CDbl(fieldName2))
+                        .Add(oInvID, cmbFieldName2.Text, cmbFieldFix2.Text, cmbFieldPlus2.Text, CDbl(fieldRate2), CDbl(fieldAmount2))
                     End With
 
                 Else
@@ -123,16 +123,16 @@ Partial Public Class acMenu
                 End If
 
                 If chkField3.Checked = True Then
-                    Dim fieldName3 As Object = oApp.Range("FIELD_THREE_TEXT" & oSheetIndex).Cells(1).Value
-                    Dim fieldValue3 As Object = oApp.Range("FIELD_THREE_RATE1").Cells(1).Value
-                    If fieldName3 Is Nothing Or Not IsNumeric(fieldName3) Then
-                        fieldName3 = 0
+                    Dim fieldAmount3 As Object = oApp.Range("FIELD_THREE_TEXT" & oSheetIndex).Cells(1).Value
+                    Dim fieldRate3 As Object = oApp.Range("FIELD_THREE_RATE1").Cells(1).Value
+                    If fieldAmount3 Is Nothing Or Not IsNumeric(fieldAmount3) Then
+                        fieldAmount3 = 0
                     End If
-                    If fieldValue3 Is Nothing Or Not IsNumeric(fieldValue3) Then
-                        fieldValue3 = 0
+                    If fieldRate3 Is Nothing Or Not IsNumeric(fieldRate3) Then
+                        fieldRate3 = 0
                     End If
                     With invoiceFieldInfo.Rows
-                        .Add(oInvID, cmbFieldName3.Text, cmbFieldFix3.Text, cmbFieldPlus3.Text, CDbl(fieldValue3), CDbl(fieldName3))
+                        .Add(oInvID, cmbFieldName3.Text, cmbFieldFix3.Text, cmbFieldPlus3.Text, CDbl(fieldRate3), CDbl(fieldAmount3))
                     End With
 
                 Else
@@ -140,16 +140,16 @@ Partial Public Class acMenu
                 End If
 
                 If chkField4.Checked = True Then
-                    Dim fieldName4 As Object = oApp.Range("FIELD_FOUR_TEXT" & oSheetIndex).Cells(1).Value
-                    Dim fieldValue4 As Object = oApp.Range("FIELD_FOUR_RATE1").Cells(1).Value
-                    If fieldName4 Is Nothing Or Not IsNumeric(fieldName4) Then
-                        fieldName4 = 0
+                    Dim fieldAmount4 As Object = oApp.Range("FIELD_FOUR_TEXT" & oSheetIndex).Cells(1).Value
+                    Dim fieldRate4 As Object = oApp.Range("FIELD_FOUR_RATE1").Cells(1).Value
+                    If fieldAmount4 Is Nothing Or Not IsNumeric(fieldAmount4) Then
+                        fieldAmount4 = 0
                     End If
-                    If fieldValue4 Is Nothing Or Not IsNumeric(fieldValue4) Then
-                        fieldValue4 = 0
+                    If fieldRate4 Is Nothing Or Not IsNumeric(fieldRate4) Then
+                        fieldRate4 = 0
                     End If
                     With invoiceFieldInfo.Rows
-                        .Add(oInvID, cmbFieldName4.Text, cmbFieldFix4.Text, cmbFieldPlus4.Text, CDbl(fieldValue4), CDbl(fieldName4))
+                        .Add(oInvID, cmbFieldName4.Text, cmbFieldFix4.Text, cmbFieldPlus4.Text, CDbl(fieldRate4), CDbl(fieldAmount4))
                     End With
 
                 Else
@@ -218,7 +218,7 @@ Partial Public Class acMenu
                 Dim oClientState As Object = oApp.Range("CLIENT_STATE" & oSheetIndex).Cells(1).Text
                 Dim oClientZip As Object = oApp.Range("CLIENT_ZIP" & oSheetIndex).Cells(1).Text
                 Dim oClientPhoneNo As Object = oApp.Range("CLIENT_CONTACT" & oSheetIndex).Cells(1).Text
-                Dim oClientPhoneNoL As Object = cmbClientContact.SelectedValue
+                Dim oClientEmail As Object = cmbClientContact.SelectedValue
                 Dim oSalesRep, oRefNo, oPONo, oClientCode As Object
 
                 'THIS Try Catch Block is used to pass the value of commonly used boxes if the textLenth is equal to zero
@@ -246,13 +246,13 @@ Partial Public Class acMenu
                     End If
                     ' SelectedValue is the only value here that may not be a string. If comparing
                     ' it to an empty string throws, the catch stores "NA".
-                    If oClientPhoneNoL = "" Then
-                        oClientPhoneNoL = "NA"
+                    If oClientEmail = "" Then
+                        oClientEmail = "NA"
                     End If
 
 
                 Catch ex As Exception
-                    oClientPhoneNoL = "NA"
+                    oClientEmail = "NA"
                 End Try
 
                 ' The same date is shown on the payment form and saved as the due date. When the
@@ -268,17 +268,17 @@ Partial Public Class acMenu
                 ' clients combo, so a selected value of 12 gives "CL-12", and the code comes from
                 ' the sheet.
                 If chkClientID.Checked = True Then
-                    oInvColdx = oApp.Range("CUSTOMER_ID_TEXT" & oSheetIndex).Cells(1).Text
+                    oCustomerID = oApp.Range("CUSTOMER_ID_TEXT" & oSheetIndex).Cells(1).Text
                     oClientCode = Globals.sheetTemplate3.cmbClient.SelectedValue
                 Else
-                    oInvColdx = "CL-" & cmbClients.SelectedValue
+                    oCustomerID = "CL-" & cmbClients.SelectedValue
                     oClientCode = oApp.Range("CUSTOMER_ID_TEXT" & oSheetIndex).Cells(1).Text
                 End If
 
                 Try
                     ' If no client code was found, the customer id is used in its place.
                     If oClientCode Is Nothing Then
-                        oClientCode = oInvColdx
+                        oClientCode = oCustomerID
                     End If
                 Catch ex As Exception
 
@@ -335,7 +335,7 @@ Partial Public Class acMenu
                     .txtInvoiceID.Text = oInvID
                     .txtCompany.Text = cmbCompany.Text
                     .txtClientCompany.Text = oClient
-                    .txtClientID.Text = oInvColdx
+                    .txtClientID.Text = oCustomerID
                     .txtInvoiceDate.Text = FormatDateTime(oInvDate, DateFormat.ShortDate).ToString
                     .txtTotalPayment.Text = oGrandTotal
                     .txtPaymentMode.Text = "Cash"
@@ -430,7 +430,7 @@ Partial Public Class acMenu
                 ' fields, payments and shipments be saved. Each date goes through FormatDateTime
                 ' then CDate to drop its time, so 14:20 on an invoice date is stored as midnight
                 ' of that day. The argument order must match the adapter's Insert signature.
-                oROutput = InvoiceMainTableAdapter.Insert(oInvID, cmbCompany.Text, CDate(FormatDateTime(oInvDate, DateFormat.ShortDate)), CDate(FormatDateTime(oPaymentDD, DateFormat.ShortDate)), oPONo, CDate(FormatDateTime(oDueDate, DateFormat.ShortDate)), oInvColdx, oClient, oClientCode, oClientAddress, oClientCity, oClientContact, oSalesRep, CDbl(oSubTot), oClientPhoneNoL, oClientZip, oClientPhoneNo, oRefNo, TaxAmount, DiscountAmount, CDbl(oGrandTotal), oPayMode, oShipMode, oNotes, lstLanguagePri.Text, lstLanguageSec.Text, CDbl(oShipCost), oPaidAmt, oBalDue)
+                oROutput = InvoiceMainTableAdapter.Insert(oInvID, cmbCompany.Text, CDate(FormatDateTime(oInvDate, DateFormat.ShortDate)), CDate(FormatDateTime(oPaymentDD, DateFormat.ShortDate)), oPONo, CDate(FormatDateTime(oDueDate, DateFormat.ShortDate)), oCustomerID, oClient, oClientCode, oClientAddress, oClientCity, oClientContact, oSalesRep, CDbl(oSubTot), oClientEmail, oClientZip, oClientPhoneNo, oRefNo, TaxAmount, DiscountAmount, CDbl(oGrandTotal), oPayMode, oShipMode, oNotes, lstLanguagePri.Text, lstLanguageSec.Text, CDbl(oShipCost), oPaidAmt, oBalDue)
 
             Catch ex As Exception
                 '_______________________________GENERALS_____________________________________
