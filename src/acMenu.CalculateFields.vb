@@ -55,11 +55,11 @@ Partial Public Class acMenu
                     ' Amount Part
                     Dim grandTotalCell As Excel.Range = .Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix)
                     Dim subTotalCell As Excel.Range = .Range("SUB_TOTAL_TEXT" & oDefinedNameSuffix)
-                    Dim fieldOneAmountCell As Excel.Range = .Range("FIELD_ONE_RATE1")
+                    Dim fieldOneRateCell As Excel.Range = .Range("FIELD_ONE_RATE1")
 
                     ' The raw rate text goes into the named rate cell, and the amount formula
                     ' below reads it from there.
-                    fieldOneAmountCell.Value = txtField1.Text
+                    fieldOneRateCell.Value = txtField1.Text
 
                     ' CDbl throws on empty or non-numeric text. That skips the remaining fields
                     ' and goes to the error handler below.
@@ -112,9 +112,9 @@ Partial Public Class acMenu
                     ' Amount Part
                     Dim grandTotalCell As Excel.Range = .Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix)
                     Dim subTotalCell As Excel.Range = .Range("SUB_TOTAL_TEXT" & oDefinedNameSuffix)
-                    Dim fieldTwoAmountCell As Excel.Range = .Range("FIELD_TWO_RATE1")
+                    Dim fieldTwoRateCell As Excel.Range = .Range("FIELD_TWO_RATE1")
 
-                    fieldTwoAmountCell.Value = txtField2.Text
+                    fieldTwoRateCell.Value = txtField2.Text
                     Dim fieldTwoAmount As Object = subTotalCell.Value * (CDbl(txtField2.Text) / 100)
 
                     With .Range("FIELD_TWO_LABEL" & oDefinedNameSuffix)
@@ -161,9 +161,9 @@ Partial Public Class acMenu
                     ' Amount Part
                     Dim grandTotalCell As Excel.Range = .Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix)
                     Dim subTotalCell As Excel.Range = .Range("SUB_TOTAL_TEXT" & oDefinedNameSuffix)
-                    Dim fieldThreeAmountCell As Excel.Range = .Range("FIELD_THREE_RATE1")
+                    Dim fieldThreeRateCell As Excel.Range = .Range("FIELD_THREE_RATE1")
 
-                    fieldThreeAmountCell.Value = txtField3.Text
+                    fieldThreeRateCell.Value = txtField3.Text
 
                     Dim fieldThreeAmount As Object = subTotalCell.Value * (CDbl(txtField3.Text) / 100)
 
@@ -212,9 +212,9 @@ Partial Public Class acMenu
                     ' Amount Part
                     Dim grandTotalCell As Excel.Range = .Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix)
                     Dim subTotalCell As Excel.Range = .Range("SUB_TOTAL_TEXT" & oDefinedNameSuffix)
-                    Dim fieldFourAmountCell As Excel.Range = .Range("FIELD_FOUR_RATE1")
+                    Dim fieldFourRateCell As Excel.Range = .Range("FIELD_FOUR_RATE1")
 
-                    fieldFourAmountCell.Value = txtField4.Text
+                    fieldFourRateCell.Value = txtField4.Text
 
                     Dim fieldFourAmount As Object = subTotalCell.Value * (CDbl(txtField4.Text) / 100)
 

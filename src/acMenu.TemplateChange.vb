@@ -10,7 +10,7 @@ Partial Public Class acMenu
     Public Sub changeTemplate()
         'This function transfers contents of range between sheets as well as between template ranges but the range which is to be selected isn't copied.
         Try
-            Dim x As Integer
+            Dim oPreviousSuffix As Integer
             Dim oSheetFrom As String
             Dim oSheetTo As String
             oXl.ActiveSheet.Unprotect(GlobalVariables.oRandomPass)
@@ -25,7 +25,7 @@ Partial Public Class acMenu
 
             '-----Store current Customer Template variables in the variable slots
             '-----it came from before storing them in new template range
-            x = oDefinedNameSuffix
+            oPreviousSuffix = oDefinedNameSuffix
             Select Case oDefinedNameSuffix
                 Case 1
                     oSheetFrom = "ONE"
@@ -89,37 +89,37 @@ Partial Public Class acMenu
             transferProductsRange(oSheetTo, oSheetFrom)
 
             ' A defined name whose value contains "#REF" has lost its cells, which marks the field
-            ' as off on that template. Comparing the new template (suffix) with the old one (x)
-            ' carries each field's on/off state across the switch, and touches only fields whose
-            ' state differs.
+            ' as off on that template. Comparing the new template (suffix) with the old one
+            ' (oPreviousSuffix) carries each field's on/off state across the switch, and touches
+            ' only fields whose state differs.
             If oXl.Names.Item("CUSTOMER_ID_LABEL" & oDefinedNameSuffix).Value.Contains("#REF") Then
-                If Not oXl.Names.Item("CUSTOMER_ID_LABEL" & x).Value.Contains("#REF") Then
+                If Not oXl.Names.Item("CUSTOMER_ID_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     ' The checkbox is set before it is passed in, so onOffFieldMid receives the
                     ' state the field is switching to.
                     Me.chkClientID.Checked = True
                     onOffFieldMid("CUSTOMER_ID_FIELD", "CUSTOMER_ID_LABEL", "CUSTOMER_ID_TEXT", chkClientID, cmbClients.SelectedValue)
                 End If
             Else
-                If oXl.Names.Item("CUSTOMER_ID_LABEL" & x).Value.Contains("#REF") Then
+                If oXl.Names.Item("CUSTOMER_ID_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkClientID.Checked = False
                     onOffFieldMid("CUSTOMER_ID_FIELD", "CUSTOMER_ID_LABEL", "CUSTOMER_ID_TEXT", chkClientID, cmbClients.SelectedValue)
                 End If
             End If
 
             If oXl.Names.Item("PO_NO_LABEL" & oDefinedNameSuffix).Value.Contains("#REF") Then
-                If Not oXl.Names.Item("PO_NO_LABEL" & x).Value.Contains("#REF") Then
+                If Not oXl.Names.Item("PO_NO_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkPO.Checked = True
                     onOffFieldMid("PO_NO_FIELD", "PO_NO_LABEL", "PO_NO_TEXT", chkPO, cmbPO.Text)
                 End If
             Else
-                If oXl.Names.Item("PO_NO_LABEL" & x).Value.Contains("#REF") Then
+                If oXl.Names.Item("PO_NO_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkPO.Checked = False
                     onOffFieldMid("PO_NO_FIELD", "PO_NO_LABEL", "PO_NO_TEXT", chkPO, cmbPO.Text)
                 End If
             End If
 
             If oXl.Names.Item("DUE_DATE_LABEL" & oDefinedNameSuffix).Value.Contains("#REF") Then
-                If Not oXl.Names.Item("DUE_DATE_LABEL" & x).Value.Contains("#REF") Then
+                If Not oXl.Names.Item("DUE_DATE_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkInvoiceDueDate.Checked = True
                     ' An empty or non-numeric days box makes CDbl throw, which ends the switch in
                     ' the Catch. An allowance of 30 puts the due date 30 days after the invoice
@@ -127,31 +127,31 @@ Partial Public Class acMenu
                     onOffFieldMid("DUE_DATE_FIELD", "DUE_DATE_LABEL", "DUE_DATE_TEXT", chkInvoiceDueDate, dateInvoice.Value.AddDays(CDbl(txtDueDaysAllowance.Text)))
                 End If
             Else
-                If oXl.Names.Item("DUE_DATE_LABEL" & x).Value.Contains("#REF") Then
+                If oXl.Names.Item("DUE_DATE_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkInvoiceDueDate.Checked = False
                     onOffFieldMid("DUE_DATE_FIELD", "DUE_DATE_LABEL", "DUE_DATE_TEXT", chkInvoiceDueDate, dateInvoice.Value.AddDays(CDbl(txtDueDaysAllowance.Text)))
                 End If
             End If
 
             If oXl.Names.Item("REF_NO_LABEL" & oDefinedNameSuffix).Value.Contains("#REF") Then
-                If Not oXl.Names.Item("REF_NO_LABEL" & x).Value.Contains("#REF") Then
+                If Not oXl.Names.Item("REF_NO_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkRefNo.Checked = True
                     onOffFieldMid("REF_NO_FIELD", "REF_NO_LABEL", "REF_NO_TEXT", chkRefNo, cmbRef.Text)
                 End If
             Else
-                If oXl.Names.Item("REF_NO_LABEL" & x).Value.Contains("#REF") Then
+                If oXl.Names.Item("REF_NO_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkRefNo.Checked = False
                     onOffFieldMid("REF_NO_FIELD", "REF_NO_LABEL", "REF_NO_TEXT", chkRefNo, cmbRef.Text)
                 End If
             End If
 
             If oXl.Names.Item("SALES_REP_LABEL" & oDefinedNameSuffix).Value.Contains("#REF") Then
-                If Not oXl.Names.Item("SALES_REP_LABEL" & x).Value.Contains("#REF") Then
+                If Not oXl.Names.Item("SALES_REP_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkSalesRep.Checked = True
                     onOffFieldMid("SALES_REP_FIELD", "SALES_REP_LABEL", "SALES_REP_TEXT", chkSalesRep, cmbSalesRep.Text)
                 End If
             Else
-                If oXl.Names.Item("SALES_REP_LABEL" & x).Value.Contains("#REF") Then
+                If oXl.Names.Item("SALES_REP_LABEL" & oPreviousSuffix).Value.Contains("#REF") Then
                     Me.chkSalesRep.Checked = False
                     onOffFieldMid("SALES_REP_FIELD", "SALES_REP_LABEL", "SALES_REP_TEXT", chkSalesRep, cmbSalesRep.Text)
                 End If
