@@ -25,17 +25,17 @@ Public Class eventReports
                 dateStart.Value = Today().AddDays(-29)
                 dateEnd.Value = Today()
             Case 4
-                Dim todayDate As DateTime
-                todayDate = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
-                dateStart.Value = todayDate
+                Dim firstOfMonth As DateTime
+                firstOfMonth = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
+                dateStart.Value = firstOfMonth
                 ' This gives the last day of the month, e.g. 2/1/2024 becomes 2/29/2024.
-                dateEnd.Value = todayDate.AddMonths(1).AddDays(-1)
+                dateEnd.Value = firstOfMonth.AddMonths(1).AddDays(-1)
             Case 5
                 Dim pMonth As DateTime
-                Dim todayDate As DateTime
-                todayDate = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
+                Dim firstOfMonth As DateTime
+                firstOfMonth = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
                 ' AddMonths rolls the year back, so January gives December of the previous year.
-                pMonth = todayDate.AddMonths(-1)
+                pMonth = firstOfMonth.AddMonths(-1)
                 dateStart.Value = pMonth
                 dateEnd.Value = pMonth.AddMonths(1).AddDays(-1)
             Case 6
@@ -53,17 +53,17 @@ Public Class eventReports
         searchInvoice()
     End Sub
     Public Function oQueryBetween(ByVal val1 As Object, ByVal val2 As Object, ByVal dateOrID As Object, ByVal stringToFormat As Object) As String
-        Dim a1, a2 As Object
+        Dim toValue, fromValue As Object
         ''
         If isMaxDate(val1, val2) Then
-            a1 = val1
-            a2 = val2
+            toValue = val1
+            fromValue = val2
         Else
-            a1 = val2
-            a2 = val1
+            toValue = val2
+            fromValue = val1
         End If
         ''
-        Return String.Format(stringToFormat, a2, a1, dateOrID)
+        Return String.Format(stringToFormat, fromValue, toValue, dateOrID)
         '{2} >= #{0:M/dd/yyyy}# AND {2} <= #{1:M/dd/yyyy} 23:59:59#
     End Function
     Private Function isMaxDate(ByVal TargetDate As String, ByVal SecondaryDate As String) As Boolean

@@ -34,13 +34,13 @@ Public Class frmDBItemList
             ' insert, leaves currentInvoiceBodyRecordID at 0 so the error branch below reports it.
             Dim itemID As Object = gridRecords.SelectedRows(0).Cells(0).Value
             itemName = gridRecords.SelectedRows(0).Cells(1).Value
-            Dim invoiceIDNow As Integer = txtItemQty.Text
+            Dim quantity As Integer = txtItemQty.Text
             Dim costPerItem As Double = gridRecords.SelectedRows(0).Cells(2).Value
             ' Line total is quantity times unit price, e.g. 3 × 12.5 = 37.5.
-            Dim priceOfQuentity As Double = invoiceIDNow * costPerItem
+            Dim priceOfQuantity As Double = quantity * costPerItem
             currentInvoiceBodyRecordID = Me.TableAdapterManager.InvoiceBodyTableAdapter.Insert(itemID,
                                 FormatDateTime(txtInvoiceDate.Value, DateFormat.ShortDate),
-                              txtInvoiceID.Text, itemName, invoiceIDNow.ToString, costPerItem.ToString, priceOfQuentity.ToString)
+                              txtInvoiceID.Text, itemName, quantity.ToString, costPerItem.ToString, priceOfQuantity.ToString)
         Catch ex As Exception
             errorDetail = ex.ToString
         End Try

@@ -130,16 +130,16 @@ Partial Class frmInvoice
                 dateFrom.Value = Today.AddDays(-29)
                 dateTo.Value = Today
             Case 4  'This month
-                Dim todayDate As DateTime = New DateTime(Date.Now.Year, Date.Now.Month, 1)
-                dateFrom.Value = todayDate
+                Dim firstOfMonth As DateTime = New DateTime(Date.Now.Year, Date.Now.Month, 1)
+                dateFrom.Value = firstOfMonth
                 ' The first of next month minus one day is the month's last day: 30 in a 30-day
                 ' month, 28 or 29 in February.
-                dateTo.Value = todayDate.AddMonths(1).AddDays(-1)
+                dateTo.Value = firstOfMonth.AddMonths(1).AddDays(-1)
             Case 5  'Last Month
-                Dim todayDate As DateTime = New DateTime(Date.Now.Year, Date.Now.Month, 1)
+                Dim firstOfMonth As DateTime = New DateTime(Date.Now.Year, Date.Now.Month, 1)
                 ' AddMonths(-1) from the first of January lands on the first of December of the
                 ' previous year.
-                Dim lastMonth As DateTime = todayDate.AddMonths(-1)
+                Dim lastMonth As DateTime = firstOfMonth.AddMonths(-1)
                 dateFrom.Value = lastMonth
                 dateTo.Value = lastMonth.AddMonths(1).AddDays(-1)
             Case 6  'This year

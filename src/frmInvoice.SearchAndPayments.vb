@@ -319,19 +319,19 @@ Partial Public Class frmInvoice
         ' Numbers are ordered so the smaller goes to {0} and the larger to {1}; for 20 and 10, {0}
         ' is 10 and {1} is 20. When neither side parses as a number, or both are equal, the values
         ' keep the order they were passed in.
-        Dim val4, val5
+        Dim smallVal, bigVal
 
         If isMaxNumber(val1, val2) Then
-            val5 = val1
-            val4 = val2
+            bigVal = val1
+            smallVal = val2
         Else
-            val5 = val2
-            val4 = val1
+            bigVal = val2
+            smallVal = val1
         End If
 
         ' Placeholders are {0} lower value, {1} upper value, {2} the selected name, {3} the range
         ' column and {4} the name column.
-        Return String.Format(stringToFormat, val4, val5, val3, dateOrID, otherColumn)
+        Return String.Format(stringToFormat, smallVal, bigVal, val3, dateOrID, otherColumn)
     End Function
 
     Private Sub btnFilterList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterList.Click
@@ -414,17 +414,17 @@ Partial Public Class frmInvoice
     Sub editInvoice()
         Try
             '******************************************************************** Filter Details Tables 
-            Dim column2 As String = CStr(gridInvoice.CurrentRow.Cells(0).Value)
+            Dim invoiceID As String = CStr(gridInvoice.CurrentRow.Cells(0).Value)
 
             ' The first grid column is taken as the invoice ID, and all four detail sources filter
             ' on it. With no current row the call throws and the catch asks the user to select
             ' one.
-            InvoiceBodyBindingSource.Filter = "InvoiceID = '" & column2 & "'"
+            InvoiceBodyBindingSource.Filter = "InvoiceID = '" & invoiceID & "'"
             ' The payment filter has to be set before chkPayment runs. chkPayment counts
             ' gridPayment rows, and those reflect only this invoice once this filter applies.
-            InvoicePaymentBindingSource.Filter = "InvoiceID = '" & column2 & "'"
-            InvoiceShipmentBindingSource.Filter = "InvoiceID = '" & column2 & "'"
-            InvoiceFieldsBindingSource.Filter = "InvoiceID = '" & column2 & "'"
+            InvoicePaymentBindingSource.Filter = "InvoiceID = '" & invoiceID & "'"
+            InvoiceShipmentBindingSource.Filter = "InvoiceID = '" & invoiceID & "'"
+            InvoiceFieldsBindingSource.Filter = "InvoiceID = '" & invoiceID & "'"
             '******************************************************************** End Of Filter Details Tables 
             '---------------------------------------------- If there is no payment enable editing invoice
 

@@ -218,15 +218,15 @@ Partial Public Class frmInvoice
             If message.dialogResult = DialogResult.Yes Then
 
                 Try
-                    Dim ex As Double = 0
-                    If Not lblShippingCharge.Text = "" Then ex = CDbl(lblShippingCharge.Text)
+                    Dim existShipCost As Double = 0
+                    If Not lblShippingCharge.Text = "" Then existShipCost = CDbl(lblShippingCharge.Text)
 
                     With Me
                         Try
                             ' A failed removal is ignored, and the save and recalculation still
                             ' run.
                             .InvoiceShipmentBindingSource.RemoveCurrent()
-                        Catch ex2 As Exception
+                        Catch ex As Exception
 
                         End Try
                         .InvoiceShipmentBindingSource.EndEdit()
