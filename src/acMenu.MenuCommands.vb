@@ -449,8 +449,8 @@ Partial Class acMenu
     'Item/Product to be added in Excel Workbook
     Private Sub ItemProductToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemProductToolStripMenuItem.Click
         'First Create a Item record in the Database 
-        Dim rCreateClientRec As New frmCreateProduct()
-        rCreateClientRec.ShowDialog()
+        Dim rCreateProductRec As New frmCreateProduct()
+        rCreateProductRec.ShowDialog()
         With Globals.sheetTemplate3
             Try
                 .ProductsTableAdapter.Fill(.Excel_Billing_Software_DB1DataSet.Products)

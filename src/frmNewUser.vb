@@ -25,7 +25,7 @@ Public Class frmNewUser
             obj = Nothing
             txtNewUser.Focus()
             txtNewUser.SelectAll()
-        ElseIf userAvailable() Then
+        ElseIf userExists() Then
             Dim obj As New frmAlrtLbl
             message.Show(obj.lblAlrtTxtEntrDiffID.Text, MessageBoxButtons.OK)
             obj = Nothing
@@ -54,14 +54,14 @@ Public Class frmNewUser
         End If
     End Sub
 
-    Public Function userAvailable() As Boolean
+    Public Function userExists() As Boolean
         Dim idx As Integer
         Dim Name As String = txtNewUser.Text
 
-        userAvailable = True
+        userExists = True
         idx = UserMasterBindingSource.Find("Name", Name)
 
-        If idx < 0 Then userAvailable = False
+        If idx < 0 Then userExists = False
 
     End Function
 

@@ -46,22 +46,22 @@ Public Class frmPaymentMode
 
     Private Sub btnSavePM_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
 
-        Dim oAlertMsgButtonText As String = "Edit"
-        Dim oAlertMsgButtonAllowed As Boolean = GlobalVariables.oAllowEdit
+        Dim oOperation As String = "Edit"
+        Dim oAllowed As Boolean = GlobalVariables.oAllowEdit
         ' oEvent is matched by substring, so "Payment Mode Deleted" selects the delete right and
         ' "New Payment Mode Added" the add right; any other value, including "" after a save, is
         ' checked as an edit.
         If oEvent.Contains("Del") Then
-            oAlertMsgButtonText = "Delete"
-            oAlertMsgButtonAllowed = GlobalVariables.oAllowDelete
+            oOperation = "Delete"
+            oAllowed = GlobalVariables.oAllowDelete
         ElseIf oEvent.Contains("Add") Then
-            oAlertMsgButtonText = "Add New"
-            oAlertMsgButtonAllowed = GlobalVariables.oAllowNew
+            oOperation = "Add New"
+            oAllowed = GlobalVariables.oAllowNew
         End If
 
         'test if user is Authorized to Edit
         Dim oAlertMsgLabel As New frmAlrtLbl
-        If chkAuthorization(oAlertMsgButtonAllowed, oAlertMsgLabel.lblAlrtTxtPaymodeDtlNotAuth.Text & oAlertMsgButtonText & oAlertMsgLabel.lblAlrtTxtPayModeDtl.Text & vbCrLf & oAlertMsgLabel.lblAlrtTxtLoginAsAdmin.Text) = False Then
+        If chkAuthorization(oAllowed, oAlertMsgLabel.lblAlrtTxtPaymodeDtlNotAuth.Text & oOperation & oAlertMsgLabel.lblAlrtTxtPayModeDtl.Text & vbCrLf & oAlertMsgLabel.lblAlrtTxtLoginAsAdmin.Text) = False Then
             ' A refused change is undone and the table refilled from the database, because a
             ' navigator delete has already removed the row locally and CancelEdit alone would not
             ' bring it back.
@@ -71,7 +71,7 @@ Public Class frmPaymentMode
         End If
 
         'Check whether the Payment mode already in avaiable
-        If oAlertMsgButtonText = "Add New" Then
+        If oOperation = "Add New" Then
             ' The duplicate check runs only for additions, so an edit may rename a mode to an
             ' existing name.
             If GlobalClass.checkAvailablity(PaymentModeBindingSource, "Type", TypeTextBox.Text) = True Then
@@ -94,9 +94,9 @@ Public Class frmPaymentMode
             If changeCount > 0 Then
                 resetDataToGrid()
 
-                If oAlertMsgButtonText = "Add New" Then
+                If oOperation = "Add New" Then
                     message.Show(oAlertMsgLabel.lblAlrtNewPayAdd.Text, MessageBoxButtons.OK)
-                ElseIf oAlertMsgButtonText = "Delete" Then
+                ElseIf oOperation = "Delete" Then
                     message.Show(oAlertMsgLabel.lblAlrtTxtDeletePayMod.Text, MessageBoxButtons.OK)
                 Else
                     message.Show(oAlertMsgLabel.lblAlrtTxtAllChabgesSave.Text, MessageBoxButtons.OK)

@@ -62,10 +62,9 @@ Partial Public Class sheetTemplate2
     End Sub
     Public Function calculateTop() As Double
         Dim totalHeight As Double
-        Const CW = 1
         ' Row heights are summed from row 1 through the cell's own row, inclusive.
-        For lw_Point = CW To oCell.Row
-            totalHeight += Rows(lw_Point).Height
+        For i As Integer = 1 To oCell.Row
+            totalHeight += Rows(i).Height
         Next
         Return totalHeight
     End Function
