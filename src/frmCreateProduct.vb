@@ -1,12 +1,12 @@
 Public Class frmCreateProduct
 
-    Private Sub frmCreateCompany_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmCreateProduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This runs on every close, including the LinkLabel1 cancel path, so oShowWizard is set
         ' even when nothing was saved.
         GlobalVariables.oShowWizard = True
     End Sub
 
-    Private Sub frmCreateCompany_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCreateProduct_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This fills Products so that the duplicate-name check, which is given
         ' ProductsBindingSource bound to this table, compares against the stored rows.
         Me.ProductsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Products)

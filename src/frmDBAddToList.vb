@@ -9,7 +9,7 @@ Public Class frmDBAddToList
     ''' ClearBeforeFill is set on each adapter, so a reload replaces the rows rather than appending
     ''' to them.
     ''' </summary>
-    Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDBAddToList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PaymentModeTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.PaymentMode)
         Me.ProductsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Products)
         Me.SalesPersonalsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.SalesPersonals)
@@ -53,14 +53,14 @@ Public Class frmDBAddToList
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterCust.Click
+    Private Sub btnFilterCust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterCust.Click
         ' Doubling quotes keeps names like O'Neil from breaking the filter expression, and the
         ' stars make it a contains match. The combo shares this BindingSource, so the filter
         ' narrows both the grid and the combo list.
         ClientsBindingSource.Filter = "Name LIKE '*" & cmbRecordsByCust.Text.Replace("'", "''") & "*'"
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetCust.Click
+    Private Sub btnResetCust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetCust.Click
         ' Nothing removes the filter and shows every row again.
         ClientsBindingSource.Filter = Nothing
     End Sub
@@ -138,7 +138,7 @@ Public Class frmDBAddToList
         btnClose.PerformClick()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         btnClose.PerformClick()
     End Sub
 

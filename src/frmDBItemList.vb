@@ -12,7 +12,7 @@ Public Class frmDBItemList
         CType(bs, System.ComponentModel.ISupportInitialize).BeginInit()
     End Sub
 
-    Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDBItemList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ProductsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Products)
     End Sub
 
@@ -77,7 +77,7 @@ Public Class frmDBItemList
         Me.ProductsBindingSource.Filter = Nothing
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseItems.Click
+    Private Sub btnCloseItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseItems.Click
         Me.Close()
     End Sub
 

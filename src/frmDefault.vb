@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class frmDefault
 
-    Private Sub frmReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDefault_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ClientsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Clients)
         Me.CompanyTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Company)
         Me.FieldsTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.Fields)

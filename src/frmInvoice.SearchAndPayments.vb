@@ -472,7 +472,7 @@ Partial Public Class frmInvoice
 
         Return boolan
     End Function
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseIt.Click
+    Private Sub btnCloseIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseIt.Click
         GlobalVariables.oPrindAndLoad = False
         Close()
     End Sub

@@ -57,7 +57,7 @@ Public Class frmLogin
 
     End Sub
 
-    Private Sub frmDBEditor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLogin_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.DefaultUserTableAdapter.Fill(Me.Excel_Billing_Software_DB1DataSet.defaultUser)
             oCloseApp = False

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Public Class frmPrintSettings
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         GlobalVariables.oShowPrintDialog = Not chkShowPrintDialog.Checked
         GlobalVariables.oExportOrPrint = "Print"
         GlobalVariables.oPrinter = cmbPrinterList.Text
@@ -89,7 +89,7 @@ Public Class frmPrintSettings
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         GlobalVariables.oExportOrPrint = ""
         Me.Close()
     End Sub

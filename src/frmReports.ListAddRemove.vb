@@ -86,7 +86,7 @@ Partial Public Class frmReports
         Me.Close()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllCompanySales.Click
+    Private Sub btnDelAllCompanySales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllCompanySales.Click
         ' Empties the whole chosen sales list at once, with no confirmation. The source list
         ' lstCompanySales is left untouched.
         lstFinalCompanySales.Items.Clear()
@@ -106,7 +106,7 @@ Partial Public Class frmReports
         End If
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddAllCompanyCust.Click
+    Private Sub btnAddAllCompanyCust_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddAllCompanyCust.Click
         For Each drv As DataRowView In lstCompanyCust.Items
             If lstFinalCompanyCust.Items.Contains(drv("Name").ToString) = False Then
                 lstFinalCompanyCust.Items.Add(drv("Name").ToString)
@@ -114,7 +114,7 @@ Partial Public Class frmReports
         Next
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddAllCompanySR.Click
+    Private Sub btnAddAllCompanySR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddAllCompanySR.Click
         For Each drv As DataRowView In lstCompanySR.Items
             If lstFinalCompanySR.Items.Contains(drv("Name").ToString) = False Then
                 lstFinalCompanySR.Items.Add(drv("Name").ToString)
