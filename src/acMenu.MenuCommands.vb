@@ -476,21 +476,21 @@ Partial Class acMenu
         ' never starts with a point.
         If Asc(e.KeyChar) = 46 And txtDataBox.Text.Length = 0 Then e.Handled = True
         'Only Numbers and Backspace are allowed
-        If (Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
+        If (Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
     End Sub
 
     Private Sub txtShipCost_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtShipCost.KeyPress
         Dim txtDataBox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
         If Asc(e.KeyChar) = 46 And txtDataBox.Text.Length = 0 Then e.Handled = True
         'Only Numbers and Backspace are allowed with decimal point
-        If (Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
+        If (Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
     End Sub
 
     Private Sub txtDueDaysAllowance_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDueDaysAllowance.KeyPress
         Dim txtDataBox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
         If Asc(e.KeyChar) = 46 And txtDataBox.Text.Length = 0 Then e.Handled = True
         'Only Numbers and Backspace are allowed
-        If (Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
+        If (Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46) AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
     End Sub
     'Activation and Deactivation
     Private Sub tlbDeactivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbDeactivate.Click

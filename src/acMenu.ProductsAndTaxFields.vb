@@ -44,7 +44,7 @@ Partial Public Class acMenu
                 If leftQuant < 0 Then
                     Dim OFrm As New frmAlrtLbl
                     message.Show(OFrm.lblAlrtTxtThereIs.Text & stockQuant & OFrm.lblAlrtTxtItemAvlblInStock.Text & txtQty.Value & OFrm.lblAlrtTxtItems.Text, Windows.Forms.MessageBoxButtons.YesNo)
-                    If message.dialogResult = 7 Then ' 7 means NO
+                    If message.dialogResult = Windows.Forms.DialogResult.No Then
                         ' set the focus in quantity so that the user could set the quantity again
                         txtQty.Focus()
                         ' Exit Sub here still runs the outer Finally, so the sheet is protected
@@ -56,7 +56,7 @@ Partial Public Class acMenu
                 ElseIf leftQuant <= notifyQuant Then ' If after add product item remaining qantity is less than notify quantity
                     Dim OFrm1 As New frmAlrtLbl
                     message.Show(OFrm1.lblAlrtTxtThereIs.Text & stockQuant & OFrm1.lblAlrtTxtAvlblInStock.Text & notifyQuant & OFrm1.lblAlrtTxtAftrAdding.Text & txtQty.Value & OFrm1.lblAlrtTxtOnly.Text & leftQuant & OFrm1.lblAlrtTxtCncleToAdjstQuant.Text, Windows.Forms.MessageBoxButtons.YesNo)
-                    If message.dialogResult = 7 Then ' 7 means NO
+                    If message.dialogResult = Windows.Forms.DialogResult.No Then
                         txtQty.Focus()
                         Exit Sub
                     End If
@@ -64,7 +64,7 @@ Partial Public Class acMenu
                 ElseIf stockQuant <= notifyQuant Then ' rejects item avaliability in the stock with notification time
                     Dim OFrm2 As New frmAlrtLbl
                     message.Show(OFrm2.lblAlrtTxtThereIs.Text & stockQuant & OFrm2.lblAlrtTxtAvlblInStock.Text & notifyQuant & OFrm2.lblAlrtTxtLesItemUChngIt.Text, Windows.Forms.MessageBoxButtons.YesNo)
-                    If message.dialogResult = 7 Then ' 7 means NO
+                    If message.dialogResult = Windows.Forms.DialogResult.No Then
                         txtQty.Focus()
                         Exit Sub
                     End If

@@ -268,7 +268,7 @@ Public Class frmProducts
         ' A leading '.' is rejected. Only Enter (13), Backspace (8), '.' and digits are let
         ' through.
         If Asc(e.KeyChar) = 46 And tb.Text.Length = 0 Then e.Handled = True
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
@@ -276,7 +276,7 @@ Public Class frmProducts
     Private Sub txtWarn_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWarn.KeyPress
         Dim tb As TextBox = CType(sender, TextBox)
         If Asc(e.KeyChar) = 46 And tb.Text.Length = 0 Then e.Handled = True
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
@@ -284,7 +284,7 @@ Public Class frmProducts
     Private Sub txtProductMRP_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductMRP.KeyPress
         Dim tb As TextBox = CType(sender, TextBox)
         If Asc(e.KeyChar) = 46 And tb.Text.Length = 0 Then e.Handled = True
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
 
@@ -293,7 +293,7 @@ Public Class frmProducts
     Private Sub txtProductUnitprice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductUnitprice.KeyPress
         Dim tb As TextBox = CType(sender, TextBox)
         If Asc(e.KeyChar) = 46 And tb.Text.Length = 0 Then e.Handled = True
-        If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
+        If Not Asc(e.KeyChar) = Keys.Enter AndAlso Not Asc(e.KeyChar) = Keys.Back AndAlso Not Asc(e.KeyChar) = 46 AndAlso Not IsNumeric(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
