@@ -6,9 +6,9 @@ Partial Public Class frmReports
     Public Sub formatTable(ByVal oRange As Excel.Range)
         oRange.Select()
 
-        ' Jumps from the passed cell down to the last filled cell in its column (xlDown), so a
-        ' blank cell partway down ends the table early.
-        oRange.Application.Selection.End(-4121).Select()
+        ' Jumps from the passed cell down to the last filled cell in its column, so a blank cell
+        ' partway down ends the table early.
+        oRange.Application.Selection.End(Excel.XlDirection.xlDown).Select()
         Dim End_Point As Excel.Range
         End_Point = oRange.Application.Selection
 
@@ -17,48 +17,47 @@ Partial Public Class frmReports
         End_Point = oRange.Application.Range("A10:K" & End_Point.Row)
         End_Point.Select()
         With End_Point.Application
-            ' Clears both diagonals (xlNone) so that earlier diagonal borders do not show through.
-            .Selection.Borders(5).LineStyle = -4142
-            .Selection.Borders(6).LineStyle = -4142
+            ' Clears both diagonals so that earlier diagonal borders do not show through.
+            .Selection.Borders(Excel.XlBordersIndex.xlDiagonalDown).LineStyle = Excel.XlLineStyle.xlLineStyleNone
+            .Selection.Borders(Excel.XlBordersIndex.xlDiagonalUp).LineStyle = Excel.XlLineStyle.xlLineStyleNone
 
-            ' Left, top, bottom and right edges each get a thin (Weight 2) dotted line in the
-            ' automatic colour.
-            With .Selection.Borders(7)
-                .LineStyle = -4118
-                .ColorIndex = -4105
+            ' Left, top, bottom and right edges each get a thin dotted line in the automatic colour.
+            With .Selection.Borders(Excel.XlBordersIndex.xlEdgeLeft)
+                .LineStyle = Excel.XlLineStyle.xlDot
+                .ColorIndex = Excel.XlColorIndex.xlColorIndexAutomatic
                 .TintAndShade = 0
-                .Weight = 2
+                .Weight = Excel.XlBorderWeight.xlThin
             End With
 
-            With .Selection.Borders(8)
-                .LineStyle = -4118
-                .ColorIndex = -4105
+            With .Selection.Borders(Excel.XlBordersIndex.xlEdgeTop)
+                .LineStyle = Excel.XlLineStyle.xlDot
+                .ColorIndex = Excel.XlColorIndex.xlColorIndexAutomatic
                 .TintAndShade = 0
-                .Weight = 2
+                .Weight = Excel.XlBorderWeight.xlThin
             End With
 
-            With .Selection.Borders(9)
-                .LineStyle = -4118
-                .ColorIndex = -4105
+            With .Selection.Borders(Excel.XlBordersIndex.xlEdgeBottom)
+                .LineStyle = Excel.XlLineStyle.xlDot
+                .ColorIndex = Excel.XlColorIndex.xlColorIndexAutomatic
                 .TintAndShade = 0
-                .Weight = 2
+                .Weight = Excel.XlBorderWeight.xlThin
             End With
 
-            With .Selection.Borders(10)
-                .LineStyle = -4118
-                .ColorIndex = -4105
+            With .Selection.Borders(Excel.XlBordersIndex.xlEdgeRight)
+                .LineStyle = Excel.XlLineStyle.xlDot
+                .ColorIndex = Excel.XlColorIndex.xlColorIndexAutomatic
                 .TintAndShade = 0
-                .Weight = 2
+                .Weight = Excel.XlBorderWeight.xlThin
             End With
 
             ' Inside vertical lines are removed, so only the row separators show inside the box.
-            .Selection.Borders(11).LineStyle = -4142
+            .Selection.Borders(Excel.XlBordersIndex.xlInsideVertical).LineStyle = Excel.XlLineStyle.xlLineStyleNone
 
-            With .Selection.Borders(12)
-                .LineStyle = -4118
-                .ColorIndex = -4105
+            With .Selection.Borders(Excel.XlBordersIndex.xlInsideHorizontal)
+                .LineStyle = Excel.XlLineStyle.xlDot
+                .ColorIndex = Excel.XlColorIndex.xlColorIndexAutomatic
                 .TintAndShade = 0
-                .Weight = 2
+                .Weight = Excel.XlBorderWeight.xlThin
             End With
 
         End With
