@@ -42,9 +42,7 @@ Partial Public Class acMenu
             ' failed read above.
             OnOffAllInvoiceFields(defaultRefNo, defaultSalesReps, defaultPO, True, defaultDueDate, defaultClientID)
             cmbFieldName1.Text = defaultTax
-            'If: wizardMode is ON
-            '    set default name as the one being used in the wizard. (make sense no?)
-            'End If
+            ' With the wizard's values chosen, its company and client replace the stored defaults.
             If useWizardValuesOverDefault = True Then
                 defaultCompany = wizardCompany
                 defaultClient = wizardClient

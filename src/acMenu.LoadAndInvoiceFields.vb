@@ -8,7 +8,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "OnOff All Invoice Fields"
-    'Identifier: AR00001
     Public Sub OnOffAllInvoiceFields(ByVal refNo As Boolean, ByVal salesRep As Boolean, ByVal poNo As Boolean, ByVal shipmentCost As Boolean, ByVal dueDate As Boolean, ByVal clientID As Boolean)
         Try
             ' oXl is only assigned during the first load, so Excel events and screen updating are
@@ -82,7 +81,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "getAndLoad Company Record"
-    'Identifier: AR00XX
     Public Sub getAndLoadCompanyRecord()
 
         With Globals.sheetTemplate3
@@ -157,7 +155,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "Load Wizard OnOff"
-    'Identifier: AR00X4
 
     Public Sub loadWizardOnOff(ByVal showDialog As Boolean)
         Try
@@ -183,7 +180,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "Load Event for Template 3"
-    'Identifier: ---AXR3
     Private Sub acMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         chkLoad = True
 
@@ -314,7 +310,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "setWizardValues"
-    'Identifier: AR00XX
     Public Sub setWizardValues()
         ' Each assignment is independent, so a bad wizard value leaves only that control
         ' unchanged.
@@ -331,7 +326,6 @@ Partial Public Class acMenu
 
 #End Region
 #Region "Date Invoice ValueChanged"
-    'Identifier: AR00XX
     Private Sub dateInvoice_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dateInvoice.ValueChanged
         ' Dates set before oXl exists are not written here. setInvoiceFields writes them at the
         ' end of the load.
@@ -351,7 +345,6 @@ setDueDays:
     End Sub
 #End Region
 #Region "Set Invoice Fields"
-    'Identifier: AR00XX
     Public Sub setInvoiceFields()
         ' A failed write is skipped and the next line still runs, so the sheet is protected again
         ' at the end.
@@ -377,7 +370,6 @@ setDueDays:
     End Sub
 #End Region
 #Region "Company Name Selected Index Changed"
-    'Identifier: AR00XX
     Private Sub cmbCompany_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCompany.SelectionChangeCommitted
 
         If oXl Is Nothing Then GoTo hideError
@@ -388,7 +380,6 @@ hideError:
 
 #End Region
 #Region "chkProductRange"
-    'Identifier: AR00XX
     Public Function chkProductRange(ByVal oCell As Excel.Range) As Boolean
         chkProductRange = False
         For Each pCell As Excel.Range In oXl.Range("PRODUCT_RANGE" & oDefinedNameSuffix)
