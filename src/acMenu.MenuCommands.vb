@@ -58,7 +58,7 @@ Partial Class acMenu
         ' The folder comes from the print settings dialog, so "Out" and invoice "13" give
         ' "Out\13"; Text is the cell as displayed, so the name follows the sheet's number and date
         ' formatting.
-        Dim strFileName As String = CStr(oExportOrPrint & "\" & oInvoiceNo)
+        Dim strFileName As String = oExportOrPrint & "\" & oInvoiceNo
         If oSuffixInvoiceDate Then strFileName = strFileName & "_" & CStr(dtInvoiceDate).Replace("/", "-") & ".pdf"
         oXl.ActiveSheet.ExportAsFixedFormat(Type:=Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, Filename:=strFileName, Quality:=Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, IncludeDocProperties:=False, IgnorePrintAreas:=False, OpenAfterPublish:=False)
     End Sub

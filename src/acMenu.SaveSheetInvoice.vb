@@ -336,7 +336,7 @@ Partial Public Class acMenu
                     .txtCompany.Text = cmbCompany.Text
                     .txtClientCompany.Text = oClient
                     .txtClientID.Text = oCustomerID
-                    .txtInvoiceDate.Text = FormatDateTime(oInvDate, DateFormat.ShortDate).ToString
+                    .txtInvoiceDate.Text = FormatDateTime(oInvDate, DateFormat.ShortDate)
                     .txtTotalPayment.Text = oGrandTotal
                     .txtPaymentMode.Text = "Cash"
                     .txtPaymentDate.Value = oDueDate

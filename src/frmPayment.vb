@@ -97,7 +97,7 @@ Public Class frmPayment
                 GlobalVariables.oPaymentDT.Rows.Add(Me.txtInvoiceID.Text, _
                                                         FormatDateTime(CDate(Me.txtInvoiceDate.Text), _
                                                                        DateFormat.ShortDate), _
-                                                        CDbl(ttl_Amt), _
+                                                        ttl_Amt, _
                                                         oMark, _
                                                         FormatDateTime(Me.txtPaymentDate.Value, DateFormat.ShortDate), _
                                                         paid_Amt, _
@@ -149,7 +149,7 @@ Public Class frmPayment
             ' An empty charge is written back as 0, which fires TextChanged and recomputes the
             ' balance.
             If Me.txtShipmentCharge.Text.Length = 0 Then
-                Me.txtShipmentCharge.Text = CInt(0)
+                Me.txtShipmentCharge.Text = "0"
             End If
 
             shipCharge = CDbl(Me.txtShipmentCharge.Text)
@@ -224,7 +224,7 @@ Public Class frmPayment
                 GlobalVariables.oShipmentDT.Rows.Add(Me.txtInvoiceID.Text, _
                                                         shipMark, _
                                                         FormatDateTime(Me.txtShipmentDate.Value, DateFormat.ShortDate), _
-                                                        CDbl(shipCharge), _
+                                                        shipCharge, _
                                                         Me.txtShipmentAddress.Text, _
                                                         Me.txtBillingAddress.Text, _
                                                         Me.txtAWB.Text, _
