@@ -20,7 +20,6 @@ Partial Public Class acMenu
                     ' must list the terms in the same order.
                     Dim index = Me.TermsBindingSource.Find("Defined_Names", label)
                     If index >= 0 Then
-                        Dim j As Integer = index
                         Dim oRange As Microsoft.Office.Interop.Excel.Range = .Range(label & oDefinedNameSuffix)
 
                         If oRange.Cells.Count > 1 Then
@@ -29,18 +28,18 @@ Partial Public Class acMenu
                             oRange.Rows(1).Cells(1).Value = ""
                             oRange.Rows(2).Cells(1).Value = ""
                             If languagePri = languageSec Then
-                                oRange.Rows(1).Cells(1).Value = gridLabels.Rows(j).Cells(languagePri).Value
+                                oRange.Rows(1).Cells(1).Value = gridLabels.Rows(index).Cells(languagePri).Value
                             Else
-                                oRange.Rows(1).Cells(1).Value = gridLabels.Rows(j).Cells(languagePri).Value
-                                oRange.Rows(2).Cells(1).Value = gridLabels.Rows(j).Cells(languageSec).Value
+                                oRange.Rows(1).Cells(1).Value = gridLabels.Rows(index).Cells(languagePri).Value
+                                oRange.Rows(2).Cells(1).Value = gridLabels.Rows(index).Cells(languageSec).Value
                             End If
 
                         Else
                             If languagePri = languageSec Then
-                                oRange.Value = gridLabels.Rows(j).Cells(languagePri).Value
+                                oRange.Value = gridLabels.Rows(index).Cells(languagePri).Value
                             Else
                                 ' A one-cell label holds both languages, e.g. "Invoice / Facture".
-                                oRange.Value = gridLabels.Rows(j).Cells(languagePri).Value & " / " & gridLabels.Rows(j).Cells(languageSec).Value
+                                oRange.Value = gridLabels.Rows(index).Cells(languagePri).Value & " / " & gridLabels.Rows(index).Cells(languageSec).Value
                             End If
 
                         End If
