@@ -65,9 +65,9 @@ Partial Public Class frmReports
 
     Public Sub companyReport()
 
-        ' Every visible optional column takes 3 off this print-area limit. With all five checked,
+        ' Every visible optional column takes 3 off this print zoom. With all five checked,
         ' setPrintArea gets 85.
-        Dim lastColumn As Integer = 100
+        Dim zoomValue As Integer = 100
 
         Dim sourceName As String
 
@@ -114,7 +114,7 @@ Partial Public Class frmReports
             'check for which columns are to be shown
             If lstReportFieldsCompany.GetItemChecked(0) = True Then
                 .Range("F1").EntireColumn.Hidden = False
-                lastColumn -= 3
+                zoomValue -= 3
             Else
                 .Range("F1").EntireColumn.Hidden = True
             End If
@@ -123,28 +123,28 @@ Partial Public Class frmReports
             ' list items changes which columns are shown.
             If lstReportFieldsCompany.GetItemChecked(1) = True Then
                 .Range("G1").EntireColumn.Hidden = False
-                lastColumn -= 3
+                zoomValue -= 3
             Else
                 .Range("G1").EntireColumn.Hidden = True
             End If
 
             If lstReportFieldsCompany.GetItemChecked(2) = True Then
                 .Range("H1").EntireColumn.Hidden = False
-                lastColumn -= 3
+                zoomValue -= 3
             Else
                 .Range("H1").EntireColumn.Hidden = True
             End If
 
             If lstReportFieldsCompany.GetItemChecked(3) = True Then
                 .Range("D1").EntireColumn.Hidden = False
-                lastColumn -= 3
+                zoomValue -= 3
             Else
                 .Range("D1").EntireColumn.Hidden = True
             End If
 
             If lstReportFieldsCompany.GetItemChecked(4) = True Then
                 .Range("E1").EntireColumn.Hidden = False
-                lastColumn -= 3
+                zoomValue -= 3
             Else
                 .Range("E1").EntireColumn.Hidden = True
             End If
@@ -177,14 +177,14 @@ Partial Public Class frmReports
             ' Very hidden keeps the source sheet out of Excel's Unhide dialog. Only code can show
             ' it again.
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
-            setPrintArea(.Application.ActiveSheet, lastColumn)
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
         End With
 
     End Sub
     Public Sub paymentReport()
 
-        Dim lastColumn As Integer = 100
+        Dim zoomValue As Integer = 100
         Dim sourceName As String
 
         With Globals.paymentReport
@@ -238,8 +238,8 @@ Partial Public Class frmReports
             .Application.ActiveSheet.Range("A1").Value = defaultCompany
 
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
-            ' No columns are toggled in this report, so the limit stays at 100.
-            setPrintArea(.Application.ActiveSheet, lastColumn)
+            ' No columns are toggled in this report, so the zoom stays at 100.
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
         End With
 
@@ -247,7 +247,7 @@ Partial Public Class frmReports
     Public Sub productsReport()
 
         Dim sourceName As String
-        Dim lastColumn As Integer = 100
+        Dim zoomValue As Integer = 100
 
         With Globals.productReport
             .Visible = Excel.XlSheetVisibility.xlSheetVisible
@@ -297,7 +297,7 @@ Partial Public Class frmReports
             .Application.ActiveSheet.Range("A1").Value = defaultCompany
 
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
-            setPrintArea(.Application.ActiveSheet, lastColumn)
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
         End With
 

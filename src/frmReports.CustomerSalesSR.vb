@@ -10,9 +10,9 @@ Partial Public Class frmReports
     ''' copies it to a new workbook, subtotals the copy, then hides the template again.
     ''' </summary>
     Public Sub customerReport()
-        ' Print height passed to setPrintArea; each visible column takes 3 off, so all six shown
+        ' Print zoom passed to setPrintArea; each visible column takes 3 off, so all six shown
         ' gives 100 - 18 = 82 and none shown leaves 100.
-        Dim pageHt As Integer = 100
+        Dim zoomValue As Integer = 100
 
         With Globals.customersReport
             ' The sheet must be visible before Activate, since Excel will not activate a hidden
@@ -59,37 +59,37 @@ Partial Public Class frmReports
             ' either way, so nothing stays hidden from the previous run.
             If lstReportFieldsCust.GetItemChecked(0) = True Then
                 .Range("F1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("F1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsCust.GetItemChecked(1) = True Then
                 .Range("G1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("G1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsCust.GetItemChecked(2) = True Then
                 .Range("H1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("H1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsCust.GetItemChecked(3) = True Then
                 .Range("D1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("D1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsCust.GetItemChecked(4) = True Then
                 .Range("E1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("E1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsCust.GetItemChecked(5) = True Then
                 .Range("C1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("C1").EntireColumn.Hidden = True
             End If
@@ -122,7 +122,7 @@ Partial Public Class frmReports
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
 
 
-            setPrintArea(.Application.ActiveSheet, pageHt)
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
 
         End With
@@ -134,7 +134,7 @@ Partial Public Class frmReports
     Public Sub salesReport()
         ' Column E takes 3 and the other six columns 2 each, so all seven shown gives 100 - 15 =
         ' 85.
-        Dim pageHt As Integer = 100
+        Dim zoomValue As Integer = 100
 
         With Globals.salesReport
             .Visible = Excel.XlSheetVisibility.xlSheetVisible
@@ -171,43 +171,43 @@ Partial Public Class frmReports
             Dim secWs As String
             If lstReportFieldsSales.GetItemChecked(0) = True Then
                 .Range("F1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("F1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(1) = True Then
                 .Range("G1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("G1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(2) = True Then
                 .Range("I1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("I1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(3) = True Then
                 .Range("D1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("D1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(4) = True Then
                 .Range("E1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("E1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(5) = True Then
                 .Range("C1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("C1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSales.GetItemChecked(6) = True Then
                 .Range("H1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("H1").EntireColumn.Hidden = True
             End If
@@ -231,7 +231,7 @@ Partial Public Class frmReports
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
 
 
-            setPrintArea(.Application.ActiveSheet, pageHt)
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
 
         End With
@@ -242,7 +242,7 @@ Partial Public Class frmReports
     ''' </summary>
     Public Sub srReport()
         ' Columns F and E take 3 and the rest 2, so all five shown gives 100 - 12 = 88.
-        Dim pageHt As Integer = 100
+        Dim zoomValue As Integer = 100
 
         With Globals.srReport
             .Visible = Excel.XlSheetVisibility.xlSheetVisible
@@ -279,31 +279,31 @@ Partial Public Class frmReports
             ' Needs at least five checklist items.
             If lstReportFieldsSR.GetItemChecked(0) = True Then
                 .Range("F1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("F1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSR.GetItemChecked(1) = True Then
                 .Range("G1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("G1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSR.GetItemChecked(2) = True Then
                 .Range("H1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("H1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSR.GetItemChecked(3) = True Then
                 .Range("D1").EntireColumn.Hidden = False
-                pageHt -= 2
+                zoomValue -= 2
             Else
                 .Range("D1").EntireColumn.Hidden = True
             End If
             If lstReportFieldsSR.GetItemChecked(4) = True Then
                 .Range("E1").EntireColumn.Hidden = False
-                pageHt -= 3
+                zoomValue -= 3
             Else
                 .Range("E1").EntireColumn.Hidden = True
             End If
@@ -326,7 +326,7 @@ Partial Public Class frmReports
             .Application.ActiveSheet.Range("A1").Value = GlobalVariables.defaultCompany
             .Visible = Excel.XlSheetVisibility.xlSheetVeryHidden
 
-            setPrintArea(.Application.ActiveSheet, pageHt)
+            setPrintArea(.Application.ActiveSheet, zoomValue)
 
 
         End With
