@@ -11,18 +11,10 @@ Partial Public Class acMenu
             If openFD.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             Dim imageLocation As String = openFD.FileName
             If imageLocation <> "" Then
-                ' Each template gets its own Image loaded from the file, so the three pictures are
-                ' separate objects. Image.FromFile keeps the file locked while any of them is
-                ' alive.
-                Dim oldImage As System.Drawing.Image = Globals.sheetTemplate1.logoBox1.Image
-                Globals.sheetTemplate1.logoBox1.Image = System.Drawing.Image.FromFile(imageLocation)
-                If oldImage IsNot Nothing Then oldImage.Dispose()
-                oldImage = Globals.sheetTemplate2.logoBox2.Image
-                Globals.sheetTemplate2.logoBox2.Image = System.Drawing.Image.FromFile(imageLocation)
-                If oldImage IsNot Nothing Then oldImage.Dispose()
-                oldImage = Globals.sheetTemplate3.logoBox3.Image
-                Globals.sheetTemplate3.logoBox3.Image = System.Drawing.Image.FromFile(imageLocation)
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                ' Each template gets its own copy of the image, as the sheet's logo box gives it.
+                Globals.sheetTemplate3.SetLogo(Globals.sheetTemplate1.logoBox1, imageLocation)
+                Globals.sheetTemplate3.SetLogo(Globals.sheetTemplate2.logoBox2, imageLocation)
+                Globals.sheetTemplate3.SetLogo(Globals.sheetTemplate3.logoBox3, imageLocation)
             End If
             Try
                 ' This save runs outside the empty-path check and is keyed by the selected

@@ -168,7 +168,11 @@ Partial Public Class sheetTemplate3
         End Try
     End Sub
 
-    Private Sub SetLogo(ByVal box As System.Windows.Forms.PictureBox, ByVal path As String)
+    ''' <summary>
+    ''' Gives box its own copy of the image in path, so the file is not kept open, and disposes
+    ''' the image it replaces.
+    ''' </summary>
+    Friend Sub SetLogo(ByVal box As System.Windows.Forms.PictureBox, ByVal path As String)
         Dim old As System.Drawing.Image = box.Image
         Using img As System.Drawing.Image = System.Drawing.Image.FromFile(path)
             box.Image = New System.Drawing.Bitmap(img)
