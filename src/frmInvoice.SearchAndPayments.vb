@@ -339,6 +339,8 @@ Partial Public Class frmInvoice
 
         Dim _filter = "{3} >= #{0:M/dd/yyyy}# AND {3} <= #{1:M/dd/yyyy}# AND {4} = '{2}'"
         Dim _operator = "="
+        ' Quotes in the picked name are doubled, as the filter's string literal needs.
+        Dim _name As String = NameListBox.Text.Replace("'", "''")
 
 
         ' Exclude switches both the full filter and the appended operator to <>, so the two
@@ -354,19 +356,19 @@ Partial Public Class frmInvoice
         If chkClearFilter.Checked Then
             Select Case cmbFilter.SelectedIndex
                 Case 0
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "CustomerCompany", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, _name, "InvoiceDate", "CustomerCompany", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 1
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "CompanyName", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, _name, "InvoiceDate", "CompanyName", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 2
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "SalesRep", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, _name, "InvoiceDate", "SalesRep", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 3
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "PaymentStatus", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, _name, "InvoiceDate", "PaymentStatus", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
                 Case 4
-                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, NameListBox.Text.Replace("'", "''"), "InvoiceDate", "ShipmentStatus", _filter)
+                    Dim cbfilter = oQueryMultiple(dateFrom.Value, dateTo.Value, _name, "InvoiceDate", "ShipmentStatus", _filter)
                     InvoiceMainBindingSource.Filter = cbfilter
             End Select
 
@@ -376,15 +378,15 @@ Partial Public Class frmInvoice
                 Case 0
                     ' The appended clause begins with AND only when a filter is already in place
                     ' to extend.
-                    InvoiceMainBindingSource.Filter &= _and & "CustomerCompany" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "CustomerCompany" & _operator & "'" & _name & "'"
                 Case 1
-                    InvoiceMainBindingSource.Filter &= _and & "CompanyName" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "CompanyName" & _operator & "'" & _name & "'"
                 Case 2
-                    InvoiceMainBindingSource.Filter &= _and & "SalesRep" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "SalesRep" & _operator & "'" & _name & "'"
                 Case 3
-                    InvoiceMainBindingSource.Filter &= _and & "PaymentStatus" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "PaymentStatus" & _operator & "'" & _name & "'"
                 Case 4
-                    InvoiceMainBindingSource.Filter &= _and & "ShipmentStatus" & _operator & "'" & NameListBox.Text.Replace("'", "''") & "'"
+                    InvoiceMainBindingSource.Filter &= _and & "ShipmentStatus" & _operator & "'" & _name & "'"
             End Select
         End If
 
