@@ -307,7 +307,7 @@ Partial Public Class acMenu
 
         Dim dueDays As Double
         If Not Double.TryParse(txtDueDaysAllowance.Text, dueDays) AndAlso chkInvoiceDueDate.Checked Then
-            chkInvoiceDueDate.Checked = Not chkInvoiceDueDate.Checked
+            chkInvoiceDueDate.Checked = False
             Exit Sub
         End If
 
