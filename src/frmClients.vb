@@ -155,8 +155,8 @@ Public Class frmClients
                     txtClientName.Focus()
                     txtClientName.SelectAll()
                     Globals.sheetTemplate3.ClientsBindingSource.CancelEdit()
-                    ' Leaving here skips the log entry and keeps oEvent, so the next Save is still
-                    ' treated as an add.
+                    ' The new row is gone, so the next Save is an edit again.
+                    oEvent = ""
                     Exit Sub
                 End If
             End If

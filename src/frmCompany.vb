@@ -144,6 +144,7 @@ Public Class frmCompany
                     txtCompanyName.Focus()
                     txtCompanyName.SelectAll()
                     Globals.sheetTemplate3.CompanyBindingSource.CancelEdit()
+                    oEvent = ""
                     Exit Sub
                 End If
             End If

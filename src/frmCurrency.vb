@@ -65,6 +65,7 @@ Public Class frmCurrency
                     .SelectAll()
                 End With
                 CurrencyBindingSource.CancelEdit()
+                oEvent = ""
                 Exit Sub
             End If
         End If

@@ -72,6 +72,7 @@ Public Class frmFields
                 TypeTextBox.Focus()
                 TypeTextBox.SelectAll()
                 FieldsBindingSource.CancelEdit()
+                Me.oEvent = ""
                 Exit Sub
             Else
                 ' A new label's Terms_ID is the Terms row count plus one, so 12 terms give 13. It

@@ -59,6 +59,7 @@ Public Class frmLabels
                 txtEnglish.Focus()
                 txtEnglish.SelectAll()
                 Me.TermsBindingSource.CancelEdit()
+                oEvent = ""
                 Exit Sub
             End If
         End If

@@ -79,6 +79,7 @@ Public Class frmPaymentMode
                 TypeTextBox.Focus()
                 TypeTextBox.SelectAll()
                 PaymentModeBindingSource.CancelEdit()
+                oEvent = ""
                 Exit Sub
             End If
         End If

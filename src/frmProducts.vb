@@ -125,6 +125,7 @@ Public Class frmProducts
                     Me.txtProductName.Focus()
                     txtProductName.SelectAll()
                     Globals.sheetTemplate3.ProductsBindingSource.CancelEdit()
+                    oEvent = ""
                     Exit Sub
                 End If
             End If

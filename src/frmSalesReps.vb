@@ -69,6 +69,7 @@ Public Class frmSalesReps
                     NameTextBox.SelectAll()
                     ' Drops the pending new row; this path writes no log entry.
                     SalesPersonalsBindingSource.CancelEdit()
+                    oEvent = ""
                     Exit Sub
                 End If
             End If

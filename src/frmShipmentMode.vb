@@ -66,6 +66,7 @@ Public Class frmShipmentMode
                 TypeTextBox.Focus()
                 TypeTextBox.SelectAll()
                 ShipmentModeBindingSource.CancelEdit()
+                oEvent = ""
                 Exit Sub
             End If
         End If

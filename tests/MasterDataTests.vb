@@ -194,11 +194,18 @@ Public Class MasterDataTests
             Click(f, "btnDelete")
             f.btnSave.PerformClick()
             seen.Add(String.Join(",", Names("Company", "Name")))
+            ' A name already held is refused as a new company; a change made next is saved.
+            Click(f, "btnNew")
+            Type(f.txtCompanyName, "Acme Traders")
+            f.btnSave.PerformClick()
+            Type(f.txtCompanyAddress, "3 Low Street")
+            f.btnSave.PerformClick()
+            seen.Add(String.Join(",", Names("Company", "Address")))
             f.btnClose.PerformClick()
         End Sub)
-        Assert.Equal({"1 Acme Traders", "2 High Street " & logo, "Demo Company 1,Acme Traders,Beta Ltd", "Demo Company 1,Acme Traders"}, seen)
-        Assert.Equal("2 High Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
-        Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success"}, Logged("Company Module: Success"))
+        Assert.Equal({"1 Acme Traders", "2 High Street " & logo, "Demo Company 1,Acme Traders,Beta Ltd", "Demo Company 1,Acme Traders", "Demo Address 1,3 Low Street"}, seen)
+        Assert.Equal("3 Low Street", Workbook.Query("SELECT Address FROM Company WHERE Name = 'Acme Traders'").Rows(0)(0))
+        Assert.Equal({"Edit - Company Module: Success", "New Company Added - Company Module: Success", "Company Deleted - Company Module: Success", " - Company Module: Success"}, Logged("Company Module: Success"))
     End Sub
 
     <Fact>
