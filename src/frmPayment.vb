@@ -50,8 +50,9 @@ Public Class frmPayment
 
     ''' <summary>
     ''' Validates the payment mode and amount, then builds a one-row payment table in the globals.
+    ''' False means a check refused, and the alert asks for the missing detail.
     ''' </summary>
-    Public Sub savePaymentDetail()
+    Public Function savePaymentDetail() As Boolean
         Dim i As Integer = 0
         Dim eMsg As String = ""
         Dim oMark As String = Me.txtPaymentMode.Text
@@ -65,7 +66,7 @@ Public Class frmPayment
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtSlectPayment.Text, MessageBoxButtons.OK)
                 frmAlrt = Nothing
-                Exit Sub
+                Exit Function
             End If
 
             If Me.txtPaidAmount.Text.Length > 0 Then
@@ -79,7 +80,7 @@ Public Class frmPayment
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtPaidAmount.Text, MessageBoxButtons.OK)
                 frmAlrt = Nothing
-                Exit Sub
+                Exit Function
             End If
 
             amt_Due = CDbl(FormatNumber(ttl_Amt - paid_Amt, 2))
@@ -128,8 +129,8 @@ Public Class frmPayment
                 frmError.ShowDialog()
             End If
         End If
-
-    End Sub
+        Return True
+    End Function
 
 #End Region
 
@@ -137,9 +138,10 @@ Public Class frmPayment
 
     ''' <summary>
     ''' Validates the shipment fields, adjusts the invoice total for the charge, then builds a
-    ''' one-row shipment table in the globals.
+    ''' one-row shipment table in the globals. False means a check refused, and the alert asks for
+    ''' the missing detail.
     ''' </summary>
-    Public Sub saveShipmentDetail()
+    Public Function saveShipmentDetail() As Boolean
         Dim i As Integer = 0
         Dim eMsg As String = ""
         Dim shipMark As String = Me.txtShipmentMode.Text
@@ -157,31 +159,31 @@ Public Class frmPayment
 
             ' This status returns before any shipment global or table is set.
             If Me.txtShipStatus.Text = "Shipment Not Applicable" Then
-                Exit Sub
+                Return True
             End If
 
             If Me.txtShipStatus.Text = "" Then
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtShipmentStats.Text, MessageBoxButtons.OK)
                 frmAlrt = Nothing
-                Exit Sub
+                Exit Function
             End If
             If shipMark = "" Then
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtSlctShipmntMod.Text, MessageBoxButtons.OK)
                 frmAlrt = Nothing
-                Exit Sub
+                Exit Function
             End If
 
             If Me.txtShipmentAddress.Text.Length = 0 Then
                 Dim frmAlrt As New frmAlrtLbl
                 message.Show(frmAlrt.lblAlrtTxtSlctShipAdd.Text, MessageBoxButtons.OK)
                 frmAlrt = Nothing
-                Exit Sub
+                Exit Function
             End If
 
-            ' With no charge entered and none loaded, the cost is asked for, added to the total,
-            ' and the whole total becomes the paid amount.
+            ' With no charge entered and none loaded, the cost is asked for. A cost given is added
+            ' to the total, and the whole total becomes the paid amount.
             If shipCharge = 0 And shipInitial = 0 Then
 
                 Dim dInput As String = InputBox("Please enter shipment cost", "Shipment Charge", "0")
@@ -195,8 +197,9 @@ Public Class frmPayment
 
                 If Not shipCharge = 0 Then
                     Me.txtTotalPayment.Text = CDbl(Me.txtTotalPayment.Text) + shipCharge
+                    Me.txtPaidAmount.Text = Me.txtTotalPayment.Text
+                    Me.txtShipmentCharge.Text = shipCharge
                 End If
-                Me.txtPaidAmount.Text = Me.txtTotalPayment.Text
 
             Else
 
@@ -211,6 +214,9 @@ Public Class frmPayment
                 End If
 
             End If
+            ' The charge is now in the total, so a save tried again after a refused payment
+            ' check does not add it twice.
+            shipInitial = shipCharge
 
             GlobalVariables.oShipCharge = shipCharge
 
@@ -251,7 +257,8 @@ Public Class frmPayment
                 frmError.ShowDialog()
             End If
         End If
-    End Sub
+        Return True
+    End Function
 
 #End Region
 
@@ -306,9 +313,8 @@ Public Class frmPayment
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' Shipment is saved first because it can rewrite the total and paid amount, which
         ' savePaymentDetail then reads.
-        saveShipmentDetail()
-        savePaymentDetail()
-        Me.Close()
+        ' A refused check keeps the dialog open, so that the detail asked for can be given.
+        If saveShipmentDetail() AndAlso savePaymentDetail() Then Me.Close()
     End Sub
 
 #End Region
@@ -332,10 +338,9 @@ Public Class frmPayment
     End Sub
 
     ''' <summary>
-    ''' This also runs on AWB and charge edits, and on every text change, including ones made by
-    ''' code.
+    ''' This also runs on charge edits, and on every text change, including ones made by code.
     ''' </summary>
-    Private Sub txtPaidAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPaidAmount.TextChanged, txtAWB.TextChanged, txtShipmentCharge.TextChanged
+    Private Sub txtPaidAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPaidAmount.TextChanged, txtShipmentCharge.TextChanged
         calculateBalanceDues()
     End Sub
 

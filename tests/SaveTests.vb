@@ -142,13 +142,14 @@ Public Class SaveTests
         ' Saved straight from the lines, without building: no shipping cost was entered.
         Globals.sheetTemplate3.Range("INVOICE_NO_TEXT3").Value = 1
         Dialogs.Answer(Of frmPayment)(Sub(f)
-                                         ' The shipping cost is asked for: none.
+                                         f.txtPaidAmount.Text = "20"
+                                         ' The shipping cost is asked for: none, so the part paid stays.
                                          Dialogs.Answer(Of Form)(Sub(box) box.AcceptButton.PerformClick())
                                          f.btnSave.PerformClick()
                                      End Sub)
         pane.tlbFireInvoice.PerformClick()
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
-        Assert.Equal({45.5, 0.0, 45.5, 0.0}, {main("GrandTotal"), main("ShipmentAmount"), main("TotalPaidAmount"), main("TotalBalanceDue")})
+        Assert.Equal({45.5, 0.0, 20.0, 25.5}, {main("GrandTotal"), main("ShipmentAmount"), main("TotalPaidAmount"), main("TotalBalanceDue")})
     End Sub
 
     <Fact>
@@ -164,19 +165,26 @@ Public Class SaveTests
     Private Shared Sub WrongAmounts()
         BuildInvoice()
         Dim shipmentError As String = Nothing
+        Dim awbWarnings As Integer = -1
         Dialogs.Answer(Of frmPayment)(Sub(f)
                                          f.txtPaidAmount.Text = "abc"
+                                         ' An AWB number has nothing to do with the paid amount.
+                                         awbWarnings = Dialogs.Messages.Count
+                                         f.txtAWB.Text = "AWB 1"
+                                         awbWarnings = Dialogs.Messages.Count - awbWarnings
                                          Dialogs.Answer(Of frmErrorLog)(Sub(e)
                                                                            shipmentError = e.lblError.Text
                                                                            e.btnClose.PerformClick()
                                                                        End Sub)
                                          f.txtShipmentCharge.Text = "five"
                                          f.btnSave.PerformClick()
+                                         f.btnClose.PerformClick()
                                      End Sub)
         StartTests.Pane().tlbFireInvoice.PerformClick()
         Dim alerts As New frmAlrtLbl
         Assert.Equal(alerts.lblAlrtTxtPaidAmount.Text, Dialogs.Messages.First())
         Assert.DoesNotContain(alerts.lblAlrtTxtAmountCrctly.Text, Dialogs.Messages)
+        Assert.Equal(0, awbWarnings)
         Assert.Equal("There is some error in marking shipment!", shipmentError)
         ' Neither payment nor shipment is recorded; the invoice is saved as pending.
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain").Rows.Cast(Of DataRow).Single()
@@ -195,11 +203,21 @@ Public Class SaveTests
         Pay("30")
         Dim pane = StartTests.Pane()
         pane.tlbFireInvoice.PerformClick()
-        ' The second invoice: no shipping, a paid amount of 0 refused; Yes numbers it 2.
+        ' The second invoice: no shipping, a paid amount of 0 refused with the dialog left open
+        ' for it, then the dialog closed; Yes numbers it 2.
         Workbook.Raise(pane.chkShipCost, "OnClick")
         Dialogs.Press("yes_button")
-        Pay("0")
+        Dim leftOpen As Boolean
+        Dialogs.Answer(Of frmPayment)(Sub(f)
+                                         f.txtPaidAmount.Text = "0"
+                                         f.btnSave.PerformClick()
+                                         f.BeginInvoke(New MethodInvoker(Sub()
+                                                                             leftOpen = f.Visible
+                                                                             f.btnClose.PerformClick()
+                                                                         End Sub))
+                                     End Sub)
         pane.tlbFireInvoice.PerformClick()
+        Assert.True(leftOpen)
         Dim main As DataRow = Workbook.Query("SELECT * FROM InvoiceMain WHERE InvoiceNo = '2'").Rows(0)
         Assert.Equal({"Pending", "No Shipment"}, {main("PaymentStatus"), main("ShipmentStatus")})
         Assert.Equal(2L, Workbook.Query("SELECT (SELECT COUNT(*) FROM InvoicePayment) + (SELECT COUNT(*) FROM InvoiceShipment)").Rows(0)(0))
