@@ -396,7 +396,7 @@ Partial Class frmDBEditor
         '
         'btnSave
         '
-        Me.btnSave.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnSave.DialogResult = System.Windows.Forms.DialogResult.None
         resources.ApplyResources(Me.btnSave, "btnSave")
         Me.btnSave.Name = "btnSave"
         Me.btnSave.UseVisualStyleBackColor = True

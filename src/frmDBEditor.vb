@@ -25,9 +25,17 @@ Public Class frmDBEditor
             Dim result As Double
             ' The text boxes convert implicitly; for example, quantity 3 at 12.5 gives 37.50. The
             ' result goes into txtItemAmount and is written to its bound row at once: Mono's
-            ' binding writes a box only when the user leaves it.
-            Qty = txtItemQty.Text
-            price = txtItemUnitPrice.Text
+            ' binding writes a box only when the user leaves it. A box that is empty or holds two
+            ' points is asked for again, with the editor left open.
+            Try
+                Qty = txtItemQty.Text
+                price = txtItemUnitPrice.Text
+            Catch ex As Exception
+                Dim frmAlrtLbl As New frmAlrtLbl
+                message.Show(frmAlrtLbl.lblAlrtTxtEnterNumValu.Text, MessageBoxButtons.OK)
+                frmAlrtLbl = Nothing
+                Exit Sub
+            End Try
             result = 0
             result = price * Qty
             txtItemAmount.Text = FormatNumber(result, 2)
@@ -256,7 +264,8 @@ Public Class frmDBEditor
             GlobalClass.logEntry("A Shipment Mode (" + ship + ") Detail is added in Existing Invoice", Date.Now.ToShortDateString, Date.Now, txtShipInvoiceID.Text, operationResult, GlobalVariables.loggedInUser)
 
         End If
-' Every branch, including the validation failures, ends by closing the dialog.
+' Every branch but a refused item quantity or price, including the other validation failures,
+' ends by closing the dialog. A bound box left holding text its column can't take keeps it open.
 SaveFinish:
         Me.Close()
 

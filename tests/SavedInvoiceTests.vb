@@ -307,7 +307,7 @@ Public Class SavedInvoiceTests
                       totals(500, 25, 80, 0, 605), totals(500, 50, 80, 0, 630), totals(500, 0, 80, 0, 580), totals(0, 0, 80, 0, 80), totals(0, 0, 0, 0, 0),
                       "Success|Success|Success|Success|Success|Success|Success|Success"}, seen)
         Dim alert As New frmAlrtLbl
-        Assert.Equal({alert.lblAlrtTxtNoItem.Text, alert.lblAlrtTxtNoTax.Text, alert.lblAlrtTxtNoShipment.Text}, Dialogs.Messages)
+        Assert.Equal({alert.lblAlrtTxtEnterNumValu.Text, alert.lblAlrtTxtNoItem.Text, alert.lblAlrtTxtNoTax.Text, alert.lblAlrtTxtNoShipment.Text}, Dialogs.Messages)
     End Sub
 
     ''' <summary>Types into a box of the editor and leaves it, as a user does, then saves.</summary>
@@ -330,8 +330,20 @@ Public Class SavedInvoiceTests
         EditorSaves("txtShipCharge", "80")
         f.tlbShipEdit.PerformClick()
         seen.Add(Totals("2"))
-        EditorSaves("txtItemQty", "10")
+        ' An empty quantity is asked for again with the editor left open, then 10 is saved.
+        Dim leftOpen As Boolean
+        Dialogs.Answer(Of frmDBEditor)(Sub(d)
+                                          d.txtItemQty.Text = ""
+                                          d.btnSave.PerformClick()
+                                          d.BeginInvoke(New MethodInvoker(Sub()
+                                                                              leftOpen = d.Visible
+                                                                              d.txtItemQty.Text = "10"
+                                                                              d.txtItemQty.DataBindings("Text").WriteValue()
+                                                                              d.btnSave.PerformClick()
+                                                                          End Sub))
+                                      End Sub)
         f.tlbItemEdit.PerformClick()
+        Assert.True(leftOpen)
         seen.Add(Totals("2"))
         EditorSaves("txtFieldRate", "10")
         f.tlbFieldEdit.PerformClick()
@@ -384,6 +396,8 @@ Public Class SavedInvoiceTests
         Dialogs.Answer(Of frmDBEditor)(Sub(d)
                                           d.txtPaidAmount.Text = "abc"
                                           d.btnSave.PerformClick()
+                                          ' Refused, the editor stays open: Close leaves it.
+                                          d.btnClose.PerformClick()
                                       End Sub)
         f.tlbPayEdit.PerformClick()
         Modify(f, 0)
