@@ -116,13 +116,8 @@ Public Class frmClients
                 Dim fLogin As New frmLogin
                 fLogin.ShowDialog()
                 fLogin.Dispose()
-                ' After a login, any of these three levels is accepted; the specific allow flag is
-                ' not checked again.
-                If GlobalVariables.oAccessLevel = "Admin" Or
-                   GlobalVariables.oAccessLevel = "Superuser" Or
-                   GlobalVariables.oAccessLevel = "User" Then
-                    rtnValue = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                rtnValue = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
         Return rtnValue

@@ -98,7 +98,7 @@ Public Class frmCompany
 
     ''' <summary>
     ''' Returns True at once if the flag is set. Otherwise the user may log in again, and the result
-    ''' is True only if the new level is Admin, Superuser or User. Declining returns False.
+    ''' is True only if the new user holds the right. Declining returns False.
     ''' </summary>
     Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
         Dim canEdit = False
@@ -112,9 +112,8 @@ Public Class frmCompany
                 Dim frmLogin As New frmLogin
                 frmLogin.ShowDialog()
                 frmLogin.Dispose()
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
-                    canEdit = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                canEdit = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
         Return canEdit

@@ -12,8 +12,7 @@ Public Class frmCurrency
     End Sub
     ''' <summary>
     ''' Returns True at once if the flag is granted. Otherwise it offers a login and returns True
-    ''' when the new access level is Admin, Superuser or User. The specific permission flag is not
-    ''' re-read.
+    ''' when the new user holds the right.
     ''' </summary>
     Public Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
         chkAuthorization = False
@@ -29,9 +28,8 @@ Public Class frmCurrency
             Dim oLogin As New frmLogin
             oLogin.ShowDialog()
             oLogin.Dispose()
-            If (GlobalVariables.oAccessLevel = "Admin") Or (GlobalVariables.oAccessLevel = "Superuser") Or (GlobalVariables.oAccessLevel = "User") Then
-                chkAuthorization = True
-            End If
+            ' The login has just set the rights, so the one this save needs is read again.
+            chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
         End If
     End Function
     Private Sub btnSaveCurrency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -28,12 +28,8 @@ Public Class frmFields
                 oFrmLogin.ShowDialog()
                 oFrmLogin.Dispose()
 
-                ' Access rests on the level held once the login dialog closes.
-                If GlobalVariables.oAccessLevel = "Admin" Or
-  GlobalVariables.oAccessLevel = "Superuser" Or
-         GlobalVariables.oAccessLevel = "User" Then
-                    oResult = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                oResult = If(Me.oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(Me.oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
 

@@ -90,9 +90,9 @@ Partial Public Class frmInvoice
 
     ''' <summary>
     ''' Returns True when the access flag is set. Otherwise it offers a login and returns True only
-    ''' if the user then holds one of the three roles below.
+    ''' if the user then holds the right.
     ''' </summary>
-    Public Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
+    Public Function chkAuthorization(ByRef oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
         chkAuthorization = False
         If (oAccessLevel = True) Then
             chkAuthorization = True
@@ -107,9 +107,9 @@ Partial Public Class frmInvoice
                 Dim f As New frmLogin
                 f.ShowDialog()
                 f.Dispose()
-                If (GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User") Then
-                    chkAuthorization = True
-                End If
+                ' The flag is passed by reference, so it now holds the right that the login has just
+                ' set.
+                chkAuthorization = oAccessLevel
 
             End If
 

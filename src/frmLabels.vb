@@ -20,11 +20,8 @@ Public Class frmLabels
                 Dim objLogin As New frmLogin()
                 objLogin.ShowDialog()
                 objLogin.Dispose()
-                ' After a login, any of these three levels grants the action; the per-action flag
-                ' is not read again.
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
-                    boolReturn = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                boolReturn = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
         Return boolReturn

@@ -29,11 +29,8 @@ Public Class frmPaymentMode
                 Dim frmlog As New frmLogin
                 frmlog.ShowDialog()
                 frmlog.Dispose()
-                ' After the login dialog only these three access levels grant the change; any
-                ' other value, including an empty one, still refuses it.
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
-                    chkAuthorization = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
 
         End If

@@ -77,7 +77,7 @@ Public Class frmProducts
 
     ''' <summary>
     ''' Returns True when the flag is set. Otherwise it offers a login and returns True only if the
-    ''' new access level is Admin, Superuser or User. The flag itself is not checked again.
+    ''' new user holds the right.
     ''' </summary>
     Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
         chkAuthorization = False
@@ -91,7 +91,8 @@ Public Class frmProducts
                 Dim frmLogin As New frmLogin()
                 frmLogin.ShowDialog()
                 frmLogin.Dispose()
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then chkAuthorization = True
+                ' The login has just set the rights, so the one this save needs is read again.
+                chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
     End Function

@@ -16,8 +16,8 @@ Public Class frmSalesReps
     End Sub
 
     ''' <summary>
-    ''' Returns True at once if the flag allows it. Otherwise the user may log in again, and any
-    ''' Admin, Superuser or User role then passes, whatever the flag.
+    ''' Returns True at once if the flag allows it. Otherwise the user may log in again, and passes
+    ''' if the new user holds the right.
     ''' </summary>
     Public Function chkAuthorization(ByVal oAccessLevel As Boolean, ByVal msgToshow As String) As Boolean
         Dim result As Boolean = False
@@ -31,9 +31,8 @@ Public Class frmSalesReps
                 Dim frm As New frmLogin
                 frm.ShowDialog()
                 frm.Dispose()
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
-                    result = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                result = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
         Return result

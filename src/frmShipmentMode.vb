@@ -24,11 +24,8 @@ Public Class frmShipmentMode
                 Dim oLogin As New frmLogin
                 oLogin.ShowDialog()
                 oLogin.Dispose()
-                ' After a fresh login, any of these three roles is accepted. Declining the prompt
-                ' or logging in with another role returns False.
-                If GlobalVariables.oAccessLevel = "Admin" Or GlobalVariables.oAccessLevel = "Superuser" Or GlobalVariables.oAccessLevel = "User" Then
-                    oReturnValue = True
-                End If
+                ' The login has just set the rights, so the one this save needs is read again.
+                oReturnValue = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
             End If
         End If
         Return oReturnValue

@@ -104,6 +104,28 @@ Public Class LoginTests
         ' Administrator and the logged-in boss can't be deleted; clerk can.
         Assert.Equal({False, True, False}, deletable)
         Assert.Equal({"Administrator", "boss"}, Workbook.Query("SELECT Name FROM userMaster ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        ' An Admin made without the delete right is refused a delete, logged in again or not.
+        Dialogs.Answer(Of frmNewUser)(Sub(f)
+                                         f.chkAllowDelete.Checked = False
+                                         f.txtNewUser.Text = "keeper"
+                                         f.txtNewPass1.Text = "pw"
+                                         f.txtNewPass2.Text = "pw"
+                                         f.btnCreateUser.PerformClick()
+                                         f.btnClose.PerformClick()
+                                     End Sub)
+        StartTests.Pane().CreateNewUserToolStripMenuItem.PerformClick()
+        LogInFromPane("keeper", "pw")
+        Dialogs.Answer(Of frmClients)(Sub(f)
+                                         Dialogs.Press("yesno_yes_btn")
+                                         Dialogs.Answer(Of frmLogin)(Sub(l) Workbook.LogInAs(l, "keeper", "pw"))
+                                         f.bnClients.Items("btnDelete").PerformClick()
+                                         f.bnClients.Items("btnSave").PerformClick()
+                                         f.Close()
+                                     End Sub)
+        StartTests.Pane().ClientListToolStripMenuItem.PerformClick()
+        Assert.Equal({"keeper", "Admin"}, {GlobalVariables.loggedInUser, GlobalVariables.oAccessLevel})
+        Assert.Equal(1L, Workbook.Query("SELECT COUNT(*) FROM Clients").Rows(0)(0))
     End Sub
 
     Private Shared Sub CheckClerk()
