@@ -23,7 +23,7 @@ Friend Class SystemAPIs
     End Function
 
     <Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="SetWindowText", SetLastError:=True)> _
-    Public Shared Function SetWindowText(ByVal hWnd As IntPtr, ByVal lpString As String) As Object
+    Public Shared Function SetWindowText(ByVal hWnd As IntPtr, ByVal lpString As String) As Boolean
     End Function
 #End Region
 

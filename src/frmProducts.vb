@@ -1,7 +1,7 @@
 Imports Excel = Microsoft.Office.Interop.Excel
 
 Public Class frmProducts
-    Dim oXl As Excel.Application
+    Dim oXl As Excel.Application = Globals.ThisWorkbook.Application
     Dim oDefinedNameSuffix = GlobalVariables.oDefinedNameSuffix
     Dim oEvent As String = "Edit"
 
