@@ -557,6 +557,15 @@ Friend Class GlobalClass
         Return result
     End Function
     ''' <summary>
+    ''' The right a list form's save needs, read from the event text its Add and Delete buttons set:
+    ''' "Del" needs delete rights, "Add" add rights, anything else edit rights.
+    ''' </summary>
+    Friend Shared Function allowedFor(ByVal oEvent As String) As Boolean
+        If oEvent.Contains("Del") Then Return GlobalVariables.oAllowDelete
+        If oEvent.Contains("Add") Then Return GlobalVariables.oAllowNew
+        Return GlobalVariables.oAllowEdit
+    End Function
+    ''' <summary>
     ''' Mono's BindingSource.AddNew stays on the current row, so after the navigator's New has
     ''' added the row this goes to it, the last one. Mono's tool strip validates no box either, and
     ''' its EndEdit takes no text that was not validated, so before any item of the navigator acts

@@ -117,7 +117,7 @@ Public Class frmClients
                 fLogin.ShowDialog()
                 fLogin.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                rtnValue = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                rtnValue = GlobalClass.allowedFor(oEvent)
             End If
         End If
         Return rtnValue

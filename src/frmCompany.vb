@@ -113,7 +113,7 @@ Public Class frmCompany
                 frmLogin.ShowDialog()
                 frmLogin.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                canEdit = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                canEdit = GlobalClass.allowedFor(oEvent)
             End If
         End If
         Return canEdit

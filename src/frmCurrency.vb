@@ -29,7 +29,7 @@ Public Class frmCurrency
             oLogin.ShowDialog()
             oLogin.Dispose()
             ' The login has just set the rights, so the one this save needs is read again.
-            chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+            chkAuthorization = GlobalClass.allowedFor(oEvent)
         End If
     End Function
     Private Sub btnSaveCurrency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -29,7 +29,7 @@ Public Class frmFields
                 oFrmLogin.Dispose()
 
                 ' The login has just set the rights, so the one this save needs is read again.
-                oResult = If(Me.oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(Me.oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                oResult = GlobalClass.allowedFor(Me.oEvent)
             End If
         End If
 

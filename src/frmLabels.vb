@@ -21,7 +21,7 @@ Public Class frmLabels
                 objLogin.ShowDialog()
                 objLogin.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                boolReturn = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                boolReturn = GlobalClass.allowedFor(oEvent)
             End If
         End If
         Return boolReturn

@@ -30,7 +30,7 @@ Public Class frmPaymentMode
                 frmlog.ShowDialog()
                 frmlog.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                chkAuthorization = GlobalClass.allowedFor(oEvent)
             End If
 
         End If

@@ -92,7 +92,7 @@ Public Class frmProducts
                 frmLogin.ShowDialog()
                 frmLogin.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                chkAuthorization = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                chkAuthorization = GlobalClass.allowedFor(oEvent)
             End If
         End If
     End Function

@@ -32,7 +32,7 @@ Public Class frmSalesReps
                 frm.ShowDialog()
                 frm.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                result = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                result = GlobalClass.allowedFor(oEvent)
             End If
         End If
         Return result

@@ -25,7 +25,7 @@ Public Class frmShipmentMode
                 oLogin.ShowDialog()
                 oLogin.Dispose()
                 ' The login has just set the rights, so the one this save needs is read again.
-                oReturnValue = If(oEvent.Contains("Del"), GlobalVariables.oAllowDelete, If(oEvent.Contains("Add"), GlobalVariables.oAllowNew, GlobalVariables.oAllowEdit))
+                oReturnValue = GlobalClass.allowedFor(oEvent)
             End If
         End If
         Return oReturnValue
